@@ -1,0 +1,50 @@
+Partial Class FRM_Articoli
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label26 As System.Windows.Forms.Label
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents TXT_Listino6 As System.Windows.Forms.TextBox
+    Friend WithEvents TXT_Listino5 As System.Windows.Forms.TextBox
+    Friend WithEvents TXT_Listino4 As System.Windows.Forms.TextBox
+    Friend WithEvents TXT_Listino3 As System.Windows.Forms.TextBox
+    Friend WithEvents TXT_Listino2 As System.Windows.Forms.TextBox
+    Friend WithEvents TXT_Listino1 As System.Windows.Forms.TextBox
+    Friend WithEvents Tab_Immagini As System.Windows.Forms.TabPage
+    Friend WithEvents LST_Immagini As System.Windows.Forms.ListView
+    Friend WithEvents TBL_Immagini As System.Windows.Forms.ToolBar
+    Friend WithEvents ToolBarButton14 As System.Windows.Forms.ToolBarButton
+    Friend WithEvents ToolBarButton15 As System.Windows.Forms.ToolBarButton
+    Friend WithEvents ToolBarButton16 As System.Windows.Forms.ToolBarButton
+    Friend WithEvents IMG_Articolo As System.Windows.Forms.PictureBox
+    Friend WithEvents ColumnHeader1 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader2 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColImmArtcodimmagine As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ToolBarButtorn7 As System.Windows.Forms.ToolBarButton
+    Friend WithEvents ToolBarButton13 As System.Windows.Forms.ToolBarButton
+    Friend WithEvents ToolBarButton12 As System.Windows.Forms.ToolBarButton
+    Friend WithEvents Label29 As System.Windows.Forms.Label
+    Friend WithEvents Label28 As System.Windows.Forms.Label
+    Friend WithEvents Label27 As System.Windows.Forms.Label
+    Friend WithEvents CHK_Novita As System.Windows.Forms.CheckBox
+    Friend WithEvents Label30 As System.Windows.Forms.Label
+    Friend WithEvents TAB_Tipologie As System.Windows.Forms.TabPage
+    Friend WithEvents GRP_Tipologie As System.Windows.Forms.GroupBox
+    Friend WithEvents Label32 As System.Windows.Forms.Label
+    Friend WithEvents Label31 As System.Windows.Forms.Label
+    Friend WithEvents CMD_DelTipologia As System.Windows.Forms.Button
+    Friend WithEvents CMD_ADDTipologia As System.Windows.Forms.Button
+    Friend WithEvents LST_TipologieEsistenti As System.Windows.Forms.ListView
+    Friend WithEvents ColumnHeader5 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader6 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents LST_TipologieAssegniate As System.Windows.Forms.ListView
+    Friend WithEvents ColumnHeader3 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader4 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents CHK_Web As System.Windows.Forms.CheckBox
+    Friend WithEvents CMD_CercaCodice As System.Windows.Forms.Button
+    Friend WithEvents TXT_CodiceBarre As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents TXT_CodiceArticolo As System.Windows.Forms.TextBox
+    Friend WithEvents LST_Giacenze As System.Windows.Forms.ListView
+End Class

@@ -1,0 +1,92 @@
+Public Class FRM_SvuotaDatabase
+    Dim Conn As New OleDb.OleDbConnection
+    Private indiceProgress As Integer
+    Delegate Sub InvokeDelegate()
+
+    Private Sub CMD_SvuotaDatabase_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CMD_SvuotaDatabase.Click
+        Dim indice As Integer
+        Dim Siglla As Integer
+        Dim Comando As OleDb.OleDbCommand
+        Dim Tabella As DataTable
+        Dim NomeTabella As String
+        If MsgBox(My.Resources._FRM_SvuotaDatabase.Seisicurodisvuotareildatabaseognidatosalvatoverracancellato, MsgBoxStyle.Critical + MsgBoxStyle.YesNo, "svuota") = MsgBoxResult.No Then
+            Exit Sub
+        End If
+        Try
+            Conn.ConnectionString = strConn
+            Conn.Open()
+        Catch ex As Exception
+            MsgBox(My.Resources._FRM_SvuotaDatabase.errorenellaconnessione)
+            Exit Sub
+        End Try
+
+        Tabella = Conn.GetOleDbSchemaTable(OleDb.OleDbSchemaGuid.Tables, Nothing)
+        Comando = New OleDb.OleDbCommand(strsql, Conn)
+        ProgressBar1.Visible = True
+        ProgressBar1.Maximum = Tabella.Rows.Count
+        ProgressBar1.Value = 0
+        ' The outer loop repeats the whole pass once per schema row, so a DELETE that failed in
+        ' one pass is tried again in every later pass.
+        For indice = 0 To Tabella.Rows.Count - 1
+            For Siglla = 0 To Tabella.Rows.Count - 1
+                ' Column 2 of the schema table is the table name; Access system tables start with
+                ' "MSys" and are skipped.
+                If Not UCase(Strings.Left(Tabella.Rows(Siglla).Item(2), 4)) = "MSYS" Then
+                    NomeTabella = Tabella.Rows(Siglla).Item(2)
+                    If (UCase(NomeTabella) <> UCase("comuni")) And (UCase(NomeTabella) <> UCase("Province")) And (UCase(NomeTabella) <> UCase("Servers")) Then
+                        strsql = "DELETE  FROM [" & NomeTabella & "]"
+                        Comando = New OleDb.OleDbCommand(strsql, Conn)
+                        ' Errors are ignored so that one failing table does not stop the others.
+                        Try
+                            Comando.ExecuteNonQuery()
+                            Application.DoEvents()
+                        Catch ex As Exception
+
+                        End Try
+                        Try
+                            ' Runs after every deleted table: Servers keeps its rows but loses
+                            ' every GUID.
+                            Comando = New OleDb.OleDbCommand("Update Servers set GUID=''", Conn)
+                            Comando.ExecuteNonQuery()
+                            Application.DoEvents()
+                        Catch ex As Exception
+
+                        End Try
+                    End If
+                End If
+            Next
+            'lo carichiamo nella variabile che viene letta dalla invokeMethod
+            indiceProgress = Siglla
+            '"BeginInvoke" non aspetta il risultato!! continua e quando ha un risultato lo manda al update
+            ProgressBar1.BeginInvoke(New InvokeDelegate(AddressOf invokeMethod))
+        Next
+
+        ProgressBar1.Visible = False
+        Conn.Close()
+        MsgBox(My.Resources._FRM_SvuotaDatabase.Puliziacompletata, MsgBoxStyle.Information, My.Resources._FRM_SvuotaDatabase.Svuotadatabase)
+    End Sub
+
+    Private Sub invokeMethod()
+        ' A value of 100 or more is shown as 0.
+        If indiceProgress = 100 Then
+            indiceProgress -= 100
+        End If
+        If indiceProgress > 100 Then
+            indiceProgress = 0
+        End If
+        'per il progresbar
+        ProgressBar1.Value = indiceProgress
+    End Sub
+
+    Private Sub FRM_SvuotaDatabase_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' "it-IT" is the default; any other culture changes the UI culture so the resources load
+        ' in that language.
+        If Not nameCult = "it-IT" Then
+            Dim dellaCultura As New System.Globalization.CultureInfo(nameCult)
+            System.Threading.Thread.CurrentThread.CurrentUICulture = New Globalization.CultureInfo(nameCult)
+            Traduci()
+        End If
+    End Sub
+    Private Sub Traduci()
+    End Sub
+End Class

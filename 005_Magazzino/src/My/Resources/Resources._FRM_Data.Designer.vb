@@ -1,0 +1,82 @@
+Namespace My.Resources
+
+    '''<summary>
+    '''  Classe di risorse fortemente tipizzata, per la ricerca di stringhe localizzate e così via.
+    '''</summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Resources.Tools.StronglyTypedResourceBuilder", "4.0.0.0"),  _
+     Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Friend Class _FRM_Data
+
+        Private Shared resourceMan As Global.System.Resources.ResourceManager
+
+        Private Shared resourceCulture As Global.System.Globalization.CultureInfo
+
+        Friend Sub New()
+            MyBase.New()
+        End Sub
+
+        '''<summary>
+        '''  Restituisce l'istanza di ResourceManager nella cache utilizzata da questa classe.
+        '''</summary>
+        <Global.System.ComponentModel.EditorBrowsableAttribute(Global.System.ComponentModel.EditorBrowsableState.Advanced)>  _
+        Friend Shared ReadOnly Property ResourceManager() As Global.System.Resources.ResourceManager
+            Get
+                If Object.ReferenceEquals(resourceMan, Nothing) Then
+                    Dim temp As Global.System.Resources.ResourceManager = New Global.System.Resources.ResourceManager("Magazzino._FRM_Data", GetType(_FRM_Data).Assembly)
+                    resourceMan = temp
+                End If
+                Return resourceMan
+            End Get
+        End Property
+
+        '''<summary>
+        '''  Esegue l'override della proprietà CurrentUICulture del thread corrente per tutte le
+        '''  ricerche di risorse eseguite utilizzando questa classe di risorse fortemente tipizzata.
+        '''</summary>
+        <Global.System.ComponentModel.EditorBrowsableAttribute(Global.System.ComponentModel.EditorBrowsableState.Advanced)>  _
+        Friend Shared Property Culture() As Global.System.Globalization.CultureInfo
+            Get
+                Return resourceCulture
+            End Get
+            Set
+                resourceCulture = value
+            End Set
+        End Property
+
+        Friend Shared ReadOnly Property astafareclicksuiduepulsantiniinaltoraffigurantiduefreccepersceglier() As String
+            Get
+                Return ResourceManager.GetString("astafareclicksuiduepulsantiniinaltoraffigurantiduefreccepersceglier", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property Data() As String
+            Get
+                Return ResourceManager.GetString("Data", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property eilmesebastafareclicksullascrittadelmeseverravisualizzatolalistad() As String
+            Get
+                Return ResourceManager.GetString("eilmesebastafareclicksullascrittadelmeseverravisualizzatolalistad", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property eimesicosiamcheperlanno() As String
+            Get
+                Return ResourceManager.GetString("eimesicosiamcheperlanno", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property facendoClicksullagiornoperscegliereladataperspostarsidiqualchemeseb() As String
+            Get
+                Return ResourceManager.GetString("facendoClicksullagiornoperscegliereladataperspostarsidiqualchemeseb", resourceCulture)
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property MicrosoftSansSerif() As String
+            Get
+                Return ResourceManager.GetString("MicrosoftSansSerif", resourceCulture)
+            End Get
+        End Property
+    End Class
+End Namespace
