@@ -542,11 +542,15 @@ Public Class CLS_Articoli
         If Novita = True Then
             strcampo = "Novita"
             strsql &= "," & strcampo & "=" & True & ""
+        Else
+            strsql &= ",Novita=" & False
         End If
 
         If Web = True Then
             strcampo = "web"
             strsql &= "," & strcampo & "=" & True & ""
+        Else
+            strsql &= ",web=" & False
         End If
 
         strsql &= " where codarticolo = " & codArticolo
