@@ -168,8 +168,8 @@ Public Class FRM_PosizioneMagazzino
         With posMag
             ' The code shown comes from CodPosizione, not from the lookup result.
             Me.TXT_CodPosizione.Text = CodPosizione
-            Me.TXT_NotePosizione.Text = .NotePosizione()
-            Me.TXT_PosizioneMagazzino.Text = .Descrizione()
+            Me.TXT_NotePosizione.Text = .NotePosizione
+            Me.TXT_PosizioneMagazzino.Text = .Descrizione
         End With
         posMag = Nothing
 
