@@ -32,6 +32,9 @@ Module Modulo1
     Public CodUtenteConnesso As String
     Public LoginSuAvvio As Boolean
     Public LoginSuAmministrazione As Boolean
+    ' codici tasto di VB6
+    Public Const vbKeyUp As Integer = Keys.Up
+    Public Const vbKeyDown As Integer = Keys.Down
     ''' <summary>
     ''' Returns the first line of Impostazioni.inf in the startup folder. A missing file throws, and
     ''' an empty file returns Nothing.
