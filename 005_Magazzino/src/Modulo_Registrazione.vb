@@ -47,7 +47,7 @@ Module Modulo_Registrazione
 
     Public Function RestituisciSerialeDisco() As String
         Dim serialedisco As String
-        serialedisco = My.Computer.FileSystem.GetDriveInfo("c:\").VolumeLabel & Microsoft.VisualBasic.Left(My.Computer.FileSystem.GetDriveInfo("c:\").TotalSize, 5)
+        serialedisco = My.Computer.FileSystem.GetDriveInfo(IO.Path.GetPathRoot(Application.StartupPath)).VolumeLabel & Microsoft.VisualBasic.Left(My.Computer.FileSystem.GetDriveInfo(IO.Path.GetPathRoot(Application.StartupPath)).TotalSize, 5)
         Return serialedisco
     End Function
 
