@@ -57,6 +57,15 @@ Namespace Access
         Sub OpenCurrentDatabase(<[In](), MarshalAs(UnmanagedType.BStr)> ByVal filepath As String, <[In]()> Optional ByVal Exclusive As Boolean = False, <[In](), MarshalAs(UnmanagedType.BStr)> Optional ByVal bstrPassword As String = "")
     End Interface
 
+    ''' <summary>
+    ''' The type the code creates with New, declared as an interop assembly declares it: CoClass names the
+    ''' class that New makes (the stand-in in stubs/Access).
+    ''' </summary>
+    <ComImport(), Guid("68CCE6C0-6129-101B-AF4E-00AA003F0F07"), CoClass(GetType(ApplicationClass))> _
+    Public Interface Application
+        Inherits _Application
+    End Interface
+
     <ComImport(), Guid("C547E760-9658-101B-81EE-00AA004750E2"), InterfaceType(ComInterfaceType.InterfaceIsIDispatch)> _
     Public Interface DoCmd
         ''' <summary>
