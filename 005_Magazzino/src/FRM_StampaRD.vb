@@ -17,13 +17,12 @@ Public Class FRM_StampaRD
     Public Tipostampa as String = ""
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
-        ' These locals hide the public fields, so the database is always read from
-        ' LocalApplicationData.
+        ' These locals hide the public fields; the database read is the program's (Modulo1.strConn).
         Dim FolderDB As String = System.Environment.GetFolderPath(System.Environment.SpecialFolder.LocalApplicationData) & "\Magazzino"
 
         Dim PathDB As String = FolderDB & "\Magazzino.accdb"
 
-        strConn = Get_ConnectionString(PathDB, PassDb)
+        strConn = Modulo1.strConn
         conn.ConnectionString = strConn
         conn.Open()
         ' CodFattura must be set before the form is shown; its default of 0 matches only a
