@@ -53,7 +53,7 @@ Partial Public Class Form1
             ' code in TXT_VarCodCategorie. The position is handled the same way through
             ' TXT_VarCodRagStat.
             If TXT_VarCategorie.Text <> "" Then .RcodCatmerceologica = TXT_VarCodCategorie.Text
-            If TXT_VarSottoCategorie.Text <> "" Then .RcodSottoCatMerceologica = TXT_VarSottoCategorie.Text
+            If TXT_VarSottoCategorie.Text <> "" Then .RcodSottoCatMerceologica = TXT_VarCodSottoCat.Text
             If TXT_VarRaggStatistico.Text <> "" Then .RcodPosizMagazzino = TXT_VarCodRagStat.Text
             If TXT_VarPrezzo.Text <> "" Then .PrezzoVendita = TXT_VarPrezzo.Text
             If TXT_VarGiacenza.Text <> "" Then .Giacenza = TXT_VarGiacenza.Text
@@ -188,7 +188,7 @@ Partial Public Class Form1
         TXT_UnitaMisura.Enabled = False
     End Sub
 
-    Private Sub Cancella()
+    Private Sub Cancella() Handles CMD_Cancella.Click
 
         ' With no article loaded there is nothing to delete. A non-numeric code would make the
         ' CLng conversion below throw.
@@ -408,11 +408,11 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Only buttons 0 and 1 are driven, so toolbar index 0 must be "new" and index 1 must be
-    ''' "save". The other five flags are accepted but change nothing here.
+    ''' Only buttons 0 (Salva) and 1 (the hidden Stampa) are driven, both by salva. The other
+    ''' flags are accepted but change nothing here.
     ''' </summary>
     Private Sub ImpostaToolbar(ByVal Nuovo As Boolean, ByVal salva As Boolean, ByVal lista As Boolean, ByVal modifica As Boolean, ByVal stampa As Boolean, ByVal annula As Boolean, ByVal cancella As Boolean)
-        Me.ToolBar1.Buttons(0).Enabled = Nuovo
+        Me.ToolBar1.Buttons(0).Enabled = salva
         Me.ToolBar1.Buttons(1).Enabled = salva
     End Sub
 
