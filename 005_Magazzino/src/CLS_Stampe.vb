@@ -925,7 +925,7 @@ errorefunzioneagen:
             ' The customer code is taken from Anagrafiche. It is 0 when the referenced customer
             ' row does not exist, even if Stampa.RcodCliente is set.
             Me.RcodCliente = IIf(IsDBNull(.Item("CodAnagrafica")) = True, 0, .Item("CodAnagrafica"))
-            Me.Riferimento = IIf(IsDBNull(.Item("riferimento")) = True, 0, .Item("riferimento"))
+            Me.Riferimento = IIf(IsDBNull(.Item("riferimento")) = True, "", .Item("riferimento"))
             Me.tipoStampa = .Item("tipoStampa") & ""
             Me.Note = .Item("Note") & ""
             Me.UsoInterno = .Item("UsoInterno") & ""

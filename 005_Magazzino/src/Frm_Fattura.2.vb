@@ -279,6 +279,7 @@ Partial Public Class FRM_Fattura
                     ' On OK the connection is closed here before the early exit. A cancelled list
                     ' falls through to the close below, so every Enter path closes it.
                     If Finestra.DialogResult = Windows.Forms.DialogResult.OK Then
+                        ObjAnagrafica.CercaAnagrafica("", "", 0, CLng(Finestra.Codice_Selezionato))
                         CaricaDatiCliente()
                         ObjAnagrafica.ChiudiCOnnessione()
                         ObjAnagrafica = Nothing
@@ -310,6 +311,12 @@ Partial Public Class FRM_Fattura
             TXT_Telefono.Text = .Telefono
             TXT_Indirizzo.Text = .Indirizzo
             TXT_Cap.Text = .Cap
+            TXT_Citta.Text = .Citta
+            TXT_CodCLiente.Text = .CodAnagrafica
+            ListinoCliente = .Listino
+            IvaCliente = .IvaPredefinita
+            EsenteIva = .EsenteIva
+            NuovoCliente = False
         End With
 
 
@@ -484,6 +491,7 @@ Partial Public Class FRM_Fattura
         ' Every change of type replaces the number in TXT_NumPreventivo with the next one for that
         ' type.
         RestituisciProgressivo()
+        ImpostaVisibilitaSpedizione()
 
     End Sub
 
