@@ -1,3 +1,4 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class FRM_ListaStampe1
     Inherits System.Windows.Forms.Form
 
