@@ -782,7 +782,7 @@ Public Class FRM_Anagrafica
 
         Else
 
-            TXT_Documento.Text = _objNazionalita.RestituisciNazionalita(TXT_Nazionalita.Text)
+            TXT_Nazionalita.Text = _objNazionalita.RestituisciNazionalita(TXT_Nazionalita.Text)
 
         End If
 

@@ -55,8 +55,8 @@ Public Class FRM_Tipologie
         ' An empty code means a new record. The code is filled only from the list and cleared by
         ' Annulla, and Nuovo is enabled only while it is empty, so Nuovo always leads to an
         ' insert.
+        [Lib].DescTipologia = TXT_Tipologia.Text
         If TXT_CodTipologia.Text = "" Then
-            [Lib].DescTipologia = TXT_Tipologia.Text
             [Lib].Inserisci()
 
         Else
