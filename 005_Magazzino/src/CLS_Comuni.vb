@@ -281,6 +281,7 @@ Public Class CLS_Comuni
         lst.Columns.Add(My.Resources._CLS_Comuni.Comune, 110, HorizontalAlignment.Left)
         lst.Columns.Add(My.Resources._CLS_Comuni.CAP, 100, HorizontalAlignment.Left)
         lst.Columns.Add(My.Resources._CLS_Comuni.Provincia, 100, HorizontalAlignment.Left)
+        lst.Columns.Add("ProvinciaID", 0, HorizontalAlignment.Left)
 
         Dim sql As String
         Dim objcommand As OleDbCommand
@@ -290,7 +291,7 @@ Public Class CLS_Comuni
 
         Dim lsvsub As ListViewItem.ListViewSubItem
 
-        sql = " SELECT comuni.Comune, comuni.CAP, Province.Provincia  FROM comuni LEFT JOIN Province ON comuni.ProvinciaID = Province.ProvinciaID order by comune"
+        sql = " SELECT comuni.Comune, comuni.CAP, Province.Provincia, comuni.ProvinciaID  FROM comuni LEFT JOIN Province ON comuni.ProvinciaID = Province.ProvinciaID order by comune"
 
         objcommand = New OleDbCommand()
         objcommand.CommandType = CommandType.Text
@@ -301,6 +302,7 @@ Public Class CLS_Comuni
             lsvitm = lst.Items.Add(objdatareader.Item("Comune"))
             lsvsub = lsvitm.SubItems.Add(objdatareader.Item("CAP") & "")
             lsvsub = lsvitm.SubItems.Add(objdatareader.Item("Provincia") & "")
+            lsvsub = lsvitm.SubItems.Add(objdatareader.Item("ProvinciaID") & "")
         End While
 
         objdatareader.Close()

@@ -108,7 +108,7 @@ Public Class FRM_Localita
             ' The locality box and the hidden key both take Codice_Selezionato.
             TXT_Localita.Text = Frm.Codice_Selezionato
             TXT_Cap.Text = Frm.Descrizione_Selezionata
-            TXT_Provincia.Text = Frm.DescrizioneSub1
+            TXT_Provincia.Text = Frm.DescrizioneSub2
             TXT_CodComune.Text = Frm.Codice_Selezionato
             ' A loaded record can be changed or deleted but not inserted again.
             SettaToolbar(False, False, True, True, True, True, True)
