@@ -1,0 +1,112 @@
+Namespace My.Resources
+    
+    '''<summary>
+    '''  A strongly-typed resource class, for looking up localized strings, etc.
+    '''</summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Resources.Tools.StronglyTypedResourceBuilder", "4.0.0.0"),  _
+     Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Friend Class _CLS_ArticoliNero
+        
+        Private Shared resourceMan As Global.System.Resources.ResourceManager
+        
+        Private Shared resourceCulture As Global.System.Globalization.CultureInfo
+        
+        Friend Sub New()
+            MyBase.New
+        End Sub
+        
+        '''<summary>
+        '''  Returns the cached ResourceManager instance used by this class.
+        '''</summary>
+        <Global.System.ComponentModel.EditorBrowsableAttribute(Global.System.ComponentModel.EditorBrowsableState.Advanced)>  _
+        Friend Shared ReadOnly Property ResourceManager() As Global.System.Resources.ResourceManager
+            Get
+                If Object.ReferenceEquals(resourceMan, Nothing) Then
+                    Dim temp As Global.System.Resources.ResourceManager = New Global.System.Resources.ResourceManager("Magazzino._CLS_ArticoliNero", GetType(_CLS_ArticoliNero).Assembly)
+                    resourceMan = temp
+                End If
+                Return resourceMan
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Overrides the current thread's CurrentUICulture property for all
+        '''  resource lookups using this strongly typed resource class.
+        '''</summary>
+        <Global.System.ComponentModel.EditorBrowsableAttribute(Global.System.ComponentModel.EditorBrowsableState.Advanced)>  _
+        Friend Shared Property Culture() As Global.System.Globalization.CultureInfo
+            Get
+                Return resourceCulture
+            End Get
+            Set
+                resourceCulture = value
+            End Set
+        End Property
+        
+        Friend Shared ReadOnly Property Categoria() As String
+            Get
+                Return ResourceManager.GetString("Categoria", resourceCulture)
+            End Get
+        End Property
+        
+        Friend Shared ReadOnly Property CodArticolo() As String
+            Get
+                Return ResourceManager.GetString("CodArticolo", resourceCulture)
+            End Get
+        End Property
+        
+        Friend Shared ReadOnly Property Codice() As String
+            Get
+                Return ResourceManager.GetString("Codice", resourceCulture)
+            End Get
+        End Property
+        
+        Friend Shared ReadOnly Property Descrizione() As String
+            Get
+                Return ResourceManager.GetString("Descrizione", resourceCulture)
+            End Get
+        End Property
+        
+        Friend Shared ReadOnly Property Giacenza() As String
+            Get
+                Return ResourceManager.GetString("Giacenza", resourceCulture)
+            End Get
+        End Property
+        
+        Friend Shared ReadOnly Property IVA() As String
+            Get
+                Return ResourceManager.GetString("IVA", resourceCulture)
+            End Get
+        End Property
+        
+        Friend Shared ReadOnly Property ListaArticoli() As String
+            Get
+                Return ResourceManager.GetString("ListaArticoli", resourceCulture)
+            End Get
+        End Property
+        
+        Friend Shared ReadOnly Property Magazzino() As String
+            Get
+                Return ResourceManager.GetString("Magazzino", resourceCulture)
+            End Get
+        End Property
+        
+        Friend Shared ReadOnly Property PosizPointMagPoint() As String
+            Get
+                Return ResourceManager.GetString("PosizPointMagPoint", resourceCulture)
+            End Get
+        End Property
+        
+        Friend Shared ReadOnly Property PrezzoVendita() As String
+            Get
+                Return ResourceManager.GetString("PrezzoVendita", resourceCulture)
+            End Get
+        End Property
+        
+        Friend Shared ReadOnly Property SottoCategoria() As String
+            Get
+                Return ResourceManager.GetString("SottoCategoria", resourceCulture)
+            End Get
+        End Property
+    End Class
+End Namespace

@@ -1,0 +1,82 @@
+Namespace My.Resources
+    
+    '''<summary>
+    '''  A strongly-typed resource class, for looking up localized strings, etc.
+    '''</summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Resources.Tools.StronglyTypedResourceBuilder", "4.0.0.0"),  _
+     Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Friend Class _FRM_RIpristinoGiacenze
+        
+        Private Shared resourceMan As Global.System.Resources.ResourceManager
+        
+        Private Shared resourceCulture As Global.System.Globalization.CultureInfo
+        
+        Friend Sub New()
+            MyBase.New
+        End Sub
+        
+        '''<summary>
+        '''  Returns the cached ResourceManager instance used by this class.
+        '''</summary>
+        <Global.System.ComponentModel.EditorBrowsableAttribute(Global.System.ComponentModel.EditorBrowsableState.Advanced)>  _
+        Friend Shared ReadOnly Property ResourceManager() As Global.System.Resources.ResourceManager
+            Get
+                If Object.ReferenceEquals(resourceMan, Nothing) Then
+                    Dim temp As Global.System.Resources.ResourceManager = New Global.System.Resources.ResourceManager("Magazzino._FRM_RIpristinoGiacenze", GetType(_FRM_RIpristinoGiacenze).Assembly)
+                    resourceMan = temp
+                End If
+                Return resourceMan
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Overrides the current thread's CurrentUICulture property for all
+        '''  resource lookups using this strongly typed resource class.
+        '''</summary>
+        <Global.System.ComponentModel.EditorBrowsableAttribute(Global.System.ComponentModel.EditorBrowsableState.Advanced)>  _
+        Friend Shared Property Culture() As Global.System.Globalization.CultureInfo
+            Get
+                Return resourceCulture
+            End Get
+            Set
+                resourceCulture = value
+            End Set
+        End Property
+        
+        Friend Shared ReadOnly Property Giacenze() As String
+            Get
+                Return ResourceManager.GetString("Giacenze", resourceCulture)
+            End Get
+        End Property
+        
+        Friend Shared ReadOnly Property Giacenzeripristinate() As String
+            Get
+                Return ResourceManager.GetString("Giacenzeripristinate", resourceCulture)
+            End Get
+        End Property
+        
+        Friend Shared ReadOnly Property logPointtxt() As String
+            Get
+                Return ResourceManager.GetString("logPointtxt", resourceCulture)
+            End Get
+        End Property
+        
+        Friend Shared ReadOnly Property Ripristina() As String
+            Get
+                Return ResourceManager.GetString("Ripristina", resourceCulture)
+            End Get
+        End Property
+        
+        Friend Shared ReadOnly Property Ripristinalegiacenzeinbaseaicarichieffettuatieallevendite() As String
+            Get
+                Return ResourceManager.GetString("Ripristinalegiacenzeinbaseaicarichieffettuatieallevendite", resourceCulture)
+            End Get
+        End Property
+        
+        Friend Shared ReadOnly Property RipristinoGiacenze() As String
+            Get
+                Return ResourceManager.GetString("RipristinoGiacenze", resourceCulture)
+            End Get
+        End Property
+    End Class
+End Namespace

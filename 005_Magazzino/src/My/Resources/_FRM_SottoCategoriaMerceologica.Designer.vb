@@ -1,0 +1,136 @@
+Namespace My.Resources
+    
+    '''<summary>
+    '''  A strongly-typed resource class, for looking up localized strings, etc.
+    '''</summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Resources.Tools.StronglyTypedResourceBuilder", "4.0.0.0"),  _
+     Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Friend Class _FRM_SottoCategoriaMerceologica
+        
+        Private Shared resourceMan As Global.System.Resources.ResourceManager
+        
+        Private Shared resourceCulture As Global.System.Globalization.CultureInfo
+        
+        Friend Sub New()
+            MyBase.New
+        End Sub
+        
+        '''<summary>
+        '''  Returns the cached ResourceManager instance used by this class.
+        '''</summary>
+        <Global.System.ComponentModel.EditorBrowsableAttribute(Global.System.ComponentModel.EditorBrowsableState.Advanced)>  _
+        Friend Shared ReadOnly Property ResourceManager() As Global.System.Resources.ResourceManager
+            Get
+                If Object.ReferenceEquals(resourceMan, Nothing) Then
+                    Dim temp As Global.System.Resources.ResourceManager = New Global.System.Resources.ResourceManager("Magazzino._FRM_SottoCategoriaMerceologica", GetType(_FRM_SottoCategoriaMerceologica).Assembly)
+                    resourceMan = temp
+                End If
+                Return resourceMan
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Overrides the current thread's CurrentUICulture property for all
+        '''  resource lookups using this strongly typed resource class.
+        '''</summary>
+        <Global.System.ComponentModel.EditorBrowsableAttribute(Global.System.ComponentModel.EditorBrowsableState.Advanced)>  _
+        Friend Shared Property Culture() As Global.System.Globalization.CultureInfo
+            Get
+                Return resourceCulture
+            End Get
+            Set
+                resourceCulture = value
+            End Set
+        End Property
+        
+        Friend Shared ReadOnly Property Annulla() As String
+            Get
+                Return ResourceManager.GetString("Annulla", resourceCulture)
+            End Get
+        End Property
+        
+        Friend Shared ReadOnly Property Cancella() As String
+            Get
+                Return ResourceManager.GetString("Cancella", resourceCulture)
+            End Get
+        End Property
+        
+        Friend Shared ReadOnly Property CancellazioneeseguitaconSuccesso() As String
+            Get
+                Return ResourceManager.GetString("CancellazioneeseguitaconSuccesso", resourceCulture)
+            End Get
+        End Property
+        
+        Friend Shared ReadOnly Property Esc() As String
+            Get
+                Return ResourceManager.GetString("Esc", resourceCulture)
+            End Get
+        End Property
+        
+        Friend Shared ReadOnly Property Inserimentoeffettuatoconsuccesso() As String
+            Get
+                Return ResourceManager.GetString("Inserimentoeffettuatoconsuccesso", resourceCulture)
+            End Get
+        End Property
+        
+        Friend Shared ReadOnly Property Lista() As String
+            Get
+                Return ResourceManager.GetString("Lista", resourceCulture)
+            End Get
+        End Property
+        
+        Friend Shared ReadOnly Property logPointtxt() As String
+            Get
+                Return ResourceManager.GetString("logPointtxt", resourceCulture)
+            End Get
+        End Property
+        
+        Friend Shared ReadOnly Property Modifica() As String
+            Get
+                Return ResourceManager.GetString("Modifica", resourceCulture)
+            End Get
+        End Property
+        
+        Friend Shared ReadOnly Property ModificaeseguitaconSuccesso() As String
+            Get
+                Return ResourceManager.GetString("ModificaeseguitaconSuccesso", resourceCulture)
+            End Get
+        End Property
+        
+        Friend Shared ReadOnly Property NoteSottoCategoria() As String
+            Get
+                Return ResourceManager.GetString("NoteSottoCategoria", resourceCulture)
+            End Get
+        End Property
+        
+        Friend Shared ReadOnly Property Nuovo() As String
+            Get
+                Return ResourceManager.GetString("Nuovo", resourceCulture)
+            End Get
+        End Property
+        
+        Friend Shared ReadOnly Property Salva() As String
+            Get
+                Return ResourceManager.GetString("Salva", resourceCulture)
+            End Get
+        End Property
+        
+        Friend Shared ReadOnly Property SottoCategoria() As String
+            Get
+                Return ResourceManager.GetString("SottoCategoria", resourceCulture)
+            End Get
+        End Property
+        
+        Friend Shared ReadOnly Property SottoSottocategoriamerceologica() As String
+            Get
+                Return ResourceManager.GetString("SottoSottocategoriamerceologica", resourceCulture)
+            End Get
+        End Property
+        
+        Friend Shared ReadOnly Property Stampa() As String
+            Get
+                Return ResourceManager.GetString("Stampa", resourceCulture)
+            End Get
+        End Property
+    End Class
+End Namespace
