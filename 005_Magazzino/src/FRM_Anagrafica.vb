@@ -490,10 +490,10 @@ Public Class FRM_Anagrafica
         ToolBar1.Buttons(0).Enabled = Nuovo
         ToolBar1.Buttons(1).Enabled = Lista
         ToolBar1.Buttons(3).Enabled = salva
-        ToolBar1.Buttons(4).Enabled = Modifica
-        ToolBar1.Buttons(5).Enabled = annulla
-        ToolBar1.Buttons(6).Enabled = stampa
-        ToolBar1.Buttons(8).Enabled = cancella
+        ToolBar1.Buttons(4).Enabled = annulla
+        ToolBar1.Buttons(5).Enabled = stampa
+        ToolBar1.Buttons(7).Enabled = cancella
+        ToolBar1.Buttons(8).Enabled = ESCI
 
 
     End Sub
