@@ -115,6 +115,7 @@ Public Class FRM_Carico
         CBB_TipoDocumnto.SelectedIndex = 0
         TXT_TOTivaCarico.Text = ""
         TXT_ImponibileCarico.Text = ""
+        TXT_Totale.Text = ""
         TXT_DataCarico.Text = Date.Today
         CodCarico = 0
 
@@ -701,8 +702,8 @@ Public Class FRM_Carico
                 Dim TipologiaDB As Integer = ObjCaricoRighe.RestituisciTipologia(DataGridView1.Rows(Riga).Cells(1).Value)
 
                 If NewCodTipo <> TipologiaDB Then
-                    ObjGiac.ScaricaGiacenza(CodArticolo, Descrizione, MagazzinoScaricare, TipologiaDB, -1 * Quantita)
-                    ObjGiac.ScaricaGiacenza(CodArticolo, Descrizione, MagazzinoScaricare, NewCodTipo, Quantita)
+                    ObjGiac.ScaricaGiacenza(CodArticolo, Descrizione, MagazzinoScaricare, TipologiaDB, Quantita)
+                    ObjGiac.ScaricaGiacenza(CodArticolo, Descrizione, MagazzinoScaricare, NewCodTipo, -1 * Quantita)
                 End If
             End If
             ObjGiac.ChiudiConnessione()

@@ -94,16 +94,16 @@ Public Class FRM_ListaCarico
                 SelezionaVoce()
             Case "Stampa"
                 Stampa()
+            Case "Cerca"
+                Cerca()
         End Select
     End Sub
     ''' <summary>
     ''' CLS_Carico(True) holds a connection, which is closed here after the search.
     ''' </summary>
-    Private Sub Cerca(ByVal CodCarico As Long)
+    Private Sub Cerca()
         Dim Cl_Carico As New CLS_Carico(True)
-        Cl_Carico = New CLS_Carico(True)
-        Cl_Carico.CercaCarico(CodCarico)
-        Cl_Carico.CercaCarico(CodCarico)
+        Cl_Carico.CaricaListaCarico(ListView1, Me, Val(TXT_CodMagazzino.Text), Val(TXT_CodFornitore.Text), TXT_DataInizio.Text, TXT_DataFIne.Text)
 
         Me.StatusBar1.Panels(0).Text = My.Resources._FRM_ListaCarico.RecordInseriti & Me.ListView1.Items.Count
 
