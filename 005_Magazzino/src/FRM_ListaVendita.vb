@@ -230,7 +230,7 @@ Public Class FRM_ListaVendita
     End Sub
 
     Private Sub TXT_Anagrafiche_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TXT_Personale.TextChanged
-        If TXT_Cliente.Text = "" Then
+        If TXT_Personale.Text = "" Then
             TXT_CodAnagrafiche.Text = ""
             Call Cerca()
         End If
@@ -270,8 +270,8 @@ Public Class FRM_ListaVendita
         F.ShowDialog()
 
         If F.DialogResult = System.Windows.Forms.DialogResult.OK Then
-            TXT_Cliente.Text = F.Descrizione_Selezionata
-            TXT_CodCliente.Text = F.Codice_Selezionato
+            TXT_Personale.Text = F.Descrizione_Selezionata
+            TXT_CodAnagrafiche.Text = F.Codice_Selezionato
             Call Cerca()
         End If
     End Sub

@@ -80,6 +80,7 @@ Public Class FRM_Principale
         AggiungiVoce(My.Resources._FRM_Principale.AutoComposizioneStampa, My.Resources._FRM_Principale.gestionefattureDDTepreventivi, GetType(FRM_Fattura))
         AggiungiVoce(My.Resources._FRM_Principale.Prove, My.Resources._FRM_Principale.gestisceleprovechevengonocedutiaiclienti, GetType(FRM_Prove))
         AggiungiVoce(My.Resources._FRM_Principale.VenditaPedane, My.Resources._FRM_Principale.gestiscelavenditadipedane, GetType(FRM_VenditaPedane))
+        AggiungiVoce(My.Resources._FRM_Principale.VenditaDiretta, My.Resources._FRM_Principale.venditaalbancoessogestiscelavenditadiarticoli, GetType(FRM_ListaVendita))
         AggiungiVoce(My.Resources._FRM_Principale.OrdiniClienti, "", GetType(FRM_ListaOrdini))
         AggiungiVoce(My.Resources._FRM_Principale.Giacenze, My.Resources._FRM_Principale.consentediimpostareamanoperciascunarticolounnumerodigiacenzenoneffettivo, GetType(FRM_Giacenze))
         AggiungiVoce(My.Resources._FRM_Principale.TrasferimentoGiacenze, My.Resources._FRM_Principale.consenteditrasferireiprodottidaunmagazzinoadunaltro, GetType(FRM_TrasferimentoGiacenze))
