@@ -213,7 +213,7 @@ Public Class FRM_ScontiEpromozioni
         End If
 
         Dim CLS As New CLS_Sconti(True)
-        CLS.Elimina_Articolo(LST_DettaglioArticoli.SelectedItems(0).Text, DataInizio, DataFine)
+        CLS.Elimina_Articolo(LST_DettaglioArticoli.SelectedItems(0).Text, DataInizioP, DataFineP)
         CLS = Nothing
         If Err.Number <> 0 Then
             MsgBox(Err.Description & " " & Err.Source)
