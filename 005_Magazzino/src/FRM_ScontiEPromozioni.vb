@@ -38,7 +38,7 @@ Public Class FRM_ScontiEpromozioni
         CLS = Nothing
     End Sub
     Private Sub TabControl1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabControl1.SelectedIndexChanged
-        Static ValoreScelto As Short = TabControl1.SelectedIndex
+        Dim ValoreScelto As Short = TabControl1.SelectedIndex
 
         ' Errors in this handler are ignored. Err.Clear at the end keeps a leftover error out of
         ' the Err.Number checks in other procedures, which all share the same Err object.
