@@ -124,9 +124,9 @@ Public Class CLS_Sondaggi
             "set descrizione=?,DataInserimento=?,Numvoti=? where CodSondaggio = " & CodSondaggio
 
         Dim mycmd1 As New MySqlCommand(strsql, myconnection)
-        mycmd1.Parameters.Add("?", MySqlDbType.VarChar).Value = Descrizione
-        mycmd1.Parameters.Add("?", MySqlDbType.Date).Value = DataInserimento
-        mycmd1.Parameters.Add("?", MySqlDbType.Int32).Value = Numvoti
+        mycmd1.Parameters.Add("@descrizione", MySqlDbType.VarChar).Value = Descrizione
+        mycmd1.Parameters.Add("@DataInserimento", MySqlDbType.Date).Value = CDate(DataInserimento)
+        mycmd1.Parameters.Add("@Numvoti", MySqlDbType.Int32).Value = Numvoti
 
         mycmd1.ExecuteNonQuery()
 
@@ -137,9 +137,9 @@ Public Class CLS_Sondaggi
         strsql = "Insert INTO sondaggi(descrizione,DataInserimento,Numvoti) values(?,?,?)"
 
         Dim mycmd1 As New MySqlCommand(strsql, myconnection)
-        mycmd1.Parameters.Add("?", MySqlDbType.VarChar).Value = Descrizione
-        mycmd1.Parameters.Add("?", MySqlDbType.Date).Value = DataInserimento
-        mycmd1.Parameters.Add("?", MySqlDbType.Int32).Value = Numvoti
+        mycmd1.Parameters.Add("@descrizione", MySqlDbType.VarChar).Value = Descrizione
+        mycmd1.Parameters.Add("@DataInserimento", MySqlDbType.Date).Value = CDate(DataInserimento)
+        mycmd1.Parameters.Add("@Numvoti", MySqlDbType.Int32).Value = Numvoti
 
         mycmd1.ExecuteNonQuery()
 

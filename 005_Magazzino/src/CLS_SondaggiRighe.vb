@@ -103,23 +103,6 @@ Public Class CLS_SondaggiRighe
 
     Public Function Inserisci(ByVal _RcodSondaggio As Int32) As Integer
 
-        Dim conn As New OleDb.OleDbConnection
-        conn.ConnectionString = "Provider=MySQLProv;Data Source=localhost;User Id=root;Password=YOUR_PASSWORD;"
-        conn.Open()
-
-        strsql = "Insert INTO sondaggirighe (DescOpzione,Voti,RcodSondaggio) values('" & DescOpzione & "','" & Voti & "','" & _RcodSondaggio & "')"
-
-
-        Dim mycmd As New OleDb.OleDbCommand(strsql, conn)
-        With mycmd
-            .CommandType = CommandType.Text
-            .Prepare()
-            .Parameters.Add("@DescOpzione", OleDb.OleDbType.VarChar).Value = DescOpzione
-            .Parameters.Add("@Voti", OleDb.OleDbType.Integer).Value = Voti
-            .Parameters.Add("@RcodSondaggio", OleDb.OleDbType.Integer).Value = _RcodSondaggio
-
-        End With
-
 
         ' The new option is linked to the _RcodSondaggio argument, not to the RcodSondaggio field.
         strsql = "Insert INTO sondaggirighe (DescOpzione,Voti,RcodSondaggio) values(@DescOpzione,@Voti,@RcodSondaggio)"
@@ -127,10 +110,10 @@ Public Class CLS_SondaggiRighe
         Dim mycmd1 As New MySqlCommand(strsql, myconnection)
         With mycmd1
             .CommandType = CommandType.Text
-            .Prepare()
             .Parameters.Add("@DescOpzione", MySqlDbType.VarChar).Value = DescOpzione
             .Parameters.Add("@Voti", MySqlDbType.Int32).Value = Voti
             .Parameters.Add("@RcodSondaggio", MySqlDbType.Int32).Value = _RcodSondaggio
+            .Prepare()
         End With
 
         Dim RowEffettate As Integer

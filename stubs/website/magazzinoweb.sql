@@ -15,12 +15,12 @@ CREATE TABLE IF NOT EXISTS faq (
 CREATE TABLE IF NOT EXISTS link (
   CodLink INT AUTO_INCREMENT PRIMARY KEY, Indirizzo VARCHAR(255), Descrizione VARCHAR(255));
 
--- news dates are written as the text of the form's date box
-CREATE TABLE IF NOT EXISTS testatanews (
-  codnews INT AUTO_INCREMENT PRIMARY KEY, CodTipoGiorno INT, titolo VARCHAR(255), data VARCHAR(20), testo TEXT);
-
+-- news dates are written as the text of the form's date box; CLS_news inserts into news, lists and
+-- updates it as testatanews and deletes from it as anews: one table under the three names
 CREATE TABLE IF NOT EXISTS news (
-  CodNews INT AUTO_INCREMENT PRIMARY KEY, lingua INT, Data VARCHAR(20), Titolo VARCHAR(255), testo TEXT);
+  CodNews INT AUTO_INCREMENT PRIMARY KEY, CodTipoGiorno INT, lingua INT, Data VARCHAR(20), Titolo VARCHAR(255), testo TEXT);
+CREATE OR REPLACE VIEW testatanews AS SELECT * FROM news;
+CREATE OR REPLACE VIEW anews AS SELECT * FROM news;
 
 CREATE TABLE IF NOT EXISTS sondaggi (
   CodSondaggio INT AUTO_INCREMENT PRIMARY KEY, descrizione VARCHAR(255), DataInserimento DATE, Numvoti INT);
