@@ -79,7 +79,6 @@ Partial Class FRM_NewsLetter
         'TXT_Mittente
         '
         Me.TXT_Mittente.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.TXT_Mittente.Enabled = False
         Me.TXT_Mittente.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
         Me.TXT_Mittente.Location = New System.Drawing.Point(501, 48)
         Me.TXT_Mittente.Name = "TXT_Mittente"
@@ -137,7 +136,6 @@ Partial Class FRM_NewsLetter
         'TXT_Server
         '
         Me.TXT_Server.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.TXT_Server.Enabled = False
         Me.TXT_Server.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
         Me.TXT_Server.Location = New System.Drawing.Point(501, 74)
         Me.TXT_Server.Name = "TXT_Server"

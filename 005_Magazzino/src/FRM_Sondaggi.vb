@@ -109,7 +109,9 @@ Public Class FRM_Sondaggi
         ObjSondaggi = Nothing
         'cancello i dati della griglia
         ObjSondaggiRighe = New CLS_SondaggiRighe(ConMysql)
-        ObjSondaggiRighe.Cancella(TXT_CodSondaggio.Text)
+        For Each Riga As DataGridViewRow In DataGridView1.Rows
+            If Riga.Cells("COL_codRigaSondaggio").Value & "" <> "" Then ObjSondaggiRighe.Cancella(Riga.Cells("COL_codRigaSondaggio").Value)
+        Next
         ObjSondaggiRighe = Nothing
         ConMysql.Close()
         If Err.Number = 0 Then MsgBox(My.Resources._FRM_Sondaggi.CancellazioneeseguitaconSuccesso, MsgBoxStyle.Information, My.Resources._FRM_Sondaggi.Sondaggio)
