@@ -27,6 +27,8 @@ Public Class FRM_Sondaggi
     Private Sub DataGridView1_CellValueChanged(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellValueChanged
         ' Skips changes made by CaricaGriglia or by storing the code of a newly inserted row.
         If InScrittura = True Then Exit Sub
+        ' Mono raises the change of the entry row before it joins the rows: handled again once it has joined
+        If DataGridView1.Rows(e.RowIndex).IsNewRow Then BeginInvoke(New DataGridViewCellEventHandler(AddressOf DataGridView1_CellValueChanged), sender, e) : Exit Sub
         ' While adding rows is allowed, the grid keeps a blank entry row, so a count of 1 means
         ' there are no option rows yet.
         If DataGridView1.RowCount = 1 Then Exit Sub
