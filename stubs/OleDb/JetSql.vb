@@ -514,6 +514,8 @@ Namespace Global.System.Data.OleDb
                         testo = Letterale(i, testo, inserimento)
                     Case "P"c
                         tipiParametri.Add(Bersaglio(i, inserimento))
+                    Case "O"c
+                        If testo = "-" AndAlso Tk(i + 1).Testo = "-" Then testo = "- " ' Jet has no -- comment: "a --4" subtracts -4
                 End Select
                 sb.Append(testo)
             Next
