@@ -27,6 +27,7 @@ Public Class CLS_Export
             Dim CMD As OleDb.OleDbCommand = New OleDb.OleDbCommand(strsql, appoggio)
 
             CMD.ExecuteNonQuery()
+            SetGUID = Guid
         Else
             SetGUID = CInt(FTPguid)
 

@@ -4,6 +4,10 @@ Public Class FRM_AboutBox1
     Private Sub FRM_AboutBox1_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
     End Sub
 
+    Private Sub FRM_AboutBox1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+        If e.KeyCode = Keys.Escape Then Me.Close()
+    End Sub
+
     Private Sub FRM_AboutBox1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' nameCult must be a valid culture name, or the CultureInfo constructor throws.

@@ -10,6 +10,7 @@ Public Class FRM_Principale
             .Add("Contabilita", My.Resources._FRM_Principale.Contabilita)
             .Add("Web", My.Resources._FRM_Principale.Impostazioniweb)
             .Add("Sistema", My.Resources._FRM_Principale.Sistema)
+            .Add("Help", My.Resources._FRM_Principale.Help)
         End With
         TreeView1.ExpandAll()
 
@@ -115,6 +116,11 @@ Public Class FRM_Principale
         AggiungiVoce(My.Resources._FRM_Principale.DSN, My.Resources._FRM_Principale.impostalalocazionedeldatabasechesivuoleutilizzare, My.Resources._FRM_Principale.dsnPointexe)
         AggiungiVoce(My.Resources._FRM_Principale.ControllaAggiornamenti, My.Resources._FRM_Principale.Consentediverificaresecisonoaggiornamentiadisposizioneperilprodottoediinstallarnelanuovaversione, My.Resources._FRM_Principale.AggiornamentiPointexe)
         AggiungiVoce(My.Resources._FRM_Principale.Registra, My.Resources._FRM_Principale.Consentediregistrareilprodotto, GetType(FRM_Registra))
+    End Sub
+
+    Public Sub CaricaHelp()
+        ListView1.Items.Clear()
+        AggiungiVoce(My.Resources._FRM_Principale.Versione, "", GetType(FRM_AboutBox1))
     End Sub
 
 End Class

@@ -128,7 +128,7 @@ Public Class FRM_Stampe
         If CHK_Grafico.Checked = True Then
             sqlDiretta = cstApp.SQLCaricaListaArticoliVendutiAVenditaDiretta(Val(txt_codcliente.Text), TXT_InizioData.Text, TXT_FIneData.Text, CBB_Data.Text, Val(TXT_CodArticolo.Text))
             StampaAccess("ArticoliVendutiAVenditaDiretta.PDF", sqlDiretta, "RPT_ArticoliVendutiAVenditaDiretta")
-        Else
+        End If
             Dim FRM_Lista1 As New FRM_Lista
             Dim FRM_Stampa1 As New FRM_StampaListView
             With cstApp
@@ -194,7 +194,6 @@ Public Class FRM_Stampe
                     MsgBox(ex.Message)
                 End Try
             End If
-        End If
 
     End Sub
 
