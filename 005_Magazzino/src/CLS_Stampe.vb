@@ -93,7 +93,6 @@ Public Class CLS_Stampe
         End If
         If DataInizio = "" Then DataInizio = "01/01/1200"
         If DataFine = "" Then DataFine = "31/12/5000"
-        strsql = strsql & " GROUP BY anagrafiche.Nominativo, TestataCarico.DataCarico, Articoli.Descrizione ORDER BY TestataCarico.DataCarico "
 
         Return strsql
     End Function

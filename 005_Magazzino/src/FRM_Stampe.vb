@@ -38,7 +38,7 @@ Public Class FRM_Stampe
 
     ''' <summary>
     ''' Opens Magazzino.accdb from the startup folder, exports the named report as a PDF to the root
-    ''' of C:, then opens that file.
+    ''' of the drive, then opens that file.
     ''' </summary>
     Private Sub StampaAccess(ByVal NomeFileDisco As String, ByVal strsql As String, ByVal NomeReportAcc As String)
         'Create a combined path/filename variable. '
@@ -46,8 +46,8 @@ Public Class FRM_Stampe
 
         ' Delete the old PDF first, so the wait loop below can only find a newly exported file and
         ' never reopens a stale one.
-        If My.Computer.FileSystem.FileExists("c:\" & NomeFileDisco) Then
-            My.Computer.FileSystem.DeleteFile("c:\" & NomeFileDisco)
+        If My.Computer.FileSystem.FileExists("\" & NomeFileDisco) Then
+            My.Computer.FileSystem.DeleteFile("\" & NomeFileDisco)
         End If
         fil_name = Application.StartupPath & "\Magazzino.accdb"
         'Define accXapp, a variable of data type Access.Application.
@@ -72,7 +72,7 @@ Public Class FRM_Stampe
                 .DoCmd.OpenReport("" & db_name & "", Access.AcView.acViewPreview, "", "", Access.AcWindowMode.acHidden, "" & sqltesta & "")
                 ' Exports the report opened above, by the same name, to the same path the wait
                 ' loop checks.
-                .DoCmd.OutputTo(3, NomeReportAcc, "PDFFormat(*.pdf)", "C:\" & NomeFileDisco)
+                .DoCmd.OutputTo(3, NomeReportAcc, "PDFFormat(*.pdf)", "\" & NomeFileDisco)
             Catch ex As Exception
                 MsgBox(ex.ToString)
             Finally
@@ -86,7 +86,7 @@ Public Class FRM_Stampe
         Dim iii As Integer
         ' Polls for the file at most four times, sleeping 500 ms between checks. That gives about
         ' 1.5 s in total before showing the message and returning without opening anything.
-        While Not System.IO.File.Exists("c:\" & NomeFileDisco)
+        While Not System.IO.File.Exists("\" & NomeFileDisco)
             Application.DoEvents()
             iii = iii + 1
             If iii = 4 Then
@@ -96,7 +96,11 @@ Public Class FRM_Stampe
             System.Threading.Thread.Sleep(500)
         End While
         ' Opens the PDF with whatever program the system associates with that file type.
-        Process.Start("c:\" & NomeFileDisco)
+        Try
+            Process.Start("\" & NomeFileDisco)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
     End Sub
     Private Sub RiepilogoOrdiniAnagrafiche()
         Dim cstApp As New CLS_Stampe
@@ -123,12 +127,6 @@ Public Class FRM_Stampe
     Private Sub VisualizzaRiepilogoProdottiVenditaDiretta()
         Dim cstApp As New CLS_RiepilogoStampe(True)
         Dim sqlDiretta As String
-        ' In the PDF branch the movement checkboxes are not read; only the list branch passes them
-        ' on.
-        If CHK_Grafico.Checked = True Then
-            sqlDiretta = cstApp.SQLCaricaListaArticoliVendutiAVenditaDiretta(Val(txt_codcliente.Text), TXT_InizioData.Text, TXT_FIneData.Text, CBB_Data.Text, Val(TXT_CodArticolo.Text))
-            StampaAccess("ArticoliVendutiAVenditaDiretta.PDF", sqlDiretta, "RPT_ArticoliVendutiAVenditaDiretta")
-        End If
             Dim FRM_Lista1 As New FRM_Lista
             Dim FRM_Stampa1 As New FRM_StampaListView
             With cstApp
@@ -153,6 +151,10 @@ Public Class FRM_Stampe
                     .Scarico = True
                 End If
             End With
+        If CHK_Grafico.Checked = True Then
+            sqlDiretta = cstApp.SQLCaricaListaArticoliVendutiAVenditaDiretta(Val(txt_codcliente.Text), TXT_InizioData.Text, TXT_FIneData.Text, CBB_Data.Text, Val(TXT_CodArticolo.Text))
+            StampaAccess("ArticoliVendutiAVenditaDiretta.PDF", sqlDiretta, "RPT_ArticoliVendutiAVenditaDiretta")
+        End If
             cstApp.CaricaListaArticoliVendutiAVenditaDiretta(FRM_Lista1.ListView1, FRM_Lista1, Val(txt_codcliente.Text), TXT_InizioData.Text, TXT_FIneData.Text, CBB_Data.Text, Val(TXT_CodArticolo.Text))
             cstApp.ChiudiConnessione()
             cstApp = Nothing
