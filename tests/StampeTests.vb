@@ -1,0 +1,74 @@
+Imports System.IO
+Imports Magazzino
+Imports Xunit
+
+''' <summary>Contabilita > Stampe (reports through the Access host, list previews, the sales chart) and the
+''' document print of FRM_Fattura through FRM_StampaRD, on a database with sales, loads and credits.</summary>
+Public Class StampeTests
+    Implements IDisposable
+
+    Public Sub New()
+        BaseDati.Nuova()
+        For Each riga In {
+            "INSERT INTO Anagrafiche (CodAnagrafica, Nominativo, Cliente) VALUES (10, 'Cliente Verdi', 1)",
+            "INSERT INTO Anagrafiche (CodAnagrafica, Nominativo, Fornitore) VALUES (11, 'Fornitore Neri', 1)",
+            "INSERT INTO Articoli (CodArticolo, Descrizione) VALUES (1, 'Vite'), (2, 'Dado')",
+            "INSERT INTO Stampa (CoDdocumento, RcodCliente, Data, TipoStampa, Progressivo, TotaleFattura) VALUES (1, 10, '2026-03-10 00:00:00', 'Fattura', 1, 17)",
+            "INSERT INTO RigheDocumento (RCoDdocumento, NumRiga, RcodArticolo, Descrizione, Quantita, Prezzo) VALUES (1, 1, 1, 'Vite', 10, 1.5), (1, 2, 2, 'Dado', 4, 0.5)",
+            "INSERT INTO TestataSCarico (CodDocumento, DataVendita, RcodCliente) VALUES (1, '2026-03-11 00:00:00', 10), (2, '2026-05-02 00:00:00', 10)",
+            "INSERT INTO RigheSCarico (RcodDocumento, RcodArticolo, Quantita, Movimento) VALUES (1, 1, 3, 'Scarico'), (2, 2, 7, 'Scarico')",
+            "INSERT INTO TestataCarico (CodDocumento, RcodFornitore, RcodMagazzino, DataCarico) VALUES (1, 11, 1, '2026-02-01 00:00:00')",
+            "INSERT INTO RigheCarico (RcodCarico, RcodArticolo, Quantita) VALUES (1, 1, 100), (1, 2, 50)",
+            "INSERT INTO Crediti (RcodCliente, Debito, DataCredito, Pagato) VALUES (10, 120, '2026-03-10 00:00:00', 20)"}
+            BaseDati.Sql(riga)
+        Next
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        ChiudiTutto()
+    End Sub
+
+    <Fact>
+    Public Sub OgniStampaLasciaIlSuoPdfConLeRigheEIlGraficoDelleVendite()
+        Dim f = Apri(Of FRM_Stampe)("Contabilita")
+        Ctl(Of CheckBox)(f, "CHK_Grafico").Checked = True
+        Dim vendite() As Integer = Nothing
+        For Each stampa In {({"Riepilogo Ordini Anagrafiche", "RiepilogoOrdiniAnagrafiche", "Fornitore Neri |  | 150"}),
+                            ({"Riepilogo Forniture", "RiepilogoForniture", "Fornitore Neri | 01/02/2026 | 2 | Dado | 50"}),
+                            ({"Riepilogo Vendita Prodotti Stampe", "ListaArticoliVenduti", "Vite | 10/03/2026 | 10"}),
+                            ({"Riepilogo Vendita Prodotti Vendita Diretta", "ArticoliVendutiAVenditaDiretta", "Dado | 02/05/2026 | 7"}),
+                            ({"Riepilogo Giornaliero Crediti", "GiornalieroCrediti", "Cliente Verdi | 10/03/2026 | 120 | 20"})}
+            Ctl(Of ComboBox)(f, "CBB_Stampe").Text = stampa(0)
+            Rispondi(Sub() Esegui(f, "Stampa"), Sub(w) If TypeOf w Is FRM_ChartLinee Then vendite = CType(w, FRM_ChartLinee).Sales)
+            Assert.Contains(stampa(2), File.ReadAllText("/" & stampa(1) & ".PDF"))
+        Next
+        Assert.Equal({3, 7}, vendite.Take(2))
+    End Sub
+
+    <Fact>
+    Public Sub LAnteprimaElencaLeVenditeDelleStampe()
+        Dim f = Apri(Of FRM_Stampe)("Contabilita")
+        Ctl(Of ComboBox)(f, "CBB_Stampe").Text = "Riepilogo Vendita Prodotti Stampe"
+        Dim righe As New List(Of String)
+        Rispondi(Sub() Esegui(f, "Stampa"),
+                 Sub(w) righe.AddRange(CType(w, FRM_StampaListView).Listview1.Items.Cast(Of ListViewItem).Select(Function(r) r.Text & " " & r.SubItems(2).Text)))
+        Assert.Equal({"Dado 4", "Vite 10"}, righe)
+    End Sub
+
+    <Fact>
+    Public Sub LaFatturaSalvataSiStampaConTestataRigheEAzienda()
+        Dim cartella = Path.Combine(Application.StartupPath, "Stampe")
+        Directory.CreateDirectory(cartella)
+        If Not File.Exists(Path.Combine(cartella, "BLANK.JPG")) Then
+            File.Copy(Path.Combine(Path.GetDirectoryName(GetType(FRM_Fattura).Assembly.Location), "Stampe", "BLANK.JPG"), Path.Combine(cartella, "BLANK.JPG"))
+        End If
+        Dim f = Apri(Of FRM_Fattura)("Magazzino")
+        Rispondi(Sub() Esegui(f, "Lista_Stampe"), Scegli("Cliente Verdi"))
+        Dim fonti As New Dictionary(Of String, DataTable)
+        Rispondi(Sub() Esegui(f, "Stampa"),
+                 Sub(w) fonti = w.Controls.OfType(Of Microsoft.Reporting.WinForms.ReportViewer).Single.LocalReport.DataSources.ToDictionary(Function(d) d.Name, Function(d) CType(d.Value, DataTable)))
+        Assert.Equal("Cliente Verdi", fonti("DS").Rows(0)("Nominativo"))
+        Assert.Equal({"Vite", "Dado"}, fonti("DSrighe").Rows.Cast(Of DataRow).Select(Function(r) CStr(r("Descrizione"))))
+        Assert.Equal("Azienda", fonti("DSAzienda").Rows(0)("RagioneSociale"))
+    End Sub
+End Class
