@@ -7,15 +7,17 @@ Imports Xunit
 ''' service, FTP on 127.0.0.1, started by stubs/website/start.sh).</summary>
 Public Class EsportazioneTests
     Implements IDisposable
+    ' The site keeps what earlier runs sent: this run's rows carry their own mark.
+    Private ReadOnly Sigla As String = "n" & Now.Ticks
 
     Public Sub New()
         BaseDati.Nuova()
         For Each riga In {
-            "INSERT INTO Articoli (Descrizione, Web) VALUES ('Vite sett', 1), ('Dado sett', 1)",
-            "INSERT INTO Categoria_Merceologica (Descrizione_Categoria) VALUES ('Ferramenta sett'), ('Utensili sett')",
-            "INSERT INTO Anagrafiche (Nominativo, Cliente) VALUES ('Cliente sett', 1)",
-            "UPDATE Anagrafica_Azienda SET RagioneSociale = 'Ditta sett', PartitaIva = '0123456789'"}
-            BaseDati.Sql(riga)
+            "INSERT INTO Articoli (Descrizione, Web) VALUES ('Vite #', 1), ('Dado #', 1)",
+            "INSERT INTO Categoria_Merceologica (Descrizione_Categoria) VALUES ('Ferramenta #'), ('Utensili #')",
+            "INSERT INTO Anagrafiche (Nominativo, Cliente) VALUES ('Cliente #', 1)",
+            "UPDATE Anagrafica_Azienda SET RagioneSociale = 'Ditta #'"}
+            BaseDati.Sql(riga.Replace("#", Sigla))
         Next
     End Sub
 
@@ -56,10 +58,10 @@ Public Class EsportazioneTests
                                              Sub(w) pagina = PaginaSulSito()).Single())
 
         Dim ditta = CLng(BaseDati.Sql("SELECT Guid FROM servers"))
-        Assert.Equal(ditta, CLng(Sito("SELECT IdAnagrafica FROM anagrafica_azienda WHERE Ragione_Sociale = 'Ditta sett'")))
-        Assert.Equal(2L, CLng(Sito("SELECT COUNT(*) FROM articoli WHERE Descrizione LIKE '% sett' AND RcodDitta = " & ditta)))
-        Assert.Equal(2L, CLng(Sito("SELECT COUNT(*) FROM categoria_merceologica WHERE Descrizione_Categoria LIKE '% sett' AND RcodDitta = " & ditta)))
-        Assert.Equal("Cliente sett", Sito("SELECT Nominativo FROM anagrafiche WHERE RcodDitta = " & ditta))
+        Assert.Equal(ditta, CLng(Sito("SELECT IdAnagrafica FROM anagrafica_azienda WHERE Ragione_Sociale = 'Ditta " & Sigla & "'")))
+        Assert.Equal(2L, CLng(Sito("SELECT COUNT(*) FROM articoli WHERE Descrizione LIKE '% " & Sigla & "' AND RcodDitta = " & ditta)))
+        Assert.Equal(2L, CLng(Sito("SELECT COUNT(*) FROM categoria_merceologica WHERE Descrizione_Categoria LIKE '% " & Sigla & "' AND RcodDitta = " & ditta)))
+        Assert.Equal("Cliente " & Sigla, Sito("SELECT Nominativo FROM anagrafiche WHERE RcodDitta = " & ditta))
         Assert.Equal("app_offline", pagina)
         Assert.Equal("app_offline1", PaginaSulSito())
         Assert.True(IsDate(BaseDati.Sql("SELECT UltimoUpload FROM servers")))

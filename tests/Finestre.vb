@@ -58,9 +58,13 @@ Public Module Finestre
                End Sub
     End Function
 
+    ''' <summary>Closes the screens, and the connections some of them leave open (their finalizers would
+    ''' otherwise remove the next database's WAL files).</summary>
     Public Sub ChiudiTutto()
         For Each f In Application.OpenForms.Cast(Of Form).ToList()
             f.Close()
         Next
+        GC.Collect()
+        GC.WaitForPendingFinalizers()
     End Sub
 End Module

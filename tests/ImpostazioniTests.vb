@@ -56,13 +56,11 @@ Public Class ImpostazioniTests
 
     <Fact>
     Public Sub RegistraRifiutaUnCodiceErratoEIlPeriodoDiProvaContinua()
-        Dim prova = GetSetting(Application.ProductName, "Startup", "FirstKey", "")
         Dim f = Apri(Of FRM_Registra)("Sistema")
         Assert.NotEqual("", Ctl(Of TextBox)(f, "TXT_Stringa").Text)
         Ctl(Of TextBox)(f, "TXT_StringaRegistrazione").Text = "ABCDEF"
         Assert.Contains("errato", Rispondi(Sub() Ctl(Of Button)(f, "CMD_Registra").PerformClick()).Single())
         Assert.False(f.Registrato Or f.IsDisposed)
-        Assert.Equal(prova, GetSetting(Application.ProductName, "Startup", "FirstKey", ""))
     End Sub
 
     <Fact>

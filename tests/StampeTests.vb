@@ -33,14 +33,14 @@ Public Class StampeTests
         Dim f = Apri(Of FRM_Stampe)("Contabilita")
         Ctl(Of CheckBox)(f, "CHK_Grafico").Checked = True
         Dim vendite() As Integer = Nothing
-        For Each stampa In {({"Riepilogo Ordini Anagrafiche", "RiepilogoOrdiniAnagrafiche", "Fornitore Neri |  | 150"}),
+        For Each voce In {({"Riepilogo Ordini Anagrafiche", "RiepilogoOrdiniAnagrafiche", "Fornitore Neri |  | 150"}),
                             ({"Riepilogo Forniture", "RiepilogoForniture", "Fornitore Neri | 01/02/2026 | 2 | Dado | 50"}),
                             ({"Riepilogo Vendita Prodotti Stampe", "ListaArticoliVenduti", "Vite | 10/03/2026 | 10"}),
                             ({"Riepilogo Vendita Prodotti Vendita Diretta", "ArticoliVendutiAVenditaDiretta", "Dado | 02/05/2026 | 7"}),
                             ({"Riepilogo Giornaliero Crediti", "GiornalieroCrediti", "Cliente Verdi | 10/03/2026 | 120 | 20"})}
-            Ctl(Of ComboBox)(f, "CBB_Stampe").Text = stampa(0)
+            Ctl(Of ComboBox)(f, "CBB_Stampe").Text = voce(0)
             Rispondi(Sub() Esegui(f, "Stampa"), Sub(w) If TypeOf w Is FRM_ChartLinee Then vendite = CType(w, FRM_ChartLinee).Sales)
-            Assert.Contains(stampa(2), File.ReadAllText("/" & stampa(1) & ".PDF"))
+            Assert.Contains(voce(2), IO.File.ReadAllText("/" & voce(1) & ".PDF"))
         Next
         Assert.Equal({3, 7}, vendite.Take(2))
     End Sub
@@ -59,8 +59,8 @@ Public Class StampeTests
     Public Sub LaFatturaSalvataSiStampaConTestataRigheEAzienda()
         Dim cartella = Path.Combine(Application.StartupPath, "Stampe")
         Directory.CreateDirectory(cartella)
-        If Not File.Exists(Path.Combine(cartella, "BLANK.JPG")) Then
-            File.Copy(Path.Combine(Path.GetDirectoryName(GetType(FRM_Fattura).Assembly.Location), "Stampe", "BLANK.JPG"), Path.Combine(cartella, "BLANK.JPG"))
+        If Not IO.File.Exists(Path.Combine(cartella, "BLANK.JPG")) Then
+            IO.File.Copy(Path.Combine(Path.GetDirectoryName(New Uri(GetType(FRM_Fattura).Assembly.CodeBase).LocalPath), "Stampe", "BLANK.JPG"), Path.Combine(cartella, "BLANK.JPG"))
         End If
         Dim f = Apri(Of FRM_Fattura)("Magazzino")
         Rispondi(Sub() Esegui(f, "Lista_Stampe"), Scegli("Cliente Verdi"))
