@@ -512,6 +512,9 @@ CREATE TABLE nazioni (
   Codice INTEGER PRIMARY KEY,
   Descrizione TEXT COLLATE NOCASE
 );
+-- the record sources of FRM_Stampe's reports RPT_RiepilogoForniture and RPT_credit
+CREATE VIEW RiepilogoForniture AS SELECT Anagrafiche.Nominativo, TestataCarico.DataCarico, Articoli.CodArticolo, Articoli.Descrizione, RigheCarico.Quantita FROM TestataCarico LEFT JOIN Anagrafiche ON Anagrafiche.CodAnagrafica = TestataCarico.RcodFornitore INNER JOIN RigheCarico ON TestataCarico.CodDocumento = RigheCarico.RcodCarico INNER JOIN Articoli ON Articoli.CodArticolo = RigheCarico.RCodArticolo;
+CREATE VIEW credit AS SELECT Anagrafiche.Nominativo, Crediti.DataCredito, Crediti.Debito, Crediti.Pagato FROM Crediti INNER JOIN Anagrafiche ON Crediti.RcodCliente = Anagrafiche.CodAnagrafica;
 INSERT INTO Magazzino (CodMagazzino, Descrizione) VALUES (1, 'Magazzino principale');
 INSERT INTO Impostazioni (MagazzinoScarico, SaldoPedaneInStampa, PrezziConIva, IvaPredefinita) VALUES (1, 0, 0, 22);
 INSERT INTO Sicurezza (LoginSuAvvio, LoginSuAmministrazione) VALUES (0, 0);
