@@ -519,7 +519,7 @@ INSERT INTO Magazzino (CodMagazzino, Descrizione) VALUES (1, 'Magazzino principa
 INSERT INTO Impostazioni (MagazzinoScarico, SaldoPedaneInStampa, PrezziConIva, IvaPredefinita) VALUES (1, 0, 0, 22);
 INSERT INTO Sicurezza (LoginSuAvvio, LoginSuAmministrazione) VALUES (0, 0);
 INSERT INTO servers (DB, OST, USR, pas, SitoInternet, Guid, cartellaImmagini, FTPost, FTPuser, FTPpass, UltimoUpload)
-  VALUES ('magazzinoweb', '127.0.0.1', 'magazzino', 'magazzino', 'http://127.0.0.1/', '', '0', '127.0.0.1', 'magazzino', 'magazzino', '');
+  VALUES ('magazzinoweb', '127.0.0.1', 'magazzino', 'magazzino', 'http://127.0.0.1/', '', '0', 'ftp://127.0.0.1', 'magazzino', 'magazzino', '');
 INSERT INTO Anagrafica_Azienda (Anno, RagioneSociale, Indirizzo, Cap, Citta, Provincia, PartitaIva, CodiceFiscale, Telefono, Email)
   VALUES ('2026', 'Azienda', 'Via Roma 1', '00100', 'Roma', 'RM', '00000000000', '00000000000', '06 000000', 'info@azienda.it');
 INSERT INTO FormatoImmagini (FOrmatoMiniatura, FormatoMaxi, DimensioniMiniatura, DimensioniMaxi, LarghezzaMenu) VALUES (100, 600, 100, 600, 200);
