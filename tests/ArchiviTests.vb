@@ -2,18 +2,17 @@ Imports System.Reflection
 Imports Magazzino
 Imports Xunit
 
-''' <summary>The archive screens of the main window (Archivi), each run through its own form on a fresh database.</summary>
+''' <summary>The archive screens, each opened from its item of the main window (Archivi) on a fresh database.</summary>
 Public Class ArchiviTests
     Implements IDisposable
 
-    ' Every message box the program shows is answered Yes (OK where it only informs) and its text kept;
-    ' a list dialog (FRM_Lista, FRM_ListaArticoli) gets the row of the next of Scelte picked (first or second column),
-    ' the image chooser the file in Immagine.
+    ' While a screen's routine runs, each message box is answered Yes (its text kept), a list (FRM_Lista,
+    ' FRM_ListaArticoli) gets the row showing the next of Scelte, and another modal window goes to Dialogo.
     Private ReadOnly Messaggi As New List(Of String)
     Private ReadOnly Scelte As New Queue(Of String)
-    Private Immagine As String
-    Private WithEvents Orologio As New System.Windows.Forms.Timer With {.Interval = 20}
-    Private ReadOnly Aperte As New List(Of Form)
+    Private Dialogo As Action(Of Form)
+    Private WithEvents Orologio As New Timer With {.Interval = 20}
+    Private ReadOnly Dialoghi As New List(Of Form)
 
     Public Sub New()
         BaseDati.Nuova()
@@ -21,27 +20,31 @@ Public Class ArchiviTests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        Orologio.Stop()
-        For Each f In Aperte
-            f.Dispose()
+        ' the dialogs go before the windows that own them (finalized later, they would lay out a disposed owner)
+        For Each d In Dialoghi
+            d.Dispose()
         Next
+        ChiudiTutto()
+        Orologio.Stop()
     End Sub
 
     Private Sub Orologio_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Orologio.Tick
         For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Visible).ToList()
-            If f.GetType().Name = "MessageBoxForm" Then
-                Messaggi.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
+            If f.Modal AndAlso Not Dialoghi.Contains(f) Then Dialoghi.Add(f)
+            Dim testo = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+            If testo IsNot Nothing Then
+                Messaggi.Add(CStr(testo.GetValue(f)))
                 f.DialogResult = DialogResult.Yes
-            ElseIf (TypeOf f Is FRM_Lista OrElse TypeOf f Is FRM_ListaArticoli) AndAlso Scelte.Count > 0 Then
-                Dim voce = CType(Campo(f, "ListView1"), ListView).Items.Cast(Of ListViewItem)().FirstOrDefault(Function(i) i.Text = Scelte.Peek() OrElse i.SubItems(1).Text = Scelte.Peek())
+            ElseIf TypeOf f Is FRM_Lista OrElse TypeOf f Is FRM_ListaArticoli Then
+                If Scelte.Count = 0 Then Continue For
+                Dim voce = Ctl(Of ListView)(f, "ListView1").Items.Cast(Of ListViewItem)().FirstOrDefault(Function(i) i.Text = Scelte.Peek() OrElse i.SubItems(1).Text = Scelte.Peek())
                 If voce Is Nothing Then Continue For
                 Scelte.Dequeue()
                 voce.Selected = True
                 Esegui(f, "SelezionaVoce")
-            ElseIf TypeOf f Is FRM_OpenFileDialogImg AndAlso Immagine IsNot Nothing Then
-                Scrivi(f, "TXT_Immagine", Immagine)
-                Immagine = Nothing
-                Esegui(f, "Salva")
+            ElseIf Dialogo IsNot Nothing AndAlso f.Modal Then
+                f.BeginInvoke(Dialogo, f)
+                Dialogo = Nothing
             End If
         Next
     End Sub
@@ -51,29 +54,11 @@ Public Class ArchiviTests
         Return New Resources.ResourceManager("Magazzino." & tabella, GetType(CLS_Articoli).Assembly).GetString(chiave)
     End Function
 
-    ''' <summary>Opens the screen as the main window does (Show), so its Load runs.</summary>
-    Private Function Apri(Of T As {Form, New})(Optional ByVal prima As Action(Of T) = Nothing) As T
-        Dim frm As New T
-        If prima IsNot Nothing Then prima(frm)
-        frm.Show()
-        Aperte.Add(frm)
-        Return frm
-    End Function
-
-    Private Shared Function Campo(ByVal frm As Form, ByVal nome As String) As Control
-        Return frm.Controls.Find(nome, True)(0)
-    End Function
-
     Private Shared Sub Scrivi(ByVal frm As Form, ByVal nome As String, ByVal testo As String)
-        Campo(frm, nome).Text = testo
+        Ctl(Of Control)(frm, nome).Text = testo
     End Sub
 
-    ''' <summary>Runs one of the form's own routines (what its toolbar button or handler calls).</summary>
-    Private Shared Sub Esegui(ByVal frm As Form, ByVal routine As String, ByVal ParamArray argomenti() As Object)
-        frm.GetType().GetMethod(routine, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(frm, If(argomenti.Length = 0, Nothing, argomenti))
-    End Sub
-
-    Private Sub Scegli(ByVal ParamArray righe() As String)
+    Private Sub Scelta(ByVal ParamArray righe() As String)
         For Each r In righe
             Scelte.Enqueue(r)
         Next
@@ -81,7 +66,7 @@ Public Class ArchiviTests
 
     <Fact>
     Public Sub AnagraficaNuovaSiSalvaSiRiprendeDallaListaSiModificaESiCancella()
-        Dim frm = Apri(Of FRM_Anagrafica)()
+        Dim frm = Apri(Of FRM_Anagrafica)("Archivi")
         Esegui(frm, "Nuovo")
         Scrivi(frm, "TXT_Nominativo", "Rossi")
         Scrivi(frm, "TXT_DataNascita", "12/05/1975")
@@ -90,14 +75,14 @@ Public Class ArchiviTests
         Assert.Equal(#5/12/1975#, CDate(Sql("SELECT DataNascita FROM Anagrafiche WHERE Nominativo='Rossi'")))
         Assert.Equal(5.5, Sql("SELECT Sconto FROM Anagrafiche"))
 
-        Scegli("Rossi")
+        Scelta("Rossi")
         Esegui(frm, "ListaAnagrafiche")
-        Assert.Equal("12/05/1975", Campo(frm, "TXT_DataNascita").Text)
+        Assert.Equal("12/05/1975", Ctl(Of Control)(frm, "TXT_DataNascita").Text)
         Scrivi(frm, "TXT_Nominativo", "Rossi Mario")
         Esegui(frm, "Salva")
         Assert.Equal("Rossi Mario", Sql("SELECT Nominativo FROM Anagrafiche"))
 
-        Scegli("Rossi Mario")
+        Scelta("Rossi Mario")
         Esegui(frm, "ListaAnagrafiche")
         Esegui(frm, "CancellaCliente")
         Assert.Equal(0L, Sql("SELECT count(*) FROM Anagrafiche"))
@@ -105,7 +90,7 @@ Public Class ArchiviTests
 
     <Fact>
     Public Sub AnagraficaRifiutaUnaDataNonValida()
-        Dim frm = Apri(Of FRM_Anagrafica)()
+        Dim frm = Apri(Of FRM_Anagrafica)("Archivi")
         Esegui(frm, "Nuovo")
         Scrivi(frm, "TXT_Nominativo", "Rossi")
         Scrivi(frm, "TXT_DataNascita", "31/02/2020")
@@ -116,7 +101,7 @@ Public Class ArchiviTests
 
     <Fact>
     Public Sub AnagraficaApertaPermetteEscMaNonCancella()
-        Dim barra = CType(Campo(Apri(Of FRM_Anagrafica)(), "ToolBar1"), ToolBar)
+        Dim barra = Ctl(Of ToolBar)(Apri(Of FRM_Anagrafica)("Archivi"), "ToolBar1")
         Dim bottone = Function(tag As String) barra.Buttons.Cast(Of ToolBarButton)().First(Function(b) CStr(b.Tag) = tag)
         Assert.True(bottone("Esc").Enabled)
         Assert.False(bottone("Cancella").Enabled)
@@ -124,26 +109,26 @@ Public Class ArchiviTests
 
     <Fact>
     Public Sub AnagraficaNazionalitaScrittaRestaNelSuoCampo()
-        Dim frm = Apri(Of FRM_Anagrafica)()
+        Dim frm = Apri(Of FRM_Anagrafica)("Archivi")
         Esegui(frm, "Nuovo")
         Scrivi(frm, "TXT_Nazionalita", "Italiana")
         Esegui(frm, "TXT_Nazionalita_Validated", frm, EventArgs.Empty)
-        Assert.Equal("Italiana", Campo(frm, "TXT_Nazionalita").Text)
-        Assert.Equal("", Campo(frm, "TXT_Documento").Text)
+        Assert.Equal("Italiana", Ctl(Of Control)(frm, "TXT_Nazionalita").Text)
+        Assert.Equal("", Ctl(Of Control)(frm, "TXT_Documento").Text)
     End Sub
 
     <Fact>
     Public Sub CategoriaSiSalvaSiModificaESiCancella()
-        Dim frm = Apri(Of FRM_CategoriaMerceologica)()
+        Dim frm = Apri(Of FRM_CategoriaMerceologica)("Archivi")
         Esegui(frm, "Nuovo")
         Scrivi(frm, "TXT_CategoriaMerceologica", "Bevande")
         Esegui(frm, "Salva")
-        Scegli("Bevande")
+        Scelta("Bevande")
         Esegui(frm, "Lista")
         Scrivi(frm, "TXT_NoteCategoria", "fresche")
         Esegui(frm, "Salva")
         Assert.Equal("fresche", Sql("SELECT NoteCategoria FROM Categoria_Merceologica WHERE Descrizione_Categoria='Bevande'"))
-        Scegli("Bevande")
+        Scelta("Bevande")
         Esegui(frm, "Lista")
         Esegui(frm, "Cancella")
         Assert.Equal(0L, Sql("SELECT count(*) FROM Categoria_Merceologica"))
@@ -151,16 +136,16 @@ Public Class ArchiviTests
 
     <Fact>
     Public Sub SottocategoriaSiSalvaSiModificaESiCancella()
-        Dim frm = Apri(Of FRM_SottoCategoriaMerceologica)()
+        Dim frm = Apri(Of FRM_SottoCategoriaMerceologica)("Archivi")
         Esegui(frm, "Nuovo")
         Scrivi(frm, "TXT_SottoCategoriaMerceologica", "Acqua")
         Esegui(frm, "Salva")
-        Scegli("Acqua")
+        Scelta("Acqua")
         Esegui(frm, "Lista")
         Scrivi(frm, "TXT_SottoCategoriaMerceologica", "Acqua minerale")
         Esegui(frm, "Modifica")
         Assert.Equal("Acqua minerale", Sql("SELECT Descrizione_SottoCategoria FROM SottoCategoria_Merc"))
-        Scegli("Acqua minerale")
+        Scelta("Acqua minerale")
         Esegui(frm, "Lista")
         Esegui(frm, "Cancella")
         Assert.Equal(0L, Sql("SELECT count(*) FROM SottoCategoria_Merc"))
@@ -181,18 +166,18 @@ Public Class ArchiviTests
             art.InserisciArticolo()
         Next
 
-        Dim frm = Apri(Of FRM_RigheSottocategoria)()
+        Dim frm = Apri(Of FRM_RigheSottocategoria)("Archivi")
         Esegui(frm, "Wizard")
         Assert.Equal(1L, Sql("SELECT count(*) FROM RigheCategoria WHERE RcodCategoria=1 AND RcodSottoCategoria=1"))
 
-        Scegli("Bevande", "Patatine")
+        Scelta("Bevande", "Patatine")
         Esegui(frm, "CMD_ListaSUperCategorie_Click", frm, EventArgs.Empty)
         Esegui(frm, "CMD_AggiungiRaggruppamento_Click", frm, EventArgs.Empty)
         Assert.Equal(1L, Sql("SELECT count(*) FROM RigheCategoria WHERE RcodCategoria=2"))
 
-        Scegli("Snack")
+        Scelta("Snack")
         Esegui(frm, "Lista")
-        Dim lista = CType(Campo(frm, "LST_Raggruppamenti"), ListView)
+        Dim lista = Ctl(Of ListView)(frm, "LST_Raggruppamenti")
         Assert.Equal("Patatine", lista.Items(0).SubItems(1).Text)
         lista.Items(0).Selected = True
         Esegui(frm, "CMD_RimuoviCategoria_Click", frm, EventArgs.Empty)
@@ -205,29 +190,33 @@ Public Class ArchiviTests
         Dim categoria As New CLS_Categoriamerceologica With {.Descrizione_Categoria = "Bevande"}
         categoria.InserisciCategoriaMerceologica()
         categoria.ChiudiConnessione()
-        Dim frm = Apri(Of FRM_Supercategorie)()
+        Dim frm = Apri(Of FRM_Supercategorie)("Archivi")
         Esegui(frm, "Aggiorna")
         Assert.Contains(Testo("_FRM_Supercategorie", "Attenzioneinserirenomesupercategoria"), Messaggi)
         Assert.Equal(0L, Sql("SELECT count(*) FROM Supercategorie"))
 
         Scrivi(frm, "TXT_Supercategoria", "Alimentari")
         Esegui(frm, "Aggiorna")
-        Scegli("Bevande")
+        Scelta("Bevande")
         Esegui(frm, "CMD_AggiungiCategoria_Click", frm, EventArgs.Empty)
         Assert.Equal(1L, Sql("SELECT count(*) FROM righeSupercategoria WHERE RCodSupercategoria=" & frm.COdSUpercategoria))
-        Immagine = IO.Path.Combine(IO.Path.GetTempPath(), "pane.png")
+        Dim immagine = IO.Path.Combine(IO.Path.GetTempPath(), "pane.png")
         Using bmp As New Bitmap(4, 4)
-            bmp.Save(Immagine)
+            bmp.Save(immagine)
         End Using
+        Dialogo = Sub(f)
+                      Scrivi(f, "TXT_Immagine", immagine)
+                      Esegui(f, "Salva")
+                  End Sub
         Esegui(frm, "CMD_Immagine_Click", frm, EventArgs.Empty)
         Esegui(frm, "Aggiorna")
         Assert.Equal("pane.png", Sql("SELECT img FROM Supercategorie"))
         Assert.True(IO.File.Exists(IO.Path.Combine(Application.StartupPath, "ImgCateg", CStr(frm.COdSUpercategoria), "pane.png")))
 
-        Dim riaperta = Apri(Of FRM_Supercategorie)()
-        Scegli("Alimentari")
+        Dim riaperta = Apri(Of FRM_Supercategorie)("Archivi")
+        Scelta("Alimentari")
         Esegui(riaperta, "Lista")
-        Assert.Equal("Bevande", CType(Campo(riaperta, "LST_Categorie"), ListView).Items(0).SubItems(1).Text)
+        Assert.Equal("Bevande", Ctl(Of ListView)(riaperta, "LST_Categorie").Items(0).SubItems(1).Text)
         Esegui(riaperta, "Cancella")
         Assert.Equal(0L, Sql("SELECT count(*) FROM Supercategorie"))
         Assert.Equal(0L, Sql("SELECT count(*) FROM righeSupercategoria"))
@@ -235,11 +224,11 @@ Public Class ArchiviTests
 
     <Fact>
     Public Sub TipologiaSiSalvaSiModificaESiCancella()
-        Dim frm = Apri(Of FRM_Tipologie)()
+        Dim frm = Apri(Of FRM_Tipologie)("Archivi")
         Esegui(frm, "Nuovo")
         Scrivi(frm, "TXT_Tipologia", "Rosso")
         Esegui(frm, "Salva")
-        Scegli("Rosso")
+        Scelta("Rosso")
         Esegui(frm, "Lista")
         Scrivi(frm, "TXT_Tipologia", "Rosso scuro")
         Esegui(frm, "Salva")
@@ -254,20 +243,17 @@ Public Class ArchiviTests
             Dim art As New CLS_Articoli With {.Descrizione = nome}
             art.InserisciArticolo()
         Next
-        ' the article list also reads the folder of the second database from Impostazioni.inf beside the program
-        Dim inf = IO.Path.Combine(Application.StartupPath, "Impostazioni.inf")
-        If Not IO.File.Exists(inf) Then IO.File.WriteAllText(inf, "Nero" & vbCrLf)
-        Dim frm = Apri(Of FRM_ProdottiCorrelati)()
-        Scegli("Chips", "Acqua", "Birra")
+        Dim frm = Apri(Of FRM_ProdottiCorrelati)("Archivi")
+        Scelta("Chips", "Acqua", "Birra")
         Esegui(frm, "Lista")
         Esegui(frm, "CMD_AggiungiCategoria_Click", frm, EventArgs.Empty)
         Esegui(frm, "CMD_AggiungiCategoria_Click", frm, EventArgs.Empty)
         Assert.Equal(2L, Sql("SELECT count(*) FROM ProdottiCorrelati WHERE Rcodarticolo=1"))
 
-        Dim lista = CType(Campo(frm, "LST_Articoli"), ListView)
+        Dim lista = Ctl(Of ListView)(frm, "LST_Articoli")
         lista.Items.Cast(Of ListViewItem)().First(Function(i) i.SubItems(1).Text = "Birra").Selected = True
         Esegui(frm, "CMD_RimuoviCategoria_Click", frm, EventArgs.Empty)
-        Scegli("Chips")
+        Scelta("Chips")
         Esegui(frm, "Lista")
         Assert.Equal({"Acqua"}, lista.Items.Cast(Of ListViewItem)().Select(Function(i) i.SubItems(1).Text))
         Esegui(frm, "Cancella")
@@ -276,19 +262,19 @@ Public Class ArchiviTests
 
     <Fact>
     Public Sub PosizioneSenzaDescrizioneNonSiSalvaPoiSiSalvaModificaECancella()
-        Dim frm = Apri(Of FRM_PosizioneMagazzino)()
+        Dim frm = Apri(Of FRM_PosizioneMagazzino)("Archivi")
         Esegui(frm, "Salva")
         Assert.Contains(Testo("_FRM_PosizioneMagazzino", "AttenzioneInserireDescrizionePosizione"), Messaggi)
         Assert.Equal(0L, Sql("SELECT count(*) FROM PosizioneMagazzino"))
 
         Scrivi(frm, "TXT_PosizioneMagazzino", "Scaffale A")
         Esegui(frm, "Salva")
-        Scegli("Scaffale A")
+        Scelta("Scaffale A")
         Esegui(frm, "Lista")
         Scrivi(frm, "TXT_NotePosizione", "piano terra")
         Esegui(frm, "Salva")
         Assert.Equal("piano terra", Sql("SELECT NotePosizione FROM PosizioneMagazzino"))
-        Scegli("Scaffale A")
+        Scelta("Scaffale A")
         Esegui(frm, "Lista")
         Esegui(frm, "Cancella")
         Assert.Equal(0L, Sql("SELECT count(*) FROM PosizioneMagazzino"))
@@ -296,21 +282,21 @@ Public Class ArchiviTests
 
     <Fact>
     Public Sub LocalitaDallaListaSiModificaTenendoLaProvincia()
-        Dim frm = Apri(Of FRM_Localita)()
+        Dim frm = Apri(Of FRM_Localita)("Archivi")
         Esegui(frm, "Nuovo")
         Scrivi(frm, "TXT_Localita", "Monza")
         Scrivi(frm, "TXT_Cap", "20900")
-        Scegli("Milano")
+        Scelta("Milano")
         Esegui(frm, "CMD_Localita_Click", frm, EventArgs.Empty)
         Esegui(frm, "Salva")
 
-        Scegli("20900")
+        Scelta("20900")
         Esegui(frm, "Lista")
         Scrivi(frm, "TXT_Cap", "20901")
         Esegui(frm, "Modifica")
         Assert.Equal("Milano", Sql("SELECT Provincia FROM Comuni JOIN Province USING (ProvinciaID) WHERE Comune='Monza' AND CAP='20901'"))
 
-        Scegli("20901")
+        Scelta("20901")
         Esegui(frm, "Lista")
         Esegui(frm, "Cancella")
         Assert.Equal(0L, Sql("SELECT count(*) FROM Comuni WHERE Comune='Monza'"))
@@ -318,7 +304,7 @@ Public Class ArchiviTests
 
     <Fact>
     Public Sub ModalitaPagamentoRifiutaGiorniNonNumericiPoiSiSalvaModificaECancella()
-        Dim frm = Apri(Of FRM_ModalitaPagamento)()
+        Dim frm = Apri(Of FRM_ModalitaPagamento)("Archivi")
         Scrivi(frm, "TXT_ModalitaPagamento", "Bonifico")
         Scrivi(frm, "TXT_GiorniRitardo", "trenta")
         Esegui(frm, "Salva")
@@ -327,12 +313,12 @@ Public Class ArchiviTests
 
         Scrivi(frm, "TXT_GiorniRitardo", "30")
         Esegui(frm, "Salva")
-        Scegli("Bonifico")
+        Scelta("Bonifico")
         Esegui(frm, "Lista")
         Scrivi(frm, "TXT_GiorniRitardo", "60")
         Esegui(frm, "Salva")
         Assert.Equal(60L, Sql("SELECT GiorniRitardo FROM ModalitaPagamento"))
-        Scegli("Bonifico")
+        Scelta("Bonifico")
         Esegui(frm, "Lista")
         Esegui(frm, "Cancella")
         Assert.Equal(0L, Sql("SELECT count(*) FROM ModalitaPagamento"))
@@ -340,7 +326,7 @@ Public Class ArchiviTests
 
     <Fact>
     Public Sub QualificaRifiutaImportoNonNumericoPoiSiSalvaModificaECancella()
-        Dim frm = Apri(Of FRM_Qualifica)()
+        Dim frm = Apri(Of FRM_Qualifica)("Archivi")
         Esegui(frm, "Nuovo")
         Scrivi(frm, "TXT_Descrizione", "Magazziniere")
         Scrivi(frm, "TXT_ImportoOra", "dodici")
@@ -351,36 +337,45 @@ Public Class ArchiviTests
         Scrivi(frm, "TXT_ImportoOra", "12,50")
         Esegui(frm, "Salva")
         Assert.Equal(12.5, Sql("SELECT ImportoOra FROM Qualifiche"))
-        Scegli("Magazziniere")
+        Scelta("Magazziniere")
         Esegui(frm, "Lista")
         Scrivi(frm, "TXT_ImportoOra", "13,75")
         Esegui(frm, "Modifica")
         Assert.Equal(13.75, Sql("SELECT ImportoOra FROM Qualifiche"))
-        Scegli("Magazziniere")
+        Scelta("Magazziniere")
         Esegui(frm, "Lista")
         Esegui(frm, "Cancella")
         Assert.Equal(0L, Sql("SELECT count(*) FROM Qualifiche"))
     End Sub
 
     <Fact>
-    Public Sub PedanaDallaListaSiSalvaSiModificaESiCancella()
-        Dim nuova = Apri(Of FRM_Pedane)()
-        Scrivi(nuova, "TXT_Descrizione", "EUR")
-        Scrivi(nuova, "TXT_Giacenza", "100")
-        Esegui(nuova, "Salva")
-        Assert.Equal(DialogResult.OK, nuova.DialogResult)
-        Dim elenco = CType(Campo(Apri(Of FRM_ListaPedane)(), "ListView1"), ListView)
+    Public Sub PedaneDallaListaSiAggiungonoSiModificanoESiCancellano()
+        Dim lista = Apri(Of FRM_ListaPedane)("Archivi")
+        Dim elenco = Ctl(Of ListView)(lista, "ListView1")
+        Dialogo = Sub(f)
+                      Scrivi(f, "TXT_Descrizione", "EUR")
+                      Scrivi(f, "TXT_Giacenza", "100")
+                      Esegui(f, "Salva")
+                  End Sub
+        Esegui(lista, "Nuovo")
         Assert.Equal("EUR", elenco.Items(0).SubItems(1).Text)
 
-        ' a click on the row opens FRM_Pedane on that pallet, as FRM_ListaPedane does
-        Dim cod = CLng(elenco.Items(0).Text)
-        Dim scelta = Apri(Of FRM_Pedane)(Sub(f) f.CodPedana = cod)
-        Assert.Equal("100", Campo(scelta, "TXT_Giacenza").Text)
-        Scrivi(scelta, "TXT_Giacenza", "120")
-        Esegui(scelta, "Salva")
+        Dim giacenza As String = Nothing
+        elenco.Items(0).Selected = True
+        Dialogo = Sub(f)
+                      giacenza = Ctl(Of TextBox)(f, "TXT_Giacenza").Text
+                      Scrivi(f, "TXT_Giacenza", "120")
+                      Esegui(f, "Salva")
+                  End Sub
+        Esegui(lista, "ListView1_Click", elenco, EventArgs.Empty)
+        Assert.Equal("100", giacenza)
         Assert.Equal(120.0, Sql("SELECT Giacenza FROM Pedane"))
-        Esegui(Apri(Of FRM_Pedane)(Sub(f) f.CodPedana = cod), "Cancella")
+
+        elenco.Items(0).Selected = True
+        Dialogo = Sub(f) Esegui(f, "Cancella")
+        Esegui(lista, "ListView1_Click", elenco, EventArgs.Empty)
         Assert.Equal(0L, Sql("SELECT count(*) FROM Pedane"))
+        Assert.Equal(0, elenco.Items.Count)
     End Sub
 
 End Class
