@@ -6,11 +6,12 @@ Option Explicit On
 ''' </summary>
 Module Module2
 
-    Declare Function SQLConfigDataSource Lib "ODBCCP32.DLL" _
+    ' Wide strings: Mono passes a Declare's String only up to its first null, and the attribute list is null-separated
+    Declare Unicode Function SQLConfigDataSource Lib "ODBCCP32.DLL" Alias "SQLConfigDataSourceW" _
      (ByVal hwndParent As Integer, _
        ByVal fRequest As Short, _
-       ByVal lpszDriver As String, _
-       ByVal lpszAttributes As String) As Integer
+       <Runtime.InteropServices.MarshalAs(Runtime.InteropServices.UnmanagedType.LPWStr)> ByVal lpszDriver As String, _
+       <Runtime.InteropServices.MarshalAs(Runtime.InteropServices.UnmanagedType.LPWStr)> ByVal lpszAttributes As String) As Integer
 
 
     ' When fRequest equals the following:
