@@ -93,11 +93,11 @@ Partial Public Class FRM_Fattura
     ''' <summary>
     ''' Unloads Quantita of the row's article (a negative one gives it back) from the warehouse
     ''' chosen in Impostazioni, or else from the program's MagazzinoScaricare; only when the box
-    ''' Scarica Magazzino is ticked, and never for a quote.
+    ''' Scarica Magazzino is ticked (a quote unticks it).
     ''' </summary>
     Private Sub MuoviGiacenza(ByVal Riga As Integer, ByVal Quantita As Long)
         Dim CodArticolo As Long = Numero(DataGridView1.Rows(Riga).Cells(My.Resources._FRM_Fattura.DG_RCodarticolo).Value)
-        If CK_ScaricaMagazzino.Checked = False Or TXT_TipoFattura.Text = My.Resources._FRM_Fattura.Preventivo Or CodArticolo = 0 Or Quantita = 0 Then Exit Sub
+        If CK_ScaricaMagazzino.Checked = False Or CodArticolo = 0 Or Quantita = 0 Then Exit Sub
         If RcodMagazzinoScarico = 0 Then RcodMagazzinoScarico = MagazzinoScaricare
         Dim ObjG As New CLS_Giacenze
         ObjG.ScaricaGiacenza(CodArticolo, "" & DataGridView1.Rows(Riga).Cells(My.Resources._FRM_Fattura.DG_Descrizione).Value, RcodMagazzinoScarico, _
@@ -153,7 +153,7 @@ Partial Public Class FRM_Fattura
             Exit Sub
         End If
 
-        Dim Logo As String = Application.StartupPath & "\" & My.Resources._FRM_Fattura.StampeBLANKPointJPG
+        Dim Logo As String = Application.StartupPath & My.Resources._FRM_Fattura.StampeBLANKPointJPG
         If System.IO.File.Exists(Logo) = False Then
             MsgBox(My.Resources._FRM_Fattura.AttenzioneimmagineBLANKPointjpgmancantenelladirectorystampequestofileEindispensabileperlastampa, MsgBoxStyle.Critical, Titolo)
             Exit Sub
@@ -276,7 +276,7 @@ Partial Public Class FRM_Fattura
     End Sub
 
     Private Sub Help()
-        System.Windows.Forms.Help.ShowHelp(Me, Application.StartupPath & "\" & My.Resources._FRM_Fattura.HelpAutocomposizioneStampaindexPointhtm)
+        System.Windows.Forms.Help.ShowHelp(Me, Application.StartupPath & My.Resources._FRM_Fattura.HelpAutocomposizioneStampaindexPointhtm)
     End Sub
 #End Region
 
