@@ -19,7 +19,7 @@ Public Class FRM_ChartLinee
         Next
         If punti.Count = 0 Then Exit Sub
 
-        Dim area As New Rectangle(60, 30, ClientSize.Width - 100, ClientSize.Height - 80)
+        Dim area As New Rectangle(60, 30, ClientSize.Width - 130, ClientSize.Height - 80)
         Dim passo As Single = area.Width / Math.Max(punti.Count - 1, 1)
         Dim zero As Single = area.Bottom + minimo * area.Height / (massimo - minimo)
         e.Graphics.SmoothingMode = Drawing2D.SmoothingMode.AntiAlias
@@ -36,7 +36,7 @@ Public Class FRM_ChartLinee
             If n > 0 Then e.Graphics.DrawLine(Linea, precedente, p)
             e.Graphics.FillEllipse(Brushes.Blue, p.X - 3, p.Y - 3, 6, 6)
             e.Graphics.DrawString(CStr(Sales(i)), Font, Brushes.Blue, p.X + 4, p.Y - 16)
-            e.Graphics.DrawString(Months(i), Font, Brushes.Black, p.X - 10, area.Bottom + 8)
+            e.Graphics.DrawString(Months(i), Font, Brushes.Black, p.X - e.Graphics.MeasureString(Months(i), Font).Width / 2, area.Bottom + 8)
             precedente = p
         Next
     End Sub

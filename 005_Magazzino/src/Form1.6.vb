@@ -6,8 +6,6 @@ Partial Public Class Form1
             Threading.Thread.CurrentThread.CurrentUICulture = New Globalization.CultureInfo(nameCult)
             Traduci()
         End If
-        ' la scheda si apre pronta per una nuova ricerca
-        Nuovo()
     End Sub
 
 #Region "Tasti"
