@@ -89,7 +89,8 @@ Public Class CLS_TrasferimentoDati
                             ValoriColonneTabella = ValoriColonneTabella & "'" & valore & "',"
                         End If
                         If InStr(UCase("Integer Int16 Int32 Int64 Double long Single"), UCase(myTypeName)) > 0 Then
-                            ValoriColonneTabella = ValoriColonneTabella & "" & valore & ","
+                            ' Numbers read under Italian settings carry a decimal comma, which SQL reads as a list separator.
+                            ValoriColonneTabella = ValoriColonneTabella & "" & ConvNumItaMysql(valore) & ","
                         End If
 
                         ' Dates are passed as text through Access cdate, so they follow the text

@@ -34,7 +34,7 @@ Public Class FRM_CompattaDatabase
 
         Engine = New JRO.JetEngine
         srcConn = Get_ConnectionString(Sorg, PassDb)
-        DestConn = Get_ConnectionString(Dest, PassDb)
+        DestConn = Get_ConnectionString(Dest & My.Resources._CompattaDatabase.TempPointaccdb, PassDb)
         ' A leftover temporary file from an earlier run is deleted and the method returns without
         ' compacting or showing a message, so the user must start again.
         If System.IO.File.Exists(Dest & My.Resources._CompattaDatabase.TempPointaccdb) Then ' se il file esiste è perchè è avanzato

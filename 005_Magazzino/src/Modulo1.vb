@@ -290,6 +290,8 @@ Module Modulo1
                 MsgBox("Hai effettuato 3 tentativi di connessione,potrebbero esserci problemi,oppure il database non risiede nella directory selezionata")
                 Exit Sub
             End If
+            ' The path stored by Frm_dsn is tried before the dialog is shown again.
+            If strConn <> Get_ConnectionString(DirPat, PassDb) Then strConn = Get_ConnectionString(DirPat, PassDb) : Continue Do
             Dim DSN1Magazzino1 As New Frm_dsn
 
             DSN1Magazzino1.ShowDialog()
