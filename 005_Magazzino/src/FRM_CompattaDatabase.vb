@@ -25,7 +25,7 @@ Public Class FRM_CompattaDatabase
     End Sub
     ''' <summary>
     ''' Dest is joined to the temporary file name by plain concatenation, so it has to end with a
-    ''' path separator, as the default C:\ does.
+    ''' path separator, as the default C:\ does; the folder dialog gives none, so one is added.
     ''' </summary>
     Private Sub Compatta(ByVal Sorg As String, ByVal Dest As String)
         Dim Engine As JRO.JetEngine
@@ -33,6 +33,7 @@ Public Class FRM_CompattaDatabase
         Dim DestConn As String
 
         Engine = New JRO.JetEngine
+        If Not Dest.EndsWith(IO.Path.DirectorySeparatorChar) Then Dest &= IO.Path.DirectorySeparatorChar
         srcConn = Get_ConnectionString(Sorg, PassDb)
         DestConn = Get_ConnectionString(Dest & My.Resources._CompattaDatabase.TempPointaccdb, PassDb)
         ' A leftover temporary file from an earlier run is deleted and the method returns without
