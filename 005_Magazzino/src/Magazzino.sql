@@ -528,3 +528,9 @@ INSERT INTO Province (ProvinciaID, Provincia) VALUES (1, 'Roma'), (2, 'Milano'),
 INSERT INTO Comuni (Comune, CAP, ProvinciaID) VALUES ('Roma', '00100', 1), ('Milano', '20100', 2), ('Napoli', '80100', 3), ('Torino', '10100', 4);
 INSERT INTO Tipo_Documento (Cod_Documento, Descrizione, SIGLA) VALUES (1, 'Carta d''identità', 'CI'), (2, 'Patente', 'PAT'), (3, 'Passaporto', 'PASS');
 INSERT INTO Nazionalita (CodNazionalita, Nazionalita, NA_SIGLA, NA_AREA) VALUES (1, 'Italiana', 'IT', 'EU'), (2, 'Francese', 'FR', 'EU'), (3, 'Tedesca', 'DE', 'EU');
+-- Access deleted a document's lines with its header (cascading relationships): FRM_Carico, the direct sale
+-- and the new accounting year (Modulo1.SvuotaDatabase) delete only the headers.
+CREATE TRIGGER Stampa_Righe AFTER DELETE ON Stampa BEGIN DELETE FROM RigheDocumento WHERE RCoDdocumento = old.CoDdocumento; END;
+CREATE TRIGGER TestataCarico_Righe AFTER DELETE ON TestataCarico BEGIN DELETE FROM RigheCarico WHERE RcodCarico = old.CodDocumento; END;
+CREATE TRIGGER TestataSCarico_Righe AFTER DELETE ON TestataSCarico BEGIN DELETE FROM RigheSCarico WHERE RcodDocumento = old.CodDocumento; END;
+CREATE TRIGGER TestataOrdine_Righe AFTER DELETE ON TestataOrdine BEGIN DELETE FROM RigheOrdine WHERE RcodOrdine = old.CodOrdine; END;
