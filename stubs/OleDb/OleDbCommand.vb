@@ -86,7 +86,9 @@ Namespace Global.System.Data.OleDb
 
         Public Function ExecuteReader() As OleDbDataReader
             Dim cmd = Comando()
-            Return New OleDbDataReader(cmd, cmd.ExecuteReader(), Connection.Schema)
+            Dim r = cmd.ExecuteReader()
+            Connection.Letture.Add(r)
+            Return New OleDbDataReader(cmd, r, Connection.Schema)
         End Function
 
         Public Function ExecuteScalar() As Object

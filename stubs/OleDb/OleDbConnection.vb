@@ -9,6 +9,8 @@ Namespace Global.System.Data.OleDb
         Private Shared Registrate As Boolean
         Friend Sqlite As SqliteConnection
         Friend File As String
+        ' readers still open when the connection closes are closed with it, as OleDb does
+        Friend Letture As New List(Of SqliteDataReader)
         Private _schema As JetSchema
         Public Property ConnectionString As String
 
@@ -52,6 +54,10 @@ Namespace Global.System.Data.OleDb
         End Sub
 
         Public Sub Close()
+            For Each r In Letture
+                r.Close()
+            Next
+            Letture.Clear()
             If Sqlite IsNot Nothing Then Sqlite.Close()
             Sqlite = Nothing
         End Sub
