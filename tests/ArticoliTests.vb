@@ -1,0 +1,74 @@
+Imports Magazzino
+Imports Xunit
+
+''' <summary>The article screen (Archivi → Articoli) on a fresh database with a second warehouse, a category and two tipologie.</summary>
+Public Class ArticoliTests
+    Implements IDisposable
+
+    Public Sub New()
+        BaseDati.Nuova()
+        Sql("INSERT INTO Magazzino (Descrizione) VALUES ('Nord'); INSERT INTO Categoria_Merceologica (Descrizione_Categoria) VALUES ('Ferramenta');" &
+            "INSERT INTO Tipologie (DescTipologia) VALUES ('Rosso'), ('Blu')")
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        ChiudiTutto()
+    End Sub
+
+    ''' <summary>Runs the routine answering Yes to its message boxes (their texts returned) and picking voce in its list.</summary>
+    Private Shared Function Premi(f As Form, routine As String, Optional voce As String = Nothing) As List(Of String)
+        Return Rispondi(Sub() Esegui(f, routine, If(routine.EndsWith("_Click"), New Object() {Nothing, EventArgs.Empty}, Nothing)),
+                        Sub(w) If TypeOf w Is FRM_Lista Then Scegli(voce)(w) Else w.DialogResult = DialogResult.Yes)
+    End Function
+
+    <Fact>
+    Public Sub ArticoloCreatoRitrovatoDallaListaModificatoECancellato()
+        Dim f = Apri(Of FRM_Articoli)("Archivi")
+        Esegui(f, "Nuovo")
+        Ctl(Of TextBox)(f, "TXT_Descrizione").Text = "Vite in ottone"
+        Premi(f, "CMD_ListaMagazzini_Click", "Nord")
+        Premi(f, "CMD_CategoriaMerceologica_Click", "Ferramenta")
+        Ctl(Of TextBox)(f, "TXT_PrezzoAcquisto").Text = "10"
+        Ctl(Of TextBox)(f, "TXT_RicaricoBase").Text = "30"
+        Ctl(Of TextBox)(f, "TXT_Listino1").Text = "13"
+        Ctl(Of TextBox)(f, "TXT_Listino2").Text = "12,5"
+        Ctl(Of TabControl)(f, "TabControl1").SelectTab("TAB_Tipologie")
+        Ctl(Of ListView)(f, "LST_TipologieEsistenti").Items(1).Selected = True
+        Esegui(f, "CMD_ADDTipologia_Click", Nothing, EventArgs.Empty)
+        Premi(f, "Salva")
+        Assert.Equal("Vite in ottone|2|1|13.0|13.0|12.5", Sql("SELECT Descrizione||'|'||RcodMagazzino||'|'||RcodCatMerceologica||'|'||PrezzoVendita||'|'||Listino1||'|'||Listino2 FROM Articoli"))
+        Assert.Equal(1L, Sql("SELECT RcodTipologia FROM TipologieRighe"))
+        Assert.Equal(2L, Sql("SELECT count(*) FROM Giacenze WHERE RcodTipologia = 1"))
+
+        Premi(f, "Lista", "Vite in ottone")
+        Assert.Equal("Nord", Ctl(Of TextBox)(f, "TXT_Magazzino").Text)
+        Assert.Equal("12,5", Ctl(Of TextBox)(f, "TXT_Listino2").Text)
+        Assert.Equal("Rosso", Ctl(Of ListView)(f, "LST_TipologieAssegniate").Items(0).SubItems(1).Text)
+        Ctl(Of TextBox)(f, "TXT_Descrizione").Text = "Vite in ottone 4mm"
+        Premi(f, "Salva")
+        Assert.Equal("Vite in ottone 4mm", Sql("SELECT Descrizione FROM Articoli"))
+
+        Premi(f, "Lista", "Vite in ottone 4mm")
+        Premi(f, "Cancella")
+        Assert.Equal(0L, Sql("SELECT count(*) FROM Articoli"))
+    End Sub
+
+    <Fact>
+    Public Sub SenzaDescrizioneNonSalva()
+        Dim f = Apri(Of FRM_Articoli)("Archivi")
+        Esegui(f, "Nuovo")
+        Assert.Equal({"Attenzione, inserire la descrizione"}, Premi(f, "Salva"))
+        Assert.Equal(0L, Sql("SELECT count(*) FROM Articoli"))
+    End Sub
+
+    <Fact>
+    Public Sub ListinoNonNumericoNonSalva()
+        Dim f = Apri(Of FRM_Articoli)("Archivi")
+        Esegui(f, "Nuovo")
+        Ctl(Of TextBox)(f, "TXT_Descrizione").Text = "Dado"
+        Ctl(Of TextBox)(f, "TXT_Listino1").Text = "10"
+        Rispondi(Sub() Ctl(Of TextBox)(f, "TXT_Listino2").Text = "dieci")
+        Assert.Equal({"Attenzione, il listino 2 non è di tipo numerico"}, Premi(f, "Salva"))
+        Assert.Equal(0L, Sql("SELECT count(*) FROM Articoli"))
+    End Sub
+End Class
