@@ -10,6 +10,7 @@ Public Class FRM_Principale
             .Add("Contabilita", My.Resources._FRM_Principale.Contabilita)
             .Add("Web", My.Resources._FRM_Principale.Impostazioniweb)
             .Add("Sistema", My.Resources._FRM_Principale.Sistema)
+            .Add("Help", My.Resources._FRM_Principale.Help)
         End With
         TreeView1.ExpandAll()
 
@@ -80,6 +81,7 @@ Public Class FRM_Principale
         AggiungiVoce(My.Resources._FRM_Principale.AutoComposizioneStampa, My.Resources._FRM_Principale.gestionefattureDDTepreventivi, GetType(FRM_Fattura))
         AggiungiVoce(My.Resources._FRM_Principale.Prove, My.Resources._FRM_Principale.gestisceleprovechevengonocedutiaiclienti, GetType(FRM_Prove))
         AggiungiVoce(My.Resources._FRM_Principale.VenditaPedane, My.Resources._FRM_Principale.gestiscelavenditadipedane, GetType(FRM_VenditaPedane))
+        AggiungiVoce(My.Resources._FRM_Principale.VenditaDiretta, My.Resources._FRM_Principale.venditaalbancoessogestiscelavenditadiarticoli, GetType(FRM_ListaVendita))
         AggiungiVoce(My.Resources._FRM_Principale.OrdiniClienti, "", GetType(FRM_ListaOrdini))
         AggiungiVoce(My.Resources._FRM_Principale.Giacenze, My.Resources._FRM_Principale.consentediimpostareamanoperciascunarticolounnumerodigiacenzenoneffettivo, GetType(FRM_Giacenze))
         AggiungiVoce(My.Resources._FRM_Principale.TrasferimentoGiacenze, My.Resources._FRM_Principale.consenteditrasferireiprodottidaunmagazzinoadunaltro, GetType(FRM_TrasferimentoGiacenze))
@@ -115,6 +117,11 @@ Public Class FRM_Principale
         AggiungiVoce(My.Resources._FRM_Principale.DSN, My.Resources._FRM_Principale.impostalalocazionedeldatabasechesivuoleutilizzare, My.Resources._FRM_Principale.dsnPointexe)
         AggiungiVoce(My.Resources._FRM_Principale.ControllaAggiornamenti, My.Resources._FRM_Principale.Consentediverificaresecisonoaggiornamentiadisposizioneperilprodottoediinstallarnelanuovaversione, My.Resources._FRM_Principale.AggiornamentiPointexe)
         AggiungiVoce(My.Resources._FRM_Principale.Registra, My.Resources._FRM_Principale.Consentediregistrareilprodotto, GetType(FRM_Registra))
+    End Sub
+
+    Public Sub CaricaHelp()
+        ListView1.Items.Clear()
+        AggiungiVoce(My.Resources._FRM_Principale.Versione, "", GetType(FRM_AboutBox1))
     End Sub
 
 End Class

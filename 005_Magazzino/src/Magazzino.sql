@@ -512,11 +512,14 @@ CREATE TABLE nazioni (
   Codice INTEGER PRIMARY KEY,
   Descrizione TEXT COLLATE NOCASE
 );
+-- the record sources of FRM_Stampe's reports RPT_RiepilogoForniture and RPT_credit
+CREATE VIEW RiepilogoForniture AS SELECT Anagrafiche.Nominativo, TestataCarico.DataCarico, Articoli.CodArticolo, Articoli.Descrizione, RigheCarico.Quantita FROM TestataCarico LEFT JOIN Anagrafiche ON Anagrafiche.CodAnagrafica = TestataCarico.RcodFornitore INNER JOIN RigheCarico ON TestataCarico.CodDocumento = RigheCarico.RcodCarico INNER JOIN Articoli ON Articoli.CodArticolo = RigheCarico.RCodArticolo;
+CREATE VIEW credit AS SELECT Anagrafiche.Nominativo, Crediti.DataCredito, Crediti.Debito, Crediti.Pagato FROM Crediti INNER JOIN Anagrafiche ON Crediti.RcodCliente = Anagrafiche.CodAnagrafica;
 INSERT INTO Magazzino (CodMagazzino, Descrizione) VALUES (1, 'Magazzino principale');
 INSERT INTO Impostazioni (MagazzinoScarico, SaldoPedaneInStampa, PrezziConIva, IvaPredefinita) VALUES (1, 0, 0, 22);
 INSERT INTO Sicurezza (LoginSuAvvio, LoginSuAmministrazione) VALUES (0, 0);
 INSERT INTO servers (DB, OST, USR, pas, SitoInternet, Guid, cartellaImmagini, FTPost, FTPuser, FTPpass, UltimoUpload)
-  VALUES ('magazzinoweb', '127.0.0.1', 'magazzino', 'magazzino', 'http://127.0.0.1/', '', '0', '127.0.0.1', 'magazzino', 'magazzino', '');
+  VALUES ('magazzinoweb', '127.0.0.1', 'magazzino', 'magazzino', 'http://127.0.0.1/', '', '0', 'ftp://127.0.0.1', 'magazzino', 'magazzino', '');
 INSERT INTO Anagrafica_Azienda (Anno, RagioneSociale, Indirizzo, Cap, Citta, Provincia, PartitaIva, CodiceFiscale, Telefono, Email)
   VALUES ('2026', 'Azienda', 'Via Roma 1', '00100', 'Roma', 'RM', '00000000000', '00000000000', '06 000000', 'info@azienda.it');
 INSERT INTO FormatoImmagini (FOrmatoMiniatura, FormatoMaxi, DimensioniMiniatura, DimensioniMaxi, LarghezzaMenu) VALUES (100, 600, 100, 600, 200);
@@ -525,3 +528,9 @@ INSERT INTO Province (ProvinciaID, Provincia) VALUES (1, 'Roma'), (2, 'Milano'),
 INSERT INTO Comuni (Comune, CAP, ProvinciaID) VALUES ('Roma', '00100', 1), ('Milano', '20100', 2), ('Napoli', '80100', 3), ('Torino', '10100', 4);
 INSERT INTO Tipo_Documento (Cod_Documento, Descrizione, SIGLA) VALUES (1, 'Carta d''identità', 'CI'), (2, 'Patente', 'PAT'), (3, 'Passaporto', 'PASS');
 INSERT INTO Nazionalita (CodNazionalita, Nazionalita, NA_SIGLA, NA_AREA) VALUES (1, 'Italiana', 'IT', 'EU'), (2, 'Francese', 'FR', 'EU'), (3, 'Tedesca', 'DE', 'EU');
+-- Access deleted a document's lines with its header (cascading relationships): FRM_Carico, the direct sale
+-- and the new accounting year (Modulo1.SvuotaDatabase) delete only the headers.
+CREATE TRIGGER Stampa_Righe AFTER DELETE ON Stampa BEGIN DELETE FROM RigheDocumento WHERE RCoDdocumento = old.CoDdocumento; END;
+CREATE TRIGGER TestataCarico_Righe AFTER DELETE ON TestataCarico BEGIN DELETE FROM RigheCarico WHERE RcodCarico = old.CodDocumento; END;
+CREATE TRIGGER TestataSCarico_Righe AFTER DELETE ON TestataSCarico BEGIN DELETE FROM RigheSCarico WHERE RcodDocumento = old.CodDocumento; END;
+CREATE TRIGGER TestataOrdine_Righe AFTER DELETE ON TestataOrdine BEGIN DELETE FROM RigheOrdine WHERE RcodOrdine = old.CodOrdine; END;
