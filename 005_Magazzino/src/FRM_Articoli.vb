@@ -625,34 +625,41 @@ Public Class FRM_Articoli
 #Region "Forniture"
 
     Private Sub ToolBar_Fornitori_ButtonClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ToolBarButtonClickEventArgs) Handles ToolBar_Fornitori.ButtonClick
-        If TXT_codArticolo.Text = "" Then Exit Sub
-        If e.Button.Tag <> "Nuovo" And ListView1.SelectedItems.Count = 0 Then Exit Sub
+        If GestisciForniture(e.Button.Tag, TXT_codArticolo.Text, ListView1, TXT_PrezzoAcquisto.Text, TXT_Iva.Text, My.Resources._FRM_Articoli.Articoli) Then CaricaSchede()
+    End Sub
+
+    ''' <summary>
+    ''' The supplies toolbar of an article, shared with Form1: True when the supplies may have changed.
+    ''' </summary>
+    Friend Shared Function GestisciForniture(ByVal Tag As String, ByVal CodArticolo As String, ByVal Lista As ListView, ByVal PrezzoAcquisto As String, ByVal Iva As String, ByVal Titolo As String) As Boolean
+        If CodArticolo = "" Then Return False
+        If Tag <> "Nuovo" And Lista.SelectedItems.Count = 0 Then Return False
         Dim ObjForniture As New CLS_Forniture
-        Select Case e.Button.Tag
+        Select Case Tag
             Case "Nuovo"
                 ' il fornitore scelto, con il prezzo di acquisto e l'iva dell'articolo
                 Dim CodFornitore As Long = ScegliFornitore()
                 If CodFornitore <> 0 Then
-                    If IsNumeric(TXT_PrezzoAcquisto.Text) Then ObjForniture.Prezzo = TXT_PrezzoAcquisto.Text
-                    If IsNumeric(TXT_Iva.Text) Then ObjForniture.IVa = TXT_Iva.Text
-                    ObjForniture.InserisciComeFornitoreDiArticolo(CodFornitore, TXT_codArticolo.Text)
+                    If IsNumeric(PrezzoAcquisto) Then ObjForniture.Prezzo = PrezzoAcquisto
+                    If IsNumeric(Iva) Then ObjForniture.IVa = Iva
+                    ObjForniture.InserisciComeFornitoreDiArticolo(CodFornitore, CodArticolo)
                 End If
             Case "Modifica"
                 ' la fornitura selezionata passa al fornitore scelto
                 Dim CodFornitore As Long = ScegliFornitore()
                 If CodFornitore <> 0 Then
-                    ObjForniture.CercaForunitura(ListView1.SelectedItems(0).Text)
-                    ObjForniture.ModificaFornitura(TXT_codArticolo.Text, CodFornitore, ListView1.SelectedItems(0).Text)
+                    ObjForniture.CercaForunitura(Lista.SelectedItems(0).Text)
+                    ObjForniture.ModificaFornitura(CodArticolo, CodFornitore, Lista.SelectedItems(0).Text)
                 End If
             Case "Cancella"
-                ObjForniture.CancellaFornitura(ListView1.SelectedItems(0).Text)
-                MessageBox.Show(My.Resources._FRM_Articoli.FornituraCancellataCorrettamente, My.Resources._FRM_Articoli.Articoli, MessageBoxButtons.OK, MessageBoxIcon.Information)
+                ObjForniture.CancellaFornitura(Lista.SelectedItems(0).Text)
+                MessageBox.Show(My.Resources._FRM_Articoli.FornituraCancellataCorrettamente, Titolo, MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Select
         ObjForniture.ChiudiConnessione()
-        CaricaSchede()
-    End Sub
+        Return True
+    End Function
 
-    Private Function ScegliFornitore() As Long
+    Private Shared Function ScegliFornitore() As Long
         Dim ObjAnagrafiche As New CLS_Anagrafiche
         Dim FrmLista As New FRM_Lista
         ObjAnagrafiche.CaricaListaAnagrafiche(FrmLista.ListView1, FrmLista, True)

@@ -179,42 +179,8 @@ Partial Public Class Form1
 #Region "Forniture"
 
     Private Sub ToolBar_Fornitori_ButtonClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ToolBarButtonClickEventArgs) Handles ToolBar_Fornitori.ButtonClick
-        If TXT_codArticolo.Text = "" Then Exit Sub
-        If e.Button.Tag <> "Nuovo" And ListView1.SelectedItems.Count = 0 Then Exit Sub
-        Dim ObjForniture As New CLS_Forniture
-        Select Case e.Button.Tag
-            Case "Nuovo"
-                ' il fornitore scelto, con il prezzo di acquisto e l'iva dell'articolo
-                Dim CodFornitore As Long = ScegliFornitore()
-                If CodFornitore <> 0 Then
-                    If IsNumeric(TXT_PrezzoAcquisto.Text) Then ObjForniture.Prezzo = TXT_PrezzoAcquisto.Text
-                    If IsNumeric(TXT_Iva.Text) Then ObjForniture.IVa = TXT_Iva.Text
-                    ObjForniture.InserisciComeFornitoreDiArticolo(CodFornitore, TXT_codArticolo.Text)
-                End If
-            Case "Modifica"
-                ' la fornitura selezionata passa al fornitore scelto
-                Dim CodFornitore As Long = ScegliFornitore()
-                If CodFornitore <> 0 Then
-                    ObjForniture.CercaForunitura(ListView1.SelectedItems(0).Text)
-                    ObjForniture.ModificaFornitura(TXT_codArticolo.Text, CodFornitore, ListView1.SelectedItems(0).Text)
-                End If
-            Case "Cancella"
-                ObjForniture.CancellaFornitura(ListView1.SelectedItems(0).Text)
-                MessageBox.Show(My.Resources._FRM_Articoli.FornituraCancellataCorrettamente, My.Resources._FRM_RicercaModificaArticoli.Articoli, MessageBoxButtons.OK, MessageBoxIcon.Information)
-        End Select
-        ObjForniture.ChiudiConnessione()
-        CaricaFornitureArticolo()
+        If FRM_Articoli.GestisciForniture(e.Button.Tag, TXT_codArticolo.Text, ListView1, TXT_PrezzoAcquisto.Text, TXT_Iva.Text, My.Resources._FRM_RicercaModificaArticoli.Articoli) Then CaricaFornitureArticolo()
     End Sub
-
-    Private Function ScegliFornitore() As Long
-        Dim ObjAnagrafiche As New CLS_Anagrafiche
-        Dim FrmLista As New FRM_Lista
-        ObjAnagrafiche.CaricaListaAnagrafiche(FrmLista.ListView1, FrmLista, True)
-        ObjAnagrafiche.ChiudiCOnnessione()
-        FrmLista.ShowDialog()
-        If FrmLista.DialogResult = Windows.Forms.DialogResult.OK Then Return FrmLista.Codice_Selezionato
-        Return 0
-    End Function
 
 #End Region
 
