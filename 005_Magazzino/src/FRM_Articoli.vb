@@ -462,7 +462,7 @@ Public Class FRM_Articoli
 
 #Region "Liste di scelta"
 
-    Private Sub Scegli(ByVal FrmLista As FRM_Lista, ByVal Descrizione As TextBox, ByVal Codice As TextBox)
+    Friend Shared Sub Scegli(ByVal FrmLista As FRM_Lista, ByVal Descrizione As TextBox, ByVal Codice As TextBox)
         FrmLista.ShowDialog()
         If FrmLista.DialogResult = Windows.Forms.DialogResult.OK Then
             Descrizione.Text = FrmLista.Descrizione_Selezionata
@@ -502,7 +502,7 @@ Public Class FRM_Articoli
         Scegli(FrmLista, TXT_SottoCategoria, TXT_CodSottoCategoria)
     End Sub
 
-    Private Sub ScegliData(ByVal Casella As TextBox)
+    Friend Shared Sub ScegliData(ByVal Casella As TextBox)
         Dim ObjData As New frm_Data
         ObjData.ShowDialog()
         If ObjData.DialogResult = Windows.Forms.DialogResult.OK Then Casella.Text = ObjData.in_DataSelezionata

@@ -116,20 +116,12 @@ Partial Public Class Form1
 
 #Region "Liste di scelta"
 
-    Private Sub Scegli(ByVal FrmLista As FRM_Lista, ByVal Descrizione As TextBox, ByVal Codice As TextBox)
-        FrmLista.ShowDialog()
-        If FrmLista.DialogResult = Windows.Forms.DialogResult.OK Then
-            Descrizione.Text = FrmLista.Descrizione_Selezionata
-            Codice.Text = FrmLista.Codice_Selezionato
-        End If
-    End Sub
-
     Private Sub CMD_ListaMagazzini_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CMD_ListaMagazzini.Click
         Dim ObjMagazzino As New CLS_Magazzino(True)
         Dim FrmLista As New FRM_Lista
         ObjMagazzino.CaricalistaMagazzino(FrmLista.ListView1, FrmLista, "")
         ObjMagazzino.ChiudiConnessione()
-        Scegli(FrmLista, TXT_Magazzino, TXT_CodMagazzino)
+        FRM_Articoli.Scegli(FrmLista, TXT_Magazzino, TXT_CodMagazzino)
     End Sub
 
     Private Sub CMDPosizioneMagazzino_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CMDPosizioneMagazzino.Click, Cmd_cercaXraggStat.Click
@@ -137,7 +129,7 @@ Partial Public Class Form1
         Dim FrmLista As New FRM_Lista
         ObjPosizione.CaricaListaPosizioniMagazzino(FrmLista.ListView1, FrmLista, "")
         ObjPosizione.ChiudiConnessione()
-        If sender Is CMDPosizioneMagazzino Then Scegli(FrmLista, TXT_PosizMagazzino, TXT_CodPosizMagazzino) Else Scegli(FrmLista, TXT_VarRaggStatistico, TXT_VarCodRagStat)
+        If sender Is CMDPosizioneMagazzino Then FRM_Articoli.Scegli(FrmLista, TXT_PosizMagazzino, TXT_CodPosizMagazzino) Else FRM_Articoli.Scegli(FrmLista, TXT_VarRaggStatistico, TXT_VarCodRagStat)
     End Sub
 
     Private Sub CMD_CategoriaMerceologica_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CMD_CategoriaMerceologica.Click, Cmd_cercaXCategorie.Click
@@ -145,7 +137,7 @@ Partial Public Class Form1
         Dim FrmLista As New FRM_Lista
         ObjCategoria.CaricaListaCategoriaMerceologica(FrmLista.ListView1, FrmLista, "")
         ObjCategoria.ChiudiConnessione()
-        If sender Is CMD_CategoriaMerceologica Then Scegli(FrmLista, TXT_CategoriaMerceologica, txt_CodCategoriameceologica) Else Scegli(FrmLista, TXT_VarCategorie, TXT_VarCodCategorie)
+        If sender Is CMD_CategoriaMerceologica Then FRM_Articoli.Scegli(FrmLista, TXT_CategoriaMerceologica, txt_CodCategoriameceologica) Else FRM_Articoli.Scegli(FrmLista, TXT_VarCategorie, TXT_VarCodCategorie)
     End Sub
 
     Private Sub CMD_SottoCategoria_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CMD_SottoCategoria.Click, Cmd_cercaXSottoCateg.Click
@@ -153,25 +145,19 @@ Partial Public Class Form1
         Dim FrmLista As New FRM_Lista
         ObjSottoCategoria.CaricaListaSottoCategoriaMerceologica(FrmLista.ListView1, FrmLista, "")
         ObjSottoCategoria.ChiudiConnessione()
-        If sender Is CMD_SottoCategoria Then Scegli(FrmLista, TXT_SottoCategoria, TXT_CodSottoCategoria) Else Scegli(FrmLista, TXT_VarSottoCategorie, TXT_VarCodSottoCat)
-    End Sub
-
-    Private Sub ScegliData(ByVal Casella As TextBox)
-        Dim ObjData As New frm_Data
-        ObjData.ShowDialog()
-        If ObjData.DialogResult = Windows.Forms.DialogResult.OK Then Casella.Text = ObjData.in_DataSelezionata
+        If sender Is CMD_SottoCategoria Then FRM_Articoli.Scegli(FrmLista, TXT_SottoCategoria, TXT_CodSottoCategoria) Else FRM_Articoli.Scegli(FrmLista, TXT_VarSottoCategorie, TXT_VarCodSottoCat)
     End Sub
 
     Private Sub CMDDataScadenza_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CMDDataScadenza.Click
-        ScegliData(TXT_DataScadenza)
+        FRM_Articoli.ScegliData(TXT_DataScadenza)
     End Sub
 
     Private Sub CMD_DataInserimento_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CMD_DataInserimento.Click
-        ScegliData(TXT_DataInserimento)
+        FRM_Articoli.ScegliData(TXT_DataInserimento)
     End Sub
 
     Private Sub CMD_DataUltimaModifica_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CMD_DataUltimaModifica.Click
-        ScegliData(TXT_DataUltimaModifica)
+        FRM_Articoli.ScegliData(TXT_DataUltimaModifica)
     End Sub
 
 #End Region
