@@ -37,6 +37,17 @@ Public Class ProgrammiTests
         Assert.Contains("DBQ=" & BaseDati.File, Odbcinst("-q -s -n Magazzino1"))
     End Sub
 
+    ''' <summary>The wizard (stubs/odbc's stand-in) creates nothing: the program says so and goes on.</summary>
+    <Fact>
+    Public Sub DsnGuidatoDiceCheLaCreazioneEFallita()
+        Dialoghi.Stop()
+        Using f As New Global.DSN.Frm_dsn
+            f.Show()
+            f.WizardCheck.Checked = True
+            Assert.Equal({"Creazione DSN fallita!"}, Rispondi(AddressOf f.PulsanteOK.PerformClick))
+        End Using
+    End Sub
+
     Private Shared Function Odbcinst(argomenti As String) As String
         Return Process.Start(New ProcessStartInfo("odbcinst", argomenti) With {.UseShellExecute = False, .RedirectStandardOutput = True}).StandardOutput.ReadToEnd()
     End Function

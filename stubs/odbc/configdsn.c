@@ -1,6 +1,8 @@
 /* Stand-in for the setup entry of the "Microsoft Access Driver (*.MDB)" ODBC driver (ConfigDSN).
  * unixODBC's installer (libodbcinst, which DSN.exe calls as ODBCCP32.DLL) loads the driver's Setup
- * library and calls ConfigDSN; no Debian driver has one, so this writes the data source itself. */
+ * library and calls ConfigDSN; no Debian driver has one, so this writes the data source itself.
+ * Also a stand-in for the installer's data-source wizard (SQLCreateDataSource, DSN.exe's "Con interfaccia
+ * guidata", mapped here alone in DSN.exe.config): there is no wizard, so it creates nothing and returns FALSE. */
 #include <string.h>
 #include <strings.h>
 
@@ -28,4 +30,9 @@ BOOL ConfigDSN(void *hwnd, WORD request, const char *driver, const char *attribu
         if (!SQLWritePrivateProfileString(dsn, pair, eq + 1, "ODBC.INI")) return 0;
     }
     return 1;
+}
+
+BOOL SQLCreateDataSource(void *hwnd, const char *dsn)
+{
+    return 0;
 }
