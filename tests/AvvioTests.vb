@@ -36,7 +36,8 @@ Public Class AvvioTests
         For Each sezione As TreeNode In albero.Nodes(0).Nodes
             albero.SelectedNode = sezione
             Assert.NotEmpty(lista.Items)
-            For Each voce In lista.Items.Cast(Of ListViewItem).Where(Function(v) TypeOf v.Tag Is Type).ToList()
+            ' Prove shows its list of trials first (MagazzinoTests)
+            For Each voce In lista.Items.Cast(Of ListViewItem).Where(Function(v) TypeOf v.Tag Is Type AndAlso v.Tag IsNot GetType(FRM_Prove)).ToList()
                 voce.Selected = True
                 GetType(ListView).GetMethod("OnItemActivate", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(lista, {EventArgs.Empty})
                 Dim schermata = Assert.Single(principale.OwnedForms)

@@ -154,22 +154,28 @@ Public Class MagazzinoTests
     End Sub
 
     <Fact>
-    Public Sub ProvaVendutaAggiungeIlPagatoAlloScontrino()
-        Dim vite = Articolo("Vite", "8001")
-        BaseDati.Sql("INSERT INTO TestataSCarico (CodDocumento, DataVendita, TOTscontrino, RcodCliente) VALUES (7, '2026-12-01 00:00:00', 50, 4);" &
-                     "INSERT INTO RigheSCarico (RcodDocumento, RcodArticolo, Quantita, Totale, NumOrdine, Movimento) VALUES (7, " & vite & ", 1, 25, 1, 'Prova')")
-        Dim f As New FRM_Prove With {.COdDocumento = 7, .NumOrdine = 1}
-        f.Show()
-        Assert.Equal("Vite", C(Of TextBox)(f, "TXT_Articolo").Text)
-        Assert.Equal("Blu", C(Of TextBox)(f, "TXT_Nominativo").Text)
+    Public Sub ProveScelteDallaListaDelMenuVenduteOResePerdonoLaProva()
+        Dim vite = Articolo("Vite", "8001"), dado = Articolo("Dado", "8002")
+        BaseDati.Sql("INSERT INTO TestataSCarico (CodDocumento, DataVendita, TOTscontrino, RcodCliente) VALUES (7, '2026-12-01 00:00:00', 50, 4), (8, '2026-12-02 00:00:00', 30, 1);" &
+                     "INSERT INTO RigheSCarico (RcodDocumento, RcodArticolo, Quantita, Totale, NumOrdine, Movimento) VALUES (7, " & vite & ", 2, 25, 1, 'Prova'), (8, " & dado & ", 3, 12, 2, 'Prova')")
+        Dim righe As String() = Nothing, f As FRM_Prove = Nothing
+        Dim scelta = Function(voce As String) Sub(l As Form)
+                                                   righe = C(Of ListView)(l, "ListView1").Items.Cast(Of ListViewItem).Select(Function(r) String.Join("|", r.SubItems.Cast(Of ListViewItem.ListViewSubItem).Skip(2).Select(Function(x) x.Text))).ToArray()
+                                                   Finestre.Scegli(voce)(l)
+                                               End Sub
+        Rispondi(Sub() f = Apri(Of FRM_Prove)("Magazzino"), scelta("Vite"))
+        Assert.Equal({"Blu|01/12/2026|Vite|Prova|2|25", "Rossi|02/12/2026|Dado|Prova|3|12"}, righe)
+        Assert.Equal("Blu Vite 2 25", String.Join(" ", {"TXT_Nominativo", "TXT_Articolo", "TXT_Quantita", "TXT_Prezzo"}.Select(Function(t) C(Of TextBox)(f, t).Text)))
         C(Of ComboBox)(f, "CBB_Movimento").SelectedIndex = 1
-        Assert.Equal("25", C(Of TextBox)(f, "TXT_Pagato").Text)
         C(Of TextBox)(f, "TXT_Pagato").Text = "20"
-        Con(Sub() Premi(f, "salva"))
+        Assert.Contains("Salvataggio", Rispondi(Sub() Premi(f, "salva")).Single())
 
-        Assert.Contains("Salvataggio", Messaggi.Single())
-        Assert.Equal("Scarico", BaseDati.Sql("SELECT Movimento FROM RigheSCarico"))
-        Assert.Equal(70, Num("SELECT TOTscontrino FROM TestataSCarico"))
+        Rispondi(Sub() f = Apri(Of FRM_Prove)("Magazzino"), scelta("Dado"))
+        Assert.Equal("Rossi|02/12/2026|Dado|Prova|3|12", righe.Single())
+        C(Of ComboBox)(f, "CBB_Movimento").SelectedIndex = 2
+        Rispondi(Sub() Premi(f, "salva"))
+        ChiudiTutto()
+        Assert.Equal("Scarico 70.0,Reso da Prova 30.0", BaseDati.Sql("SELECT group_concat(Movimento || ' ' || TOTscontrino) FROM (SELECT * FROM RigheSCarico JOIN TestataSCarico ON CodDocumento = RcodDocumento ORDER BY CodDocumento)"))
     End Sub
 
     <Fact>

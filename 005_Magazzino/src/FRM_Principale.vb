@@ -43,6 +43,10 @@ Public Class FRM_Principale
     Private Sub ListView1_ItemActivate(ByVal sender As Object, ByVal e As System.EventArgs) Handles ListView1.ItemActivate
         Dim Schermata As Object = ListView1.SelectedItems(0).Tag
         Dim Programma As String
+        If Schermata Is GetType(FRM_Prove) Then
+            ApriProva()
+            Exit Sub
+        End If
         If TypeOf Schermata Is Type Then
             CType(Activator.CreateInstance(Schermata), Form).Show(Me)
             Exit Sub
@@ -53,6 +57,23 @@ Public Class FRM_Principale
             Process.Start(Programma)
         Else
             MsgBox(My.Resources._FRM_Principale.Moduloaggiornamentinontrovato, MsgBoxStyle.Exclamation, Titolo)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' A trial opens from its list: the chosen row's text is its document code, its first sub-item its NumOrdine.
+    ''' </summary>
+    Private Sub ApriProva()
+        Dim Lista As New FRM_Lista
+        Dim ObjProve As New CLS_Prova
+        ObjProve.CaricaListaProve(Lista.ListView1, Lista)
+        ObjProve.ChiudiConnessione()
+        If Lista.ShowDialog() = DialogResult.OK Then
+            With New FRM_Prove
+                .COdDocumento = Lista.Codice_Selezionato
+                .NumOrdine = Lista.Descrizione_Selezionata
+                .Show(Me)
+            End With
         End If
     End Sub
 
