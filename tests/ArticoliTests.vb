@@ -54,6 +54,46 @@ Public Class ArticoliTests
     End Sub
 
     <Fact>
+    Public Sub ImmagineAggiuntaScrittaMostrataECancellata()
+        Dim cartella = IO.Path.Combine(IO.Path.GetTempPath(), "FotoArticoli")
+        IO.Directory.CreateDirectory(cartella)
+        Using bmp As New Bitmap(800, 400)
+            bmp.Save(IO.Path.Combine(cartella, "vite.jpg"), Imaging.ImageFormat.Jpeg)
+        End Using
+        Dim f = Apri(Of FRM_Articoli)("Archivi")
+        Esegui(f, "Nuovo")
+        Ctl(Of TextBox)(f, "TXT_Descrizione").Text = "Vite"
+        Premi(f, "Salva")
+        Premi(f, "Lista", "Vite")
+        Ctl(Of TabControl)(f, "TabControl1").SelectTab("Tab_Immagini")
+        Dim barra = Ctl(Of ToolBar)(f, "TBL_Immagini")
+        Dim pulsante = Sub(tag As String, risposta As Action(Of Form)) Rispondi(Sub() Esegui(f, "TBL_Immagini_ButtonClick", barra,
+            New ToolBarButtonClickEventArgs(barra.Buttons.Cast(Of ToolBarButton).First(Function(b) Equals(b.Tag, tag)))), risposta)
+        ' The chooser gives the file as "folder\name", as on Windows.
+        pulsante("Nuovo", Sub(w)
+                              Ctl(Of TextBox)(w, "TXT_Immagine").Text = cartella & "\vite.jpg"
+                              Esegui(w, "Salva")
+                          End Sub)
+        Dim codice = Sql("SELECT CodArticolo FROM Articoli")
+        Dim percorso = IO.Path.Combine(Application.StartupPath, "ImgArt", CStr(codice))
+        Using maxi = Image.FromFile(IO.Path.Combine(percorso, "vite.jpg")), mini = Image.FromFile(IO.Path.Combine(percorso, "mini_vite.jpg"))
+            Assert.Equal({600, 300, 100, 50}, {maxi.Width, maxi.Height, mini.Width, mini.Height})
+        End Using
+        Assert.Equal("vite.jpg|mini_vite.jpg", Sql("SELECT immagineMaxi||'|'||ImmagineMini FROM ImmaginiArticoli WHERE RcodArticolo = " & codice))
+
+        Dim lista = Ctl(Of ListView)(f, "LST_Immagini"), foto = Ctl(Of PictureBox)(f, "IMG_Articolo")
+        lista.Items(0).Selected = True
+        Dim limite = Now.AddSeconds(10)
+        Do While foto.Image.Width <> 600 AndAlso Now < limite
+            Application.DoEvents()
+        Loop
+        Assert.Equal(600, foto.Image.Width)
+        pulsante("Cancella", Nothing)
+        Assert.Equal(0L, Sql("SELECT count(*) FROM ImmaginiArticoli"))
+        Assert.Equal(0, lista.Items.Count)
+    End Sub
+
+    <Fact>
     Public Sub SenzaDescrizioneNonSalva()
         Dim f = Apri(Of FRM_Articoli)("Archivi")
         Esegui(f, "Nuovo")

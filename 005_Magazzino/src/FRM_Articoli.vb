@@ -719,10 +719,11 @@ Public Class FRM_Articoli
     End Sub
 
     Private Sub SalvaImmagine(ByVal Origine As String, ByVal Destinazione As String, ByVal Larghezza As Integer)
-        Using Immagine As Image = Image.FromFile(Origine)
+        ' Read and written through System.IO, which maps the "\" paths on Mono; System.Drawing's file calls do not.
+        Using Lettura As Stream = File.OpenRead(Origine), Immagine As Image = Image.FromStream(Lettura)
             If Larghezza <= 0 Then Larghezza = Immagine.Width
-            Using Nuova As New Bitmap(Immagine, Larghezza, Math.Max(1, CInt(Immagine.Height * Larghezza / Immagine.Width)))
-                Nuova.Save(Destinazione, Immagine.RawFormat)
+            Using Nuova As New Bitmap(Immagine, Larghezza, Math.Max(1, CInt(Immagine.Height * Larghezza / Immagine.Width))), Scrittura As Stream = File.Create(Destinazione)
+                Nuova.Save(Scrittura, Immagine.RawFormat)
             End Using
         End Using
     End Sub
