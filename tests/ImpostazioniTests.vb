@@ -34,6 +34,16 @@ Public Class ImpostazioniTests
     End Sub
 
     <Fact>
+    Public Sub IlCreditoPedaneInStampaSiSalvaESiRilegge()
+        Dim f = Apri(Of FRM_Impostazioni)("Sistema")
+        Ctl(Of CheckBox)(f, "CHK_PedaneNoteStampa").Checked = True
+        Rispondi(Sub() Esegui(f, "Salva"))
+        f.Close()
+        Assert.NotEqual(0L, CLng(BaseDati.Sql("SELECT SaldoPedaneInStampa FROM Impostazioni")))
+        Assert.True(Ctl(Of CheckBox)(Apri(Of FRM_Impostazioni)("Sistema"), "CHK_PedaneNoteStampa").Checked)
+    End Sub
+
+    <Fact>
     Public Sub SicurezzaSalvaIFlagEIPermessiDellUtente()
         Dim utente As New CLS_Anagrafiche With {.Nominativo = "Mario Rossi", .Personale = True}
         utente.InserisciAnagrafica()

@@ -186,6 +186,7 @@ Public Class CLS_Impostazioni
                 dr.Item("MagazzinoScarico"))
                 DescMagazzino = dr.Item("descMag") & ""
                 PrezziConIva = dr.Item("PrezziConIva") & ""
+                SaldoPedaneInStampa = dr.Item("SaldoPedaneInStampa") & ""
                 IvaPredefinita = IIf(IsDBNull(dr.Item("IvaPredefinita")), 0, _
                 dr.Item("IvaPredefinita"))
                 LastAccess = IIf(IsDBNull(dr.Item("LastAccess")), 0, _

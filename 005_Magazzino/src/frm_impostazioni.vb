@@ -61,6 +61,7 @@ Public Class FRM_Impostazioni
             ' Controllo has already rejected an empty code.
             If TXT_CodMagazzino.Text <> "" Then .MagazzinoScarico = TXT_CodMagazzino.Text
             .PrezziConIva = CHK_PrezziConIva.Checked
+            .SaldoPedaneInStampa = CHK_PedaneNoteStampa.Checked
             ' The VAT rate is read only while the group is enabled, which follows the
             ' prices-with-VAT box. CInt rounds decimals to even, so "22,5" in an Italian culture
             ' saves 22, and text beyond the Int32 range passes Controllo but raises an overflow
