@@ -93,12 +93,12 @@ Partial Public Class FRM_Fattura
             If CHK_Pagato.Checked = True Then
                 .Pagato = True
             End If
-            ' Hidden fields are ignored even if they still hold text.
+            ' Packages and carrier are ignored while the shipping group is hidden (quotes), even if they hold text.
             If TXT_Colli.Text <> "" And TXT_Colli.Visible = True Then
                 .Colli = CDbl(TXT_Colli.Text)
             End If
 
-            If TXT_CodVettore.Text <> "" And TXT_CodVettore.Visible = True Then
+            If TXT_CodVettore.Text <> "" And GPB_Spedizione.Visible = True Then
                 .RcodVettore = CLng(TXT_CodVettore.Text)
             End If
 
