@@ -63,6 +63,28 @@ Public Class FatturaTests
     End Sub
 
     <Fact>
+    Public Sub IlVettoreDellaFatturaSiSalvaESiRivede()
+        BaseDati.Sql("INSERT INTO Anagrafiche (CodAnagrafica, Nominativo, Vettore) VALUES (2, 'Corriere Bianchi', 1)")
+        Ctl(Of ComboBox)(F, "TXT_TipoFattura").SelectedItem = "Fattura"
+        Compila("Vite")
+        Tasto(Keys.F5, Scegli("Corriere Bianchi"))
+        Tasto(Keys.F9)
+        Assert.Equal(2L, BaseDati.Sql("SELECT RcodVettore FROM Stampa"))
+        Tasto(Keys.F8)
+        Tasto(Keys.F11, Scegli("Fattura"))
+        Assert.Equal("Corriere Bianchi", Ctl(Of TextBox)(F, "TXT_Vettore").Text)
+    End Sub
+
+    <Fact>
+    Public Sub LAspettoDeiBeniSiSalvaGiaAlPrimoSalvataggio()
+        Ctl(Of ComboBox)(F, "TXT_TipoFattura").SelectedItem = "Fattura"
+        Compila("Vite")
+        Ctl(Of TextBox)(F, "TXT_AspettoEstBeni").Text = "Scatola d'acciaio"
+        Tasto(Keys.F9)
+        Assert.Equal("Scatola d'acciaio", BaseDati.Sql("SELECT AspettoEsterioreBeni FROM Stampa"))
+    End Sub
+
+    <Fact>
     Public Sub PreventivoLasciaLaGiacenza()
         Compila("Vite", "Bullone")
         Tasto(Keys.F9)

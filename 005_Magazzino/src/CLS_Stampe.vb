@@ -308,6 +308,10 @@ errorefunzioneagen:
             strsql = strsql & ",RcodPagamento"
             aggregaF = aggregaF & "," & RcodPagamento & ""
         End If
+        If AspettoEsterioreBeni <> "" Then
+            strsql = strsql & ",AspettoEsterioreBeni"
+            aggregaF = aggregaF & ",?"
+        End If
         If TrasportoAmezzo <> "" Then
             TrasportoAmezzo = Replace(TrasportoAmezzo, "'", "''")
             strsql = strsql & ",TrasportoAmezzo"
@@ -373,6 +377,7 @@ errorefunzioneagen:
 
 
         Dim MSCmd As New OleDb.OleDbCommand(Modulo1.strsql, myconnection)
+        If AspettoEsterioreBeni <> "" Then MSCmd.Parameters.Add("", OleDb.OleDbType.VarChar).Value = AspettoEsterioreBeni
         MSCmd.ExecuteNonQuery()
 
         ' @@IDENTITY returns the last autonumber created on this connection. It must run on the
