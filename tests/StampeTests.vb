@@ -56,6 +56,16 @@ Public Class StampeTests
     End Sub
 
     <Fact>
+    Public Sub LAnteprimaHaIlTitoloEIlSuoXmlEBenFormato()
+        Dim f = Apri(Of FRM_Stampe)("Contabilita")
+        Ctl(Of ComboBox)(f, "CBB_Stampe").Text = "Riepilogo Forniture"
+        Dim xml = Path.Combine(Path.GetTempPath, "RiepilogoForniture.xml")
+        IO.File.Delete(xml)
+        Rispondi(Sub() Esegui(f, "Stampa"), Sub(w) Esegui(w, "EsportaXml", xml))
+        Assert.Equal(2, XDocument.Load(xml).Root.Elements("Stampe").Count)
+    End Sub
+
+    <Fact>
     Public Sub LaFatturaSalvataSiStampaConTestataRigheEAzienda()
         Dim cartella = Path.Combine(Application.StartupPath, "Stampe")
         Directory.CreateDirectory(cartella)

@@ -106,6 +106,7 @@ Public Class FRM_Stampe
         Dim cstApp As New CLS_Stampe
         Dim FRM_Lista1 As New FRM_Lista
         Dim FRM_Stampa1 As New FRM_StampaListView
+        FRM_Stampa1.Titolo = Me.Text
         If CHK_Grafico.Checked = True Then
             ' Disabling CHK_Grafico on selection does not uncheck it, so this branch runs if the
             ' box was already checked. Val turns an empty hidden code into 0.
@@ -129,6 +130,7 @@ Public Class FRM_Stampe
         Dim sqlDiretta As String
             Dim FRM_Lista1 As New FRM_Lista
             Dim FRM_Stampa1 As New FRM_StampaListView
+            FRM_Stampa1.Titolo = Me.Text
             With cstApp
                 ' Only checked boxes set a flag. Unchecked ones leave the property at whatever
                 ' value the class already holds.
@@ -203,6 +205,7 @@ Public Class FRM_Stampe
         Dim cstApp As New CLS_RiepilogoStampe(True)
         Dim FRM_Lista1 As New FRM_Lista
         Dim FRM_Stampa1 As New FRM_StampaListView
+        FRM_Stampa1.Titolo = Me.Text
         Dim sqlsemplice As String
         Dim sqlForniture As String
         If CHK_Grafico.Checked = True Then
@@ -244,6 +247,7 @@ Public Class FRM_Stampe
             StampaAccess("ListaArticoliVenduti.PDF", sql, "RPT_ListaArticoliVenduti")
         Else
             Dim FRM_Stampa1 As New FRM_StampaListView
+            FRM_Stampa1.Titolo = Me.Text
             FRM_Stampa1.Listview1 = FRM_Lista1.ListView1
 
 
