@@ -4,8 +4,8 @@ Imports System.Reflection
 Imports Magazzino
 Imports Xunit
 
-''' <summary>The shared dialogs the screens open: the print preview of a list, the article picker, a list
-''' sorted by the clicked column, the image chooser.</summary>
+''' <summary>The shared dialogs the screens open: the print preview of a list and its header, the article picker,
+''' the filters of a list, a list sorted by the clicked column, the image chooser.</summary>
 Public Class DialoghiTests
     Implements IDisposable
 
@@ -39,6 +39,53 @@ Public Class DialoghiTests
         Assert.Equal(120, righe)
         Assert.Equal(f.Text, titolo)
         Assert.Equal(3, pagine)
+    End Sub
+
+    <Fact>
+    Public Sub LIntestazioneScrittaPerInteroSiVedeNellAnteprima()
+        Dim f = Apri(Of FRM_ListaPedane)("Archivi")
+        Dim disegnata = ""
+        Rispondi(Sub() Esegui(f, "Stampa"),
+                 Sub(w)
+                     Dim titolo = Ctl(Of TextBox)(w, "tbHeader"), anteprima = Ctl(Of PrintPreviewControl)(w, "PrintPreviewControl1")
+                     AddHandler anteprima.Document.PrintPage, Sub() disegnata = titolo.Text
+                     titolo.Clear()
+                     titolo.Focus()
+                     ' a key reaches the box only while it holds the focus
+                     For Each c In "Pedane in magazzino"
+                         If titolo.Focused Then titolo.AppendText(c)
+                         Application.DoEvents()
+                     Next
+                     anteprima.Focus()
+                     Application.DoEvents()
+                 End Sub)
+        Assert.Equal("Pedane in magazzino", disegnata)
+    End Sub
+
+    <Fact>
+    Public Sub IFiltriDellaListaTengonoLeAnagraficheNeiValoriScritti()
+        BaseDati.Sql("INSERT INTO Anagrafiche (Nominativo, Telefono, Citta) VALUES ('Bianchi', '15000', 'Roma'), ('Rossi', '25000', 'Roma'), ('Verdi', '60000', 'Milano')")
+        Dim f = Apri(Of FRM_Anagrafica)("Archivi")
+        ' each filter on a new list: the column, then the menu boxes filled in; Enter in the last one, as Mono raises it (KeyUp alone)
+        Dim Filtra = Function(colonna As Integer, caselle As String(), valori As String()) As String
+                         Dim tenute = ""
+                         Rispondi(Sub() Esegui(f, "ListaAnagrafiche"),
+                                  Sub(w)
+                                      CType(w, FRM_Lista).Colonna = colonna
+                                      Dim casella As ToolStripTextBox = Nothing
+                                      For i = 0 To caselle.Length - 1
+                                          casella = CType(w.GetType.GetProperty(caselle(i), BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(w), ToolStripTextBox)
+                                          casella.Text = valori(i)
+                                      Next
+                                      Esegui(casella.TextBox, "OnKeyUp", New KeyEventArgs(Keys.Enter))
+                                      tenute = String.Join(",", Ctl(Of ListView)(w, "ListView1").Items.Cast(Of ListViewItem).Select(Function(r) r.SubItems(1).Text))
+                                  End Sub)
+                         Return tenute
+                     End Function
+        Assert.Equal("Bianchi,Rossi", Filtra(3, {"TOOL_Da", "TOOL_A"}, {"10000", "30000"}))
+        Assert.Equal("Rossi,Verdi", Filtra(3, {"ToolMaggioreDi"}, {"20000"}))
+        Assert.Equal("Bianchi,Rossi", Filtra(3, {"Tool_MinoreDi"}, {"30000"}))
+        Assert.Equal("Bianchi,Rossi", Filtra(4, {"TOOL_ugualeA"}, {"Roma"}))
     End Sub
 
     <Fact>

@@ -209,9 +209,10 @@ Public Class FRM_Lista
     End Sub
 
     ''' <summary>
-    ''' Enter in either range box applies the range filter with both values.
+    ''' Enter in either range box applies the range filter with both values. The five menu boxes take
+    ''' Enter on KeyUp: in a context menu Mono raises no KeyDown for it, Windows raises both.
     ''' </summary>
-    Private Sub TOOL_Tra_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TOOL_Da.KeyDown
+    Private Sub TOOL_Tra_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TOOL_Da.KeyUp
 
         If e.KeyCode = Keys.Enter Then
             VisualizzaRecordCercati(Colonna, TOOL_Da.Text, TOOL_A.Text, TipoRicerca.Tra)
@@ -231,8 +232,8 @@ RiselezionaValore:
         For I90 As Integer = 0 To ListView1.Items.Count - 1
             Select Case Tiporicerca
                 Case TipoRicerca.Tra
-                    If valoreA > ListView1.Items.Item(I90).SubItems(NumCol).Text And _
-                    valoreB < ListView1.Items.Item(I90).SubItems(NumCol).Text Then
+                    If ListView1.Items.Item(I90).SubItems(NumCol).Text < valoreA Or _
+                    ListView1.Items.Item(I90).SubItems(NumCol).Text > valoreB Then
                         ListView1.Items.Item(I90).Remove()
                         GoTo RiselezionaValore
                     End If
@@ -260,28 +261,28 @@ RiselezionaValore:
 
     End Sub
 
-    Private Sub Tool_MinoreDi_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Tool_MinoreDi.KeyDown
+    Private Sub Tool_MinoreDi_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Tool_MinoreDi.KeyUp
         If e.KeyCode = Keys.Enter Then
             VisualizzaRecordCercati(Colonna, Tool_MinoreDi.Text, "", TipoRicerca.Minore)
         End If
 
     End Sub
 
-    Private Sub ToolMaggioreDi_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles ToolMaggioreDi.KeyDown
+    Private Sub ToolMaggioreDi_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles ToolMaggioreDi.KeyUp
         If e.KeyCode = Keys.Enter Then
             VisualizzaRecordCercati(Colonna, ToolMaggioreDi.Text, "", TipoRicerca.Maggiore)
         End If
 
     End Sub
 
-    Private Sub TOOL_ugualeA_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TOOL_ugualeA.KeyDown
+    Private Sub TOOL_ugualeA_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TOOL_ugualeA.KeyUp
         If e.KeyCode = Keys.Enter Then
             VisualizzaRecordCercati(Colonna, TOOL_ugualeA.Text, "", TipoRicerca.Uguale)
         End If
 
     End Sub
 
-    Private Sub TOOL_A_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TOOL_A.KeyDown
+    Private Sub TOOL_A_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TOOL_A.KeyUp
         If e.KeyCode = Keys.Enter Then
             VisualizzaRecordCercati(Colonna, TOOL_Da.Text, TOOL_A.Text, TipoRicerca.Tra)
         End If

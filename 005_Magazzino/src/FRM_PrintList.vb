@@ -67,7 +67,8 @@ Public Class FRM_PrintList
         Next
     End Sub
 
-    Private Sub tbHeader_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles tbHeader.TextChanged
+    ' Refreshed when the box is left, not at each key: the refresh takes the focus from the box.
+    Private Sub tbHeader_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles tbHeader.Leave
         If Visible Then PrintPreviewControl1.InvalidatePreview()
     End Sub
 
@@ -75,7 +76,7 @@ Public Class FRM_PrintList
         Select Case e.Button.Tag
             Case "stampa"
                 Try
-                    PrintDocument1.Print()
+                    StampaDocumento(PrintDocument1)
                 Catch ex As Exception
                     MsgBox(ex.Message)
                 End Try

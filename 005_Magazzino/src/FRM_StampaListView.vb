@@ -327,7 +327,7 @@ Public Class FRM_StampaListView
         Select Case e.Button.Tag.ToString
             Case "stampa"
 
-                Me.PrintDocument1.Print()
+                StampaDocumento(Me.PrintDocument1)
 
             Case "esci"
                 Me.Close()

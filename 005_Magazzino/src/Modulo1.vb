@@ -36,6 +36,14 @@ Module Modulo1
     Public Const vbKeyUp As Integer = Keys.Up
     Public Const vbKeyDown As Integer = Keys.Down
     ''' <summary>
+    ''' Prints a document that a preview control also shows. Mono's preview leaves its own controller on
+    ''' the document, which keeps the pages from the printer unless a standard one is set first.
+    ''' </summary>
+    Public Sub StampaDocumento(ByVal documento As Printing.PrintDocument)
+        documento.PrintController = New Printing.StandardPrintController
+        documento.Print()
+    End Sub
+    ''' <summary>
     ''' Returns the first line of Impostazioni.inf in the startup folder. A missing file throws, and
     ''' an empty file returns Nothing.
     ''' </summary>
