@@ -759,7 +759,8 @@ Public Class FRM_Carico
     End Sub
 
     ''' <summary>
-    ''' The stored line is deleted by its key before the grid removes the row.
+    ''' The stored line is deleted by its key before the grid removes the row; the totals are
+    ''' refreshed once the grid has removed it.
     ''' </summary>
     Private Sub DataGridView1_UserDeletingRow(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowCancelEventArgs) Handles DataGridView1.UserDeletingRow
         Dim Objst As New CLS_CaricoRighe
@@ -769,7 +770,7 @@ Public Class FRM_Carico
         Objst.EliminaRigaStampa(DataGridView1.Rows(Riga).Cells("DG_CodRIgaDOcumento").Value)
         Objst.ChiudiConnessione()
         Objst = Nothing
-        AggiornaImponibile()
+        Me.BeginInvoke(New MethodInvoker(AddressOf AggiornaImponibile))
     End Sub
     ''' <summary>
     ''' Rows whose column 2 value starts with "*" are skipped. A row with a Nothing value throws on
