@@ -128,6 +128,27 @@ Public Class MagazzinoTests
     End Sub
 
     <Fact>
+    Public Sub RigaDiCaricoCancellataColTastoCancLasciaIlDatabaseEITotali()
+        Articolo("Vite", "8001")
+        Articolo("Dado", "8002")
+        BaseDati.Sql("UPDATE Articoli SET Listino1 = 3 WHERE Descrizione = 'Vite'")
+        Dim f = Apri(Of FRM_Carico)("Magazzino")
+        C(Of TextBox)(f, "TXT_CodMagazzino").Text = "1"
+        Premi(f, "Salva")
+        Invoca(f, "CercaArtDaCodiceBarre", 0, "8001")
+        Invoca(f, "CercaArtDaCodiceBarre", 1, "8002")
+        Dim g = C(Of DataGridView)(f, "DataGridView1")
+        g.ClearSelection()
+        g.Rows(0).Selected = True
+        ' the Delete key reaches the grid as a key-down message, as from the keyboard
+        Esegui(g, "WndProc", Message.Create(g.Handle, &H100, New IntPtr(Keys.Delete), IntPtr.Zero))
+        Application.DoEvents()
+        Assert.Equal("Dado", BaseDati.Sql("SELECT group_concat(Descrizione) FROM RigheCarico"))
+        Assert.Equal("0,00", C(Of TextBox)(f, "TXT_ImponibileCarico").Text)
+        ChiudiTutto()
+    End Sub
+
+    <Fact>
     Public Sub ListaCaricoFiltraRiapreECancella()
         For Each fornitore In {1, 2}
             Dim c As New CLS_Carico With {.RcodFornitore = fornitore, .RcodMagazzino = 1, .NumDocumento = 100 + fornitore, .DataCarico = "0" & fornitore & "/12/2026", .TipoDocumento = "Fattura Acquisto"}

@@ -366,6 +366,7 @@ Public Class FRM_Carico
         TXT_DataCarico.Text = Date.Today
         ' DT_Tipologie must be loaded before any row maps a tipologia description to its code.
         caricaDTtipologie()
+        AddHandler DataGridView1.KeyDown, AddressOf CancellaRigheSelezionate
 
 
     End Sub

@@ -219,6 +219,7 @@ Public Class FRM_Sondaggi
             Traduci()
         End If
         SettaToolbar(True, False, True, False, True, False)
+        AddHandler DataGridView1.KeyDown, AddressOf CancellaRigheSelezionate
     End Sub
     Private Sub Traduci()
         LBL_Descrizione.Text = My.Resources._FRM_Sondaggi.COL_DescOpzione

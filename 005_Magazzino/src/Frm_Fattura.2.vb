@@ -350,6 +350,7 @@ Partial Public Class FRM_Fattura
             DG_Descrizione.Width = 220
         End If
         caricaDTtipologie()
+        AddHandler DataGridView1.KeyDown, AddressOf CancellaRigheSelezionate
     End Sub
 #End Region
 #Region "Funzioni"

@@ -190,6 +190,20 @@ Module Modulo1
         Return strNumreverse
 
     End Function
+    ''' <summary>
+    ''' Joined to a grid's KeyDown. Mono's DataGridView removes the selected rows on the Delete key
+    ''' without raising UserDeletingRow, which .NET raises for each row before it removes it: under
+    ''' Mono this does the same, row by row, so the grid finds none left to remove.
+    ''' </summary>
+    Public Sub CancellaRigheSelezionate(ByVal sender As Object, ByVal e As KeyEventArgs)
+        Dim Griglia As DataGridView = sender
+        If e.KeyCode <> Keys.Delete Or Not Griglia.AllowUserToDeleteRows Or Type.GetType("Mono.Runtime") Is Nothing Then Exit Sub
+        For Each Riga As DataGridViewRow In Griglia.SelectedRows
+            If Riga.IsNewRow Then Continue For
+            GetType(DataGridView).GetMethod("OnUserDeletingRow", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Griglia, {New DataGridViewRowCancelEventArgs(Riga)})
+            Griglia.Rows.Remove(Riga)
+        Next
+    End Sub
 
     ''' <summary>
     ''' Reads through the shared conn, so it must run while Connect's connection is open, and it
