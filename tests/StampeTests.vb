@@ -3,7 +3,7 @@ Imports Magazzino
 Imports Xunit
 
 ''' <summary>Contabilita > Stampe (reports through the Access host, list previews, the sales chart) and the
-''' document print of FRM_Fattura through FRM_StampaRD, on a database with sales, loads and credits.</summary>
+''' document print of FRM_Fattura through FRM_StampaRD (FRM_Report in English), on a database with sales, loads and credits.</summary>
 Public Class StampeTests
     Implements IDisposable
 
@@ -80,5 +80,35 @@ Public Class StampeTests
         Assert.Equal("Cliente Verdi", fonti("DS").Rows(0)("Nominativo"))
         Assert.Equal({"Vite", "Dado"}, fonti("DSrighe").Rows.Cast(Of DataRow).Select(Function(r) CStr(r("Descrizione"))))
         Assert.Equal("Azienda", fonti("DSAzienda").Rows(0)("RagioneSociale"))
+    End Sub
+
+    <Fact>
+    Public Sub InIngleseLaFatturaSalvataSiStampaNelModelloIngleseCompilato()
+        BaseDati.Sql("UPDATE RigheDocumento SET Importo = Quantita * Prezzo")
+        Dim cultura = GetType(FRM_Fattura).Assembly.GetType("Magazzino.Modulo1").GetProperty("nameCult")
+        Dim prima = cultura.GetValue(Nothing)
+        cultura.SetValue(Nothing, "en-US") ' CultureInfo.CurrentCulture.ToString() under LANG=en_US.UTF-8
+        Try
+            Dim f = Apri(Of FRM_Fattura)("Magazzino")
+            Rispondi(Sub() Esegui(f, "Lista_Stampe"), Scegli("Cliente Verdi"))
+            Dim pagina As String = Nothing, aperta = True
+            Rispondi(Sub() Esegui(f, "Stampa"),
+                     Sub(w)
+                         pagina = IO.File.ReadAllText(New DirectoryInfo(Path.GetTempPath()).GetFiles("*.tmp.htm").OrderBy(Function(x) x.LastWriteTimeUtc).Last.FullName)
+                         Dim barra = Ctl(Of ToolBar)(w, "ToolBar1")
+                         Esegui(w, "ToolBar1_ButtonClick", barra, New ToolBarButtonClickEventArgs(barra.Buttons.Cast(Of ToolBarButton).First(Function(b) "Esc".Equals(b.Tag))))
+                         aperta = w.Visible
+                     End Sub)
+            Assert.False(aperta)
+            Assert.Contains("Nominativo: Cliente Verdi", pagina)
+            Assert.Contains("<td>Vite</td><td></td><td>10</td><td>1.50</td>", pagina)
+            Assert.Contains("<td bgcolor='#E4E4E4' >Dado</td>", pagina)
+            Assert.Contains("<td align=""right"">17.00</td>", pagina)
+            Assert.Contains("<b>17</b>", pagina)
+            Assert.Equal({"FRM_Principale", "FRM_Fattura"}, Application.OpenForms.Cast(Of Form).Select(Function(x) x.GetType.Name))
+        Finally
+            cultura.SetValue(Nothing, prima)
+            Threading.Thread.CurrentThread.CurrentUICulture = New Globalization.CultureInfo("it-IT")
+        End Try
     End Sub
 End Class

@@ -57,7 +57,7 @@ Public Class FRM_Report
     Private Function FormattaDueDecimali(ByVal Valore As Object) As String
         If IsDBNull(Valore) = True Then Return ""
         If Valore = 0 Then Return ""
-        If Valore = "" Then Return ""
+        If Valore & "" = "" Then Return ""
 
         Dim ValoreDouble As Double
 
@@ -382,7 +382,11 @@ Public Class FRM_Report
 
 
         WB.Navigate(strFileStampa)
-        WB.ShowPrintPreviewDialog()
+        ' Mono's WebBrowser has no print preview (NotImplementedException): there the form opens without it.
+        Try
+            WB.ShowPrintPreviewDialog()
+        Catch ex As NotImplementedException
+        End Try
 
 
     End Sub
@@ -465,11 +469,11 @@ Public Class FRM_Report
     End Function
 
     Private Sub Traduci()
-        Me.TOOL_Salva.Text = My.Resources._FRM_Repot.Salva
-        Me.TOOL_Stampa.Text = My.Resources._FRM_Repot.Stampa
-        Me.TOOL_Anteprima.Text = My.Resources._FRM_Repot.Anteprima
-        Me.TOOL_ImpostaPagina.Text = My.Resources._FRM_Repot.ImpostaPagina
-        Me.TOOL_Esc.Text = My.Resources._FRM_Repot.Esc
+        Me.ToolBarButton3.Text = My.Resources._FRM_Repot.Salva
+        Me.ToolBarButton6.Text = My.Resources._FRM_Repot.Stampa
+        Me.ToolBarButton1.Text = My.Resources._FRM_Repot.Anteprima
+        Me.ToolBarButton2.Text = My.Resources._FRM_Repot.ImpostaPagina
+        Me.ToolBarButton11.Text = My.Resources._FRM_Repot.Esc
     End Sub
 
 End Class
