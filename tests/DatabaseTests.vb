@@ -118,8 +118,9 @@ Public Class DatabaseTests
         Dim cliente = (New CLS_Anagrafiche With {.Nominativo = "Cliente Verdi", .Cliente = True}).InserisciAnagrafica()
         Call (New CLS_Stampe With {.RcodCliente = cliente, .tipoStampa = "Fattura", .Data = "15/12/2026"}).InserisciFattura()
 
-        Dim svuota As New SvuotaDB.Form1
-        svuota.Show()
+        Using svuota As New SvuotaDB.Form1
+            svuota.Show()
+        End Using
 
         For Each t In {"Articoli", "Giacenze", "Anagrafiche", "Stampa", "Tipo_Documento"}
             Assert.Equal(0L, CLng(Sql("SELECT count(*) FROM " & t)))
