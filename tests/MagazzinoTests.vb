@@ -297,6 +297,26 @@ Public Class MagazzinoTests
     End Sub
 
     <Fact>
+    Public Sub LaStampaDopoLAnteprimaRicominciaDallaPrimaRiga()
+        BaseDati.Sql("WITH RECURSIVE n(i) AS (SELECT 1 UNION ALL SELECT i + 1 FROM n WHERE i < 60) INSERT INTO Articoli (CodArticolo, Descrizione, RcodMagazzino) SELECT i, 'Articolo ' || i, 1 FROM n;" &
+                     "INSERT INTO Giacenze (RcodArticolo, RcodMagazzino, Giacenza) SELECT CodArticolo, 1, 1 FROM Articoli")
+        Dim f As New FRM_Giacenze, pagine = 0
+        f.Show()
+        ' the preview has rendered the 60 rows on two pages; the print renders them again from the first
+        Con(Sub() Premi(f, "Stampa"), Sub(s)
+                                          For i = 1 To 100 ' the preview renders its pages when painted
+                                              Application.DoEvents()
+                                              Threading.Thread.Sleep(10)
+                                          Next
+                                          AddHandler CType(s.GetType().GetProperty("PrintDocument1", Privato).GetValue(s), Printing.PrintDocument).PrintPage, Sub() pagine += 1
+                                          Premi(s, "stampa")
+                                          s.Close()
+                                      End Sub)
+        f.Close()
+        Assert.Equal(2, pagine)
+    End Sub
+
+    <Fact>
     Public Sub TrasferimentoSpostaLaQuantitaTraMagazzini()
         Dim vite = Articolo("Vite", "8001")
         BaseDati.Sql("UPDATE Giacenze SET Giacenza=10 WHERE RcodMagazzino=1")

@@ -45,6 +45,13 @@ Public Class FRM_StampaListView
 
 
 
+    ' Each run of the document (the preview's, then the printer's) begins from the first row and page.
+    Private Sub PrintDocument1_BeginPrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles PrintDocument1.BeginPrint
+        RigaArrivato = 0
+        RighePerPagina = 0
+        PagineStampate = 0
+    End Sub
+
     ' Disegna il documento e lo stampa
     Private Sub PrintDocument1_PrintPage(ByVal sender As Object, _
         ByVal e As System.Drawing.Printing.PrintPageEventArgs) _
@@ -150,7 +157,7 @@ Public Class FRM_StampaListView
 
             ' After 56 rows the page closes. The next row index goes into RigaArrivato, and
             ' HasMorePages makes PrintPage fire again, resuming from that row. PagineStampate and
-            ' RighePerPagina keep their values between calls for the same reason.
+            ' RighePerPagina keep their values between calls for the same reason; BeginPrint resets them.
             If RighePerPagina >= 56 Then
                 RighePerPagina = 0
                 PagineStampate += 1
