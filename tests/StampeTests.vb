@@ -56,6 +56,21 @@ Public Class StampeTests
     End Sub
 
     <Fact>
+    Public Sub LaProvaResaSiVedeNelleVenditeDiretteSoloConLaSuaCasella()
+        BaseDati.Sql("UPDATE RigheSCarico SET Movimento = 'Reso da Prova' WHERE RcodDocumento = 2") ' as Prove writes a returned trial
+        Dim f = Apri(Of FRM_Stampe)("Contabilita")
+        Ctl(Of ComboBox)(f, "CBB_Stampe").Text = "Riepilogo Vendita Prodotti Vendita Diretta"
+        Dim Articoli = Function()
+                           Dim righe As String() = Nothing
+                           Rispondi(Sub() Esegui(f, "Stampa"), Sub(w) righe = CType(w, FRM_StampaListView).Listview1.Items.Cast(Of ListViewItem).Select(Function(r) r.Text).ToArray())
+                           Return righe
+                       End Function
+        Assert.Equal({"Vite", "Dado"}, Articoli())
+        Ctl(Of CheckBox)(f, "CHK_ProvaResa").Checked = False
+        Assert.Equal({"Vite"}, Articoli())
+    End Sub
+
+    <Fact>
     Public Sub LAnteprimaHaIlTitoloEIlSuoXmlEBenFormato()
         Dim f = Apri(Of FRM_Stampe)("Contabilita")
         Ctl(Of ComboBox)(f, "CBB_Stampe").Text = "Riepilogo Forniture"
