@@ -111,7 +111,10 @@ Public Class StampeTests
                      Sub(w)
                          pagina = IO.File.ReadAllText(New DirectoryInfo(Path.GetTempPath()).GetFiles("*.tmp.htm").OrderBy(Function(x) x.LastWriteTimeUtc).Last.FullName)
                          Dim barra = Ctl(Of ToolBar)(w, "ToolBar1")
-                         Esegui(w, "ToolBar1_ButtonClick", barra, New ToolBarButtonClickEventArgs(barra.Buttons.Cast(Of ToolBarButton).First(Function(b) "Esc".Equals(b.Tag))))
+                         ' Mono's WebBrowser has none of the first four dialogs: the report stays open and Esc closes it
+                         For Each pulsante In {"Anteprima", "Stampa", "ImpostaPagina", "Salva", "Esc"}
+                             Esegui(w, "ToolBar1_ButtonClick", barra, New ToolBarButtonClickEventArgs(barra.Buttons.Cast(Of ToolBarButton).First(Function(b) pulsante.Equals(b.Tag))))
+                         Next
                          aperta = w.Visible
                      End Sub)
             Assert.False(aperta)

@@ -399,17 +399,21 @@ Public Class FRM_Report
         Dim tagbutton As Object
         tagbutton = e.Button.Tag
 
-        If tagbutton = "Salva" Then
-            Me.WB.ShowSaveAsDialog()
-        ElseIf tagbutton = "Stampa" Then
-            Me.WB.Print()
-        ElseIf tagbutton = "Anteprima" Then
-            Me.WB.ShowPrintPreviewDialog()
-        ElseIf tagbutton = "ImpostaPagina" Then
-            Me.WB.ShowPageSetupDialog()
-        ElseIf tagbutton = "Esc" Then
-            Me.Close()
-        End If
+        ' Mono's WebBrowser implements none of these four dialogs (NotImplementedException): there the button does nothing.
+        Try
+            If tagbutton = "Salva" Then
+                Me.WB.ShowSaveAsDialog()
+            ElseIf tagbutton = "Stampa" Then
+                Me.WB.Print()
+            ElseIf tagbutton = "Anteprima" Then
+                Me.WB.ShowPrintPreviewDialog()
+            ElseIf tagbutton = "ImpostaPagina" Then
+                Me.WB.ShowPageSetupDialog()
+            ElseIf tagbutton = "Esc" Then
+                Me.Close()
+            End If
+        Catch ex As NotImplementedException
+        End Try
     End Sub
     ''' <summary>
     ''' Replaces label placeholders with resource strings. Order matters because Replace matches
