@@ -38,8 +38,24 @@ Module Modulo1
     ''' <summary>
     ''' Prints a document that a preview control also shows. Mono's preview leaves its own controller on
     ''' the document, which keeps the pages from the printer unless a standard one is set first.
+    ''' Mono's printer Graphics places text in points on a page measured in hundredths of an inch and
+    ''' drops text drawn into rectangles, so there the pages are rendered as the preview renders them
+    ''' and printed as page images.
     ''' </summary>
     Public Sub StampaDocumento(ByVal documento As Printing.PrintDocument)
+        If Type.GetType("Mono.Runtime") IsNot Nothing Then
+            Dim Anteprima As New Printing.PreviewPrintController
+            documento.PrintController = Anteprima
+            documento.Print()
+            Dim Pagine() As Printing.PreviewPageInfo = Anteprima.GetPreviewPageInfo()
+            Dim Pagina As Integer = 0
+            documento = New Printing.PrintDocument With {.DocumentName = documento.DocumentName, .PrinterSettings = documento.PrinterSettings, .DefaultPageSettings = documento.DefaultPageSettings}
+            AddHandler documento.PrintPage, Sub(sender As Object, e As Printing.PrintPageEventArgs)
+                                                e.Graphics.DrawImage(Pagine(Pagina).Image, e.PageBounds)
+                                                Pagina += 1
+                                                e.HasMorePages = Pagina < Pagine.Length
+                                            End Sub
+        End If
         documento.PrintController = New Printing.StandardPrintController
         documento.Print()
     End Sub
