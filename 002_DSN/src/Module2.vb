@@ -31,10 +31,10 @@ Module Module2
 
 
     Private Declare Function SQLConfigDataSource Lib "ODBCCP32.DLL" _
-    (ByVal hwndParent As Long, _
-      ByVal fRequest As Long, _
+    (ByVal hwndParent As Integer, _
+      ByVal fRequest As Integer, _
       ByVal lpszDriver As String, _
-      ByVal lpszAttributes As String) As Long
+      ByVal lpszAttributes As String) As Integer
 
 
     Public Function Build_SystemDSN(ByVal DSN_NAME As String, ByVal Db_Path As String)
@@ -48,11 +48,11 @@ Module Module2
         ' meets an empty one.
         strAttributes = "DSN=" & DSN_NAME & vbNullChar
 
-        strAttributes = strAttributes & " DBQ=" & Db_Path & vbNullChar
+        strAttributes = strAttributes & "DBQ=" & Db_Path & vbNullChar
 
 
         ' A parent window handle of 0 means no driver dialog is shown.
-        lngReturn = SQLConfigDataSource(0, ODBC_ADD_SYS_DSN, strDriver, "DSN=MyExample Uid=Admin pwd=u DBQ=C:\Programmi\Microsoft Visual Studio\VB98\example.mdb")
+        lngReturn = SQLConfigDataSource(0, ODBC_ADD_SYS_DSN, strDriver, strAttributes)
 
         ' The call returns 1 on success; anything else is only reported to the user.
         If lngReturn <> 1 Then
@@ -72,9 +72,9 @@ Module Module2
 
         strAttributes = strAttributes & "Uid=Admin" & vbNullChar & "pwd=" & vbNullChar
 
-        strAttributes = strAttributes & "DBQ=" & System.Windows.Forms.Application.StartupPath & "\example.mdb & Chr(0)"
+        strAttributes = strAttributes & "DBQ=" & System.Windows.Forms.Application.StartupPath & "\example.mdb" & vbNullChar
 
-        lngReturn = SQLConfigDataSource(0, ODBC_REMOVE_SYS_DSN, strDriver, "DSN=My Example Uid=Admin pwd= DBQ=C:\Programmi\Microsoft Visual Studio\VB98\example.mdb ")
+        lngReturn = SQLConfigDataSource(0, ODBC_REMOVE_SYS_DSN, strDriver, strAttributes)
 
         If lngReturn <> 1 Then
             MsgBox("DSN Creation Failed")
