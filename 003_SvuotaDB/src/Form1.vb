@@ -80,7 +80,7 @@ Public Class Form1
                     cmd.ExecuteNonQuery()
                     Application.DoEvents()
                 Catch ex As Exception
-
+                    If contapass = dt.Rows.Count - 1 And dt.Rows(i).Item(3) <> "VIEW" Then MsgBox("errore nella cancellazione della tabella " & tabella & ": " & ex.Message)
                 End Try
             Next
             ProgressBar1.Value = ProgressBar1.Value + 1
