@@ -7,10 +7,13 @@ Module Modulo1
     Sub New()
         Dim dbq As String
         Try
-            Dim RegKey As RegistryKey
-            RegKey = Registry.LocalMachine.OpenSubKey("Software\oledb\oledb.ini\Magazzino1")
-            dbq = RegKey.GetValue("dbq")
+            Using RegKey As RegistryKey = Registry.LocalMachine.OpenSubKey("Software\oledb\oledb.ini\Magazzino1")
+                If RegKey Is Nothing Then Throw New InvalidOperationException("Chiave di registro Magazzino1 non trovata.")
+                dbq = RegKey.GetValue("dbq")
+                If dbq Is Nothing Then Throw New InvalidOperationException("Valore dbq non trovato nel registro.")
+            End Using
         Catch ex As Exception
+            System.Diagnostics.Trace.TraceError("Lettura percorso database dal registro non riuscita: " & ex.ToString())
         End Try
         strConn = Get_ConnectionString(dbq, passdb)
     End Sub
