@@ -64,7 +64,7 @@ Public Class CLS_Anagrafiche
             RestituisciProgressivoAnagrafica = 0
         Else
             With MyData
-                RestituisciProgressivoAnagrafica = !Progressivo
+                RestituisciProgressivoAnagrafica = IIf(IsDBNull(!Progressivo), 1, !Progressivo)
                 .Close()
             End With
             If Err.Number <> 0 Then Err.Raise(Err.Number, "cMagazino.listaarticoli", Err.Description)
@@ -91,6 +91,7 @@ Public Class CLS_Anagrafiche
         Else
             VerificaPassword = False
         End If
+        MyData.Close()
     End Function
     Public Sub CercaAnagrafica(ByVal NomeCampo As String, Optional ByVal ValoreStringa As String = "", Optional ByVal ValoerNum As Long = 0, Optional ByVal CodCliente As Long = 0)
         Dim MyCommand As OleDbCommand
@@ -170,6 +171,8 @@ Public Class CLS_Anagrafiche
                 .Close()
             End With
 
+        Else
+            MyData.Close()
         End If
         If Err.Number <> 0 Then Err.Raise(Err.Number, "cMagazino.listaarticoli", Err.Description)
 
@@ -305,9 +308,9 @@ Public Class CLS_Anagrafiche
     End Sub
     Public Function InserisciAnagrafica() As Long
 
-        Nominativo = Replace(Nominativo, "'", "''")
+        Dim NominativoSql As String = Replace(Nominativo, "'", "''")
         Dim Campi As String = "Nominativo"
-        Dim valori As String = "'" & Nominativo & "'"
+        Dim valori As String = "'" & NominativoSql & "'"
         If COd_Documento <> "" Then
             Campi = Campi & ",RCod_Documento"
             valori = valori & ",'" & Replace(COd_Documento, "'", "''") & "'"
@@ -317,14 +320,12 @@ Public Class CLS_Anagrafiche
             valori = valori & ",'" & Replace(codice_documento, "'", "''") & "'"
         End If
         If Indirizzo <> "" Then
-            Indirizzo = Replace(Indirizzo, "'", "''")
             Campi = Campi & ",Indirizzo"
-            valori = valori & ",'" & Indirizzo & "'"
+            valori = valori & ",'" & Replace(Indirizzo, "'", "''") & "'"
         End If
         If RigaNominativo <> "" Then
-            RigaNominativo = Replace(RigaNominativo, "'", "''")
             Campi = Campi & ",RigaNominativo"
-            valori = valori & ",'" & RigaNominativo & "'"
+            valori = valori & ",'" & Replace(RigaNominativo, "'", "''") & "'"
         End If
         If CodNazionalita <> 0 Then
             Campi = Campi & ",RCodNazionalita"
@@ -339,9 +340,8 @@ Public Class CLS_Anagrafiche
             valori = valori & ",'" & Replace(CapNascita, "'", "''") & "'"
         End If
         If Citta <> "" Then
-            Citta = Replace(Citta, "'", "''")
             Campi = Campi & ",Citta"
-            valori = valori & ",'" & Citta & "'"
+            valori = valori & ",'" & Replace(Citta, "'", "''") & "'"
         End If
         If Email <> "" Then
             Campi = Campi & ",Email"
@@ -364,14 +364,12 @@ Public Class CLS_Anagrafiche
             valori = valori & ",'" & Listino & "'"
         End If
         If NoteAnagrafica <> "" Then
-            NoteAnagrafica = Replace(NoteAnagrafica, "'", "''")
             Campi = Campi & ",NoteAnagrafica"
-            valori = valori & ",'" & NoteAnagrafica & "'"
+            valori = valori & ",'" & Replace(NoteAnagrafica, "'", "''") & "'"
         End If
         If CittaNascita <> "" Then
-            CittaNascita = Replace(CittaNascita, "'", "''")
             Campi = Campi & ",CittaNascita"
-            valori = valori & ",'" & CittaNascita & "'"
+            valori = valori & ",'" & Replace(CittaNascita, "'", "''") & "'"
         End If
         If DataNascita <> "" Then
             Campi = Campi & ",DataNascita"
@@ -394,23 +392,20 @@ Public Class CLS_Anagrafiche
             valori = valori & ",'" & IvaPredefinita & "'"
         End If
         If Cognome <> "" Then
-            Cognome = Replace(Cognome, "'", "''")
             Campi = Campi & ",Cognome"
-            valori = valori & ",'" & Cognome & "'"
+            valori = valori & ",'" & Replace(Cognome, "'", "''") & "'"
         End If
         If Fido <> "" Then
             Campi = Campi & ",Fido"
             valori = valori & ",'" & Replace(Fido, "'", "''") & "'"
         End If
         If Provincia <> "" Then
-            Provincia = Replace(Provincia, "'", "''")
             Campi = Campi & ",Provincia"
-            valori = valori & ",'" & Provincia & "'"
+            valori = valori & ",'" & Replace(Provincia, "'", "''") & "'"
         End If
         If ProvinciaNascita <> "" Then
-            ProvinciaNascita = Replace(ProvinciaNascita, "'", "''")
             Campi = Campi & ",ProvinciaNascita"
-            valori = valori & ",'" & ProvinciaNascita & "'"
+            valori = valori & ",'" & Replace(ProvinciaNascita, "'", "''") & "'"
         End If
         If CodFiscale <> "" Then
             Campi = Campi & ",CodFiscale"
@@ -478,23 +473,20 @@ Public Class CLS_Anagrafiche
         Dim strCampi As String
         strsql = "update Anagrafiche SET "
         If Nominativo <> "" Then
-            Nominativo = Replace(Nominativo, "'", "''")
             strCampi = "Nominativo"
-            strsql = strsql & strCampi & "='" & Nominativo & "'"
+            strsql = strsql & strCampi & "='" & Replace(Nominativo, "'", "''") & "'"
         Else
             strsql = strsql & "Nominativo=Null"
         End If
         If RigaNominativo <> "" Then
-            RigaNominativo = Replace(RigaNominativo, "'", "''")
             strCampi = "RigaNominativo"
-            strsql = strsql & "," & strCampi & "='" & RigaNominativo & "'"
+            strsql = strsql & "," & strCampi & "='" & Replace(RigaNominativo, "'", "''") & "'"
         Else
             strsql = strsql & ",RigaNominativo=Null"
         End If
         If ProvinciaNascita <> "" Then
-            ProvinciaNascita = Replace(ProvinciaNascita, "'", "''")
             strCampi = "ProvinciaNascita"
-            strsql = strsql & "," & strCampi & "='" & ProvinciaNascita & "'"
+            strsql = strsql & "," & strCampi & "='" & Replace(ProvinciaNascita, "'", "''") & "'"
         Else
             strsql = strsql & ",ProvinciaNascita=Null"
         End If
@@ -517,9 +509,8 @@ Public Class CLS_Anagrafiche
             strsql = strsql & ",codice_documento=Null"
         End If
         If Indirizzo <> "" Then
-            Indirizzo = Replace(Indirizzo, "'", "''")
             strCampi = "Indirizzo"
-            strsql = strsql & "," & strCampi & "='" & Indirizzo & "'"
+            strsql = strsql & "," & strCampi & "='" & Replace(Indirizzo, "'", "''") & "'"
         Else
             strsql = strsql & ",Indirizzo=Null"
         End If
@@ -542,9 +533,8 @@ Public Class CLS_Anagrafiche
             strsql = strsql & ",CapNascita=Null"
         End If
         If Citta <> "" Then
-            Citta = Replace(Citta, "'", "''")
             strCampi = "Citta"
-            strsql = strsql & "," & strCampi & "='" & Citta & "'"
+            strsql = strsql & "," & strCampi & "='" & Replace(Citta, "'", "''") & "'"
         Else
             strsql = strsql & ",Citta=Null"
         End If
@@ -574,16 +564,14 @@ Public Class CLS_Anagrafiche
         End If
 
         If NoteAnagrafica <> "" Then
-            NoteAnagrafica = Replace(NoteAnagrafica, "'", "''")
             strCampi = "NoteAnagrafica"
-            strsql = strsql & "," & strCampi & "='" & NoteAnagrafica & "'"
+            strsql = strsql & "," & strCampi & "='" & Replace(NoteAnagrafica, "'", "''") & "'"
         Else
             strsql = strsql & ",NoteAnagrafica=Null"
         End If
         If CittaNascita <> "" Then
-            CittaNascita = Replace(CittaNascita, "'", "''")
             strCampi = "CittaNascita"
-            strsql = strsql & "," & strCampi & "='" & CittaNascita & "'"
+            strsql = strsql & "," & strCampi & "='" & Replace(CittaNascita, "'", "''") & "'"
         Else
             strsql = strsql & ",CittaNascita=Null"
         End If
@@ -631,9 +619,8 @@ Public Class CLS_Anagrafiche
             strsql = strsql & ",Fido=Null"
         End If
         If Provincia <> "" Then
-            Provincia = Replace(Provincia, "'", "''")
             strCampi = "Provincia"
-            strsql = strsql & "," & strCampi & "='" & Provincia & "'"
+            strsql = strsql & "," & strCampi & "='" & Replace(Provincia, "'", "''") & "'"
         Else
             strsql = strsql & ",Provincia=Null"
         End If
