@@ -68,7 +68,8 @@ Public Class CLS_ArticoliNero
         Comm.Connection = Conn
         Dim RDoc As OleDbDataReader = Comm.ExecuteReader
         ' Only the first matching row is read. If nothing matches, the Item reads below raise an
-        ' exception before the reader is closed.
+        ' exception; the reader is closed in either case.
+        Try
         RDoc.Read()
         With RDoc
             CodArticolo = IIf(IsDBNull(.Item("codarticolo")), 0, .Item("codarticolo"))
@@ -97,6 +98,9 @@ Public Class CLS_ArticoliNero
 
             .Close()
         End With
+        Finally
+            RDoc.Close()
+        End Try
         If Err.Number <> 0 Then
             Err.Raise(Err.Number, "cMagazino.listaarticoli", Err.Description)
         End If
@@ -131,6 +135,7 @@ Public Class CLS_ArticoliNero
         Comm.CommandText = strsql
         Comm.Connection = Conn
         Dim RDoc As OleDbDataReader = Comm.ExecuteReader
+        Try
         RDoc.Read()
         With RDoc
             CodArticolo = IIf(IsDBNull(.Item("codarticolo")), 0, .Item("codarticolo"))
@@ -162,6 +167,9 @@ Public Class CLS_ArticoliNero
 
             .Close()
         End With
+        Finally
+            RDoc.Close()
+        End Try
         If Err.Number <> 0 Then
             Err.Raise(Err.Number, "cMagazino.listaarticoli", Err.Description)
         End If
@@ -177,20 +185,19 @@ Public Class CLS_ArticoliNero
         ' comma, and every following clause begins with one.
         strsql = "update Articoli " & "SET "
         If Descrizione <> "" Then
-            ' The escaped value is written back to the field, so "l'olio" becomes "l''olio".
-            ' Calling Modifica again without reloading doubles the quotes again. The same holds
-            ' for CodiceBarre, CodiceArticolo, UnitaMisura, Capienza and NoteArticolo.
-            Descrizione = Replace(Descrizione, "'", "''")
+            ' The escaped value goes only into the query, so the field keeps its text. The same
+            ' holds for CodiceBarre, CodiceArticolo, UnitaMisura, Capienza and NoteArticolo.
+            Dim valore As String = Replace(Descrizione, "'", "''")
             ' The leading "*" added on reading is stripped here, so "*Vite M6" is stored as "Vite
             ' M6". Every other asterisk in the text is removed as well.
-            Descrizione = Replace(Descrizione, "*", "")
+            valore = Replace(valore, "*", "")
             ck = "Descrizione"
-            strsql = strsql & ck & "='" & Descrizione & "'"
+            strsql = strsql & ck & "='" & valore & "'"
         End If
         If CodiceBarre <> "" Then
-            CodiceBarre = Replace(CodiceBarre, "'", "''")
+            Dim valore As String = Replace(CodiceBarre, "'", "''")
             ck = "CodiceBarre"
-            strsql = strsql & "," & ck & "='" & CodiceBarre & "'"
+            strsql = strsql & "," & ck & "='" & valore & "'"
         Else
             ' A field left empty or zero clears its column to Null. Every field must therefore be
             ' loaded, for example with CercaArticolo, before calling Modifica, or its stored value
@@ -198,9 +205,9 @@ Public Class CLS_ArticoliNero
             strsql = strsql & ",CodiceBarre=Null"
         End If
         If CodiceArticolo <> "" Then
-            CodiceArticolo = Replace(CodiceArticolo, "'", "''")
+            Dim valore As String = Replace(CodiceArticolo, "'", "''")
             ck = "CodiceArticolo"
-            strsql = strsql & "," & ck & "='" & CodiceArticolo & "'"
+            strsql = strsql & "," & ck & "='" & valore & "'"
         Else
             strsql = strsql & ",CodiceArticolo=Null"
         End If
@@ -217,9 +224,9 @@ Public Class CLS_ArticoliNero
             strsql = strsql & ",RcodMagazzino=Null"
         End If
         If UnitaMisura <> "" Then
-            UnitaMisura = Replace(UnitaMisura, "'", "''")
+            Dim valore As String = Replace(UnitaMisura, "'", "''")
             ck = "UnitaMisura"
-            strsql = strsql & "," & ck & "='" & UnitaMisura & "'"
+            strsql = strsql & "," & ck & "='" & valore & "'"
         Else
             strsql = strsql & ",UnitaMisura=Null"
         End If
@@ -233,9 +240,9 @@ Public Class CLS_ArticoliNero
             strsql = strsql & ",Peso=Null"
         End If
         If Capienza <> "" Then
-            Capienza = Replace(Capienza, "'", "''")
+            Dim valore As String = Replace(Capienza, "'", "''")
             ck = "Capienza"
-            strsql = strsql & "," & ck & "='" & Capienza & "'"
+            strsql = strsql & "," & ck & "='" & valore & "'"
         Else
             strsql = strsql & ",Capienza=Null"
         End If
@@ -295,9 +302,9 @@ Public Class CLS_ArticoliNero
             strsql = strsql & ",Iva=Null"
         End If
         If NoteArticolo <> "" Then
-            NoteArticolo = Replace(NoteArticolo, "'", "''")
+            Dim valore As String = Replace(NoteArticolo, "'", "''")
             ck = "NoteArticolo"
-            strsql = strsql & "," & ck & "='" & NoteArticolo & "'"
+            strsql = strsql & "," & ck & "='" & valore & "'"
         Else
             strsql = strsql & ",NoteArticolo=Null"
         End If
@@ -353,13 +360,12 @@ Public Class CLS_ArticoliNero
 
     ''' <summary>
     ''' Descrizione is always inserted, even when empty. Every other field is included only when
-    ''' set, so unset columns take the table defaults. Descrizione, UnitaMisura and Capienza are
-    ''' escaped in place, as in Modifica. A leading "*" from a search is written as it stands.
+    ''' set, so unset columns take the table defaults. A leading "*" from a search is written as it
+    ''' stands.
     ''' </summary>
     Public Sub InserisciArticolo()
-        Descrizione = Replace(Descrizione, "'", "''")
         Dim ck As String = "Descrizione"
-        Dim valore As String = "'" & Descrizione & "'"
+        Dim valore As String = "'" & Replace(Descrizione, "'", "''") & "'"
         If CodiceBarre <> "" Then
             ck = ck & ",CodiceBarre"
             valore = valore & ",'" & Replace(CodiceBarre, "'", "''") & "'"
@@ -377,18 +383,16 @@ Public Class CLS_ArticoliNero
             valore = valore & ",'" & Replace(CodiceArticolo, "'", "''") & "'"
         End If
         If UnitaMisura <> "" Then
-            UnitaMisura = Replace(UnitaMisura, "'", "''")
             ck = ck & ",UnitaMisura"
-            valore = valore & ",'" & UnitaMisura & "'"
+            valore = valore & ",'" & Replace(UnitaMisura, "'", "''") & "'"
         End If
         If Peso <> 0 Then
             ck = ck & ",Peso"
             valore = valore & ",'" & Peso & "'"
         End If
         If Capienza <> "" Then
-            Capienza = Replace(Capienza, "'", "''")
             ck = ck & ",Capienza"
-            valore = valore & ",'" & Capienza & "'"
+            valore = valore & ",'" & Replace(Capienza, "'", "''") & "'"
         End If
         If RcodCatmerceologica <> 0 Then
             ck = ck & ",RcodCatmerceologica"
@@ -505,7 +509,7 @@ Public Class CLS_ArticoliNero
         If CodiceArticolo <> "" Then strsql = strsql & " and codiceArticolo = '" & Replace(CodiceArticolo, "'", "''") & "'"
         If CodiceBarre <> "" Then strsql = strsql & " and CodiceBarre = '" & Replace(CodiceBarre, "'", "''") & "'"
         If DataScadenza <> "" Then strsql = strsql & " and DataScadenza = cdate('" & Replace(DataScadenza, "'", "''") & "')"
-        If Descrizione <> "" Then strsql = strsql & " and Descrizione = '" & Replace(Descrizione, "'", "''") & "'"
+        If Descrizione <> "" Then strsql = strsql & " and Articoli.Descrizione = '" & Replace(If(Descrizione.StartsWith("*"), Descrizione.Substring(1), Descrizione), "'", "''") & "'"
         If Giacenza <> 0 Then strsql = strsql & " and Giacenza = " & Giacenza & ""
         If Iva <> 0 Then strsql = strsql & " and Iva = " & Iva & ""
         ' Peso and the two prices are compared as quoted text, which Access converts. Iva,
