@@ -35,17 +35,17 @@ Public Class CLS_Carico
             ' as O''Neil in DataCarico, TipoDocumento and NoteCarico.
             DataCarico = Replace(DataCarico, "'", "''")
             nomecampo = "DataCarico"
-            strsql = strsql & nomecampo & "=cdate('" & DataCarico & "')"
+            strsql = strsql & nomecampo & "=cdate('" & DataCarico & "'),"
 
         End If
 
         If TipoDocumento <> "" Then
             TipoDocumento = Replace(TipoDocumento, "'", "''")
             nomecampo = "TipoDocumento"
-            strsql = strsql & "," & nomecampo & "='" & TipoDocumento & "'"
+            strsql = strsql & nomecampo & "='" & TipoDocumento & "'"
 
         Else
-            strsql = strsql & ",TipoDocumento=Null"
+            strsql = strsql & "TipoDocumento=Null"
 
         End If
 
