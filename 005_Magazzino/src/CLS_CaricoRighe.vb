@@ -138,6 +138,7 @@ Public Class CLS_CaricoRighe
         If Sconto1 <> "" Then campi = campi & ",Sconto1" : val = val & ",?" : mycom1.Parameters.AddWithValue("Sconto1", Sconto1)
         If Sconto2 <> "" Then campi = campi & ",Sconto2" : val = val & ",?" : mycom1.Parameters.AddWithValue("Sconto2", Sconto2)
         If Importo <> "" Then campi = campi & ",Importo" : val = val & ",?" : mycom1.Parameters.AddWithValue("Importo", Importo)
+        If Imponibile <> "" Then campi = campi & ",Imponibile" : val = val & ",?" : mycom1.Parameters.AddWithValue("Imponibile", Imponibile)
         If IVa <> "" Then campi = campi & ",iva" : val = val & ",?" : mycom1.Parameters.AddWithValue("iva", IVa)
         If RcodTipologia <> 0 Then campi = campi & ",RcodTipologia" : val = val & ",?" : mycom1.Parameters.AddWithValue("RcodTipologia", RcodTipologia)
         If DescTipologia <> "" Then campi = campi & ",DescTipologia" : val = val & ",?" : mycom1.Parameters.AddWithValue("DescTipologia", DescTipologia)
@@ -167,7 +168,7 @@ Public Class CLS_CaricoRighe
         sqlstr = "update RigheCarico SET "
         ' Only a nonzero article key and line number are written; otherwise the stored values are
         ' kept.
-        If RCOdArticolo <> 0 Then campo = "RCOdArticolo" : sqlstr = sqlstr & campo & "=?," : Mycomm.Parameters.AddWithValue(campo, RCOdArticolo)
+        If RCOdArticolo <> "" AndAlso RCOdArticolo <> 0 Then campo = "RCOdArticolo" : sqlstr = sqlstr & campo & "=?," : Mycomm.Parameters.AddWithValue(campo, RCOdArticolo)
         If NumRIga <> 0 Then campo = "NumRIga" : sqlstr = sqlstr & campo & "=?," : Mycomm.Parameters.AddWithValue(campo, NumRIga)
         AggiungiCampoModifica(Mycomm, sqlstr, "CodiceArticolo", CodiceArticolo)
         AggiungiCampoModifica(Mycomm, sqlstr, "Descrizione", Descrizione)
