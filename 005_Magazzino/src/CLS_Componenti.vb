@@ -98,21 +98,23 @@ Public Class CLS_Componenti
 
 
         ' When no row matches, the fields keep whatever values they held before the call.
+        Try
         If dr.HasRows Then
 
             dr.Read()
             ' Appending "" turns a DBNull into an empty string before the assignment.
             Me.CodComponente = dr("CodComponente") & ""
-            Me.Quantita = dr("Quantita") & ""
+            Me.Quantita = IIf(IsDBNull(dr("Quantita")), 0, dr("Quantita"))
             Me.UnitaMisura = dr("UnitaMisura") & ""
             Me.RcodArticolo = dr("RcodArticolo") & ""
             Me.Codice = dr("codice") & ""
             Me.Descrizione = dr("Descrizione") & ""
 
-            Me.RcodArticoloComp = dr("RcodArticoloComp")
+            Me.RcodArticoloComp = IIf(IsDBNull(dr("RcodArticoloComp")), 0, dr("RcodArticoloComp"))
         End If
-
-        dr.Close()
+        Finally
+            dr.Close()
+        End Try
 
     End Sub
 
