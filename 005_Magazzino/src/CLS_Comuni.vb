@@ -97,7 +97,7 @@ Public Class CLS_Categoriamerceologica
             Dim strCampoVal As String = "Descrizione_Categoria"
             strsql = strsql & strCampoVal & "='" & Descrizione_Categoria & "'"
         Else
-            strsql = strsql & ",Descrizione_Categoria=Null"
+            strsql = strsql & "Descrizione_Categoria=Null"
         End If
         If NoteCategoria <> "" Then
             NoteCategoria = Replace(NoteCategoria, "'", "''")
@@ -392,7 +392,7 @@ Public Class CLS_Comuni
             Dim strCampoVal As String = "Comune"
             strsql = strsql & strCampoVal & "='" & Comune & "'"
         Else
-            strsql = strsql & ",Comune=Null"
+            strsql = strsql & "Comune=Null"
         End If
         If Cap <> "" Then
             Cap = Replace(Cap, "'", "''")
