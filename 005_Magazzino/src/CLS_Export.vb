@@ -90,6 +90,7 @@ Public Class CLS_Export
 
             Cmdmysql.ExecuteNonQuery()
         Catch ex As Exception
+            ConMysql.Close()
             Err.Raise(Err.Number, "CLS_Export.Elimina", "Attenzione La tabella portrebbe essere condivisa con altri dati si consiglia di cancellare prima i dati correlati")
         End Try
         ConMysql.Close()
@@ -171,29 +172,29 @@ ColonnaSuccessiva:
 
 
 
-                If IsDBNull(dt.Rows(x).Item(i)) Then
+                If IsDBNull(dt.Rows(x).Item(NomiColonne(i))) Then
                     Continue For
                 End If
 
-                If Trim(dt.Rows(x).Item(i)) = "" Then
+                If Trim(dt.Rows(x).Item(NomiColonne(i))) = "" Then
                     Continue For
 
                 End If
 
 
-                ValoreLetto = dt.Rows(x).Item(i)
+                ValoreLetto = dt.Rows(x).Item(NomiColonne(i))
                 ValoreLetto = Trim(Replace(ValoreLetto, "'", "''"))
 
-                TipoCampo = dt.Columns(i).DataType.ToString
+                TipoCampo = dt.Columns(NomiColonne(i)).DataType.ToString
 
                 ' SE E un campo numerico
                 TipoCampo = Replace(TipoCampo, "System.", "")
 
                 If InStr(UCase("string"), UCase(TipoCampo)) > 0 Then
 
-                    ValoriTotali = ValoriTotali & "'" & Replace(ValoreLetto, "'", "''") & "',"
+                    ValoriTotali = ValoriTotali & "'" & ValoreLetto & "',"
 
-                ElseIf InStr(UCase("Integer Int16 Int32 Int64 Double long Single"), UCase(TipoCampo)) > 0 Then
+                ElseIf InStr(UCase("Integer Int16 Int32 Int64 Double long Single Decimal"), UCase(TipoCampo)) > 0 Then
 
 
                     ValoreLetto = ConvNumItaMysql(ValoreLetto)
@@ -342,13 +343,13 @@ ColonnaSuccessiva:
                 End If
                 ValoreLetto = rd.Item(NomiColonne(i))
                 ValoreLetto = Trim(Replace(ValoreLetto, "'", "''"))
-                TipoCampo = rd.GetFieldType(i).Name
+                TipoCampo = rd.GetFieldType(rd.GetOrdinal(NomiColonne(i))).Name
 
                 If InStr(UCase("string"), UCase(TipoCampo)) > 0 Then
 
-                    ValoriTotali = ValoriTotali & "'" & Replace(ValoreLetto, "'", "''") & "',"
+                    ValoriTotali = ValoriTotali & "'" & ValoreLetto & "',"
 
-                ElseIf InStr(UCase("Integer Int16 Int32 Int64 Double long Single"), UCase(TipoCampo)) > 0 Then
+                ElseIf InStr(UCase("Integer Int16 Int32 Int64 Double long Single Decimal"), UCase(TipoCampo)) > 0 Then
 
 
                     ValoreLetto = ConvNumItaMysql(ValoreLetto)
@@ -483,7 +484,7 @@ ColonnaSuccessiva:
 
         Dim CLSAnag As New CLS_Articoli
 
-        progress.Maximum = CLSAnag.RestituisciNumeroArticoli("") + 1
+        If progress IsNot Nothing Then progress.Maximum = CLSAnag.RestituisciNumeroArticoli("") + 1
 
         CLSAnag.ChiudiCOnnessione()
         CLSAnag = Nothing
@@ -492,8 +493,8 @@ ColonnaSuccessiva:
 
         While MyReader.Read()
 
-            Stato.Text = My.Resources._CLS_Export.AggiornamentoArticolirecord & progress.Value & " di " & progress.Maximum
-            progress.Value = progress.Value + 1
+            If Stato IsNot Nothing AndAlso progress IsNot Nothing Then Stato.Text = My.Resources._CLS_Export.AggiornamentoArticolirecord & progress.Value & " di " & progress.Maximum
+            If progress IsNot Nothing Then progress.Value = progress.Value + 1
             LettoreCorrente = MyReader
 
             Dim MySqlConn As New MySqlConnection
@@ -510,8 +511,8 @@ ColonnaSuccessiva:
             MySqlConn = Nothing
             LettoreCorrente = Nothing
         End While
-        Stato.Text = ""
-        progress.Value = progress.Minimum
+        If Stato IsNot Nothing Then Stato.Text = ""
+        If progress IsNot Nothing Then progress.Value = progress.Minimum
         MyReader.Close()
 
     End Sub
@@ -760,7 +761,7 @@ ColonnaSuccessiva:
 
         Dim CLSAnag As New CLS_Anagrafiche
 
-        progress.Maximum = CLSAnag.RestituisciNumeroAnagrafiche("", fornitore, Trasportatore, Anagrafiche, Mediatore, Vettore, Cliente, Personale, agente) + 1
+        If progress IsNot Nothing Then progress.Maximum = CLSAnag.RestituisciNumeroAnagrafiche("", fornitore, Trasportatore, Anagrafiche, Mediatore, Vettore, Cliente, Personale, agente) + 1
 
         CLSAnag.ChiudiCOnnessione()
         CLSAnag = Nothing
@@ -769,8 +770,8 @@ ColonnaSuccessiva:
 
         While MyReader.Read()
 
-            Stato.Text = My.Resources._CLS_Export.AggiornamentoAnagraficarecord & progress.Value & " di " & progress.Maximum
-            progress.Value = progress.Value + 1
+            If Stato IsNot Nothing AndAlso progress IsNot Nothing Then Stato.Text = My.Resources._CLS_Export.AggiornamentoAnagraficarecord & progress.Value & " di " & progress.Maximum
+            If progress IsNot Nothing Then progress.Value = progress.Value + 1
             LettoreCorrente = MyReader
 
             Dim MySqlConn As New MySqlConnection
@@ -787,8 +788,8 @@ ColonnaSuccessiva:
             MySqlConn = Nothing
             LettoreCorrente = Nothing
         End While
-        Stato.Text = ""
-        progress.Value = progress.Minimum
+        If Stato IsNot Nothing Then Stato.Text = ""
+        If progress IsNot Nothing Then progress.Value = progress.Minimum
         MyReader.Close()
 
     End Sub
@@ -1026,6 +1027,8 @@ ColonnaSuccessiva:
         StrUpdate = " UPDATE " & NomeTabella & " SET "
         strValue = " VALUES ("
 
+        ' SE NON AUTO INCREMENT VUOL DIRE CHE LA CHIAVE PRIMARIA è SUL PRIMO CAMPO
+        IndexCampoChiave = 0
         For i As Short = 0 To DT.Columns.Count - 1
 
             If DT.Columns(i).AutoIncrement = True Then
@@ -1037,8 +1040,6 @@ ColonnaSuccessiva:
 
             End If
         Next
-        ' SE NON AUTO INCREMENT VUOL DIRE CHE LA CHIAVE PRIMARIA è SUL PRIMO CAMPO
-        IndexCampoChiave = 0
         For i As Short = 0 To DT.Columns.Count - 1
             Strinsert = Strinsert & " " & DT.Columns(i).Caption & ","
             strValue = strValue & "@" & DT.Columns(i).ColumnName & ","
@@ -1104,7 +1105,9 @@ ColonnaSuccessiva:
             If RecordEsiste(DTLocale, DTMysql.Rows(i).Item(IndexCampoChiave), DTMysql.Columns(IndexCampoChiave).Caption) = False Then
 
 
-                CMD.CommandText = "DElete FROM " & NomeTabella & " WHERE " & DTMysql.Columns(IndexCampoChiave).Caption & "=" & DTMysql.Rows(i).Item(IndexCampoChiave)
+                CMD.CommandText = "DElete FROM " & NomeTabella & " WHERE " & DTMysql.Columns(IndexCampoChiave).Caption & "=@ValoreChiave"
+                CMD.Parameters.Clear()
+                CMD.Parameters.AddWithValue("@ValoreChiave", DTMysql.Rows(i).Item(IndexCampoChiave))
 
                 CMD.ExecuteNonQuery()
 
@@ -1197,9 +1200,9 @@ ColonnaSuccessiva:
 
             If InStr(UCase("string"), UCase(TipoCampo)) > 0 Then
 
-                ValoriTotali = ValoriTotali & "'" & Replace(ValoreLetto, "'", "''") & "',"
+                ValoriTotali = ValoriTotali & "'" & ValoreLetto & "',"
 
-            ElseIf InStr(UCase("Integer Int16 Int32 Int64 Double long Single"), UCase(TipoCampo)) > 0 Then
+            ElseIf InStr(UCase("Integer Int16 Int32 Int64 Double long Single Decimal"), UCase(TipoCampo)) > 0 Then
 
 
                 ValoreLetto = ConvNumItaMysql(ValoreLetto)
@@ -1243,6 +1246,7 @@ ColonnaSuccessiva:
 
         Catch ex As Exception
             Err2 = ex
+            Throw
             Dim SsS As String
             SsS = ""
 
@@ -1290,11 +1294,11 @@ ColonnaSuccessiva:
             TipoCampo = Replace(TipoCampo, "System.", "")
 
             If InStr(UCase("string"), UCase(TipoCampo)) > 0 Then
-                strsql = strsql & ValoriParziali & "='" & Replace(ValoreLetto, "'", "''") & "',"
+                strsql = strsql & ValoriParziali & "='" & ValoreLetto & "',"
             End If
 
 
-            If InStr(UCase("Integer Int16 Int32 Int64 Double long Single"), UCase(TipoCampo)) > 0 Then
+            If InStr(UCase("Integer Int16 Int32 Int64 Double long Single Decimal"), UCase(TipoCampo)) > 0 Then
 
 
                 ValoreLetto = ConvNumItaMysql(ValoreLetto)
@@ -1327,9 +1331,10 @@ ColonnaSuccessiva:
         strsql = Mid(strsql, 1, Len(strsql) - 1)
         strsql = Replace(strsql, "'True'", "True")
         strsql = Replace(strsql, "'False'", "False")
-        strsql = strsql & " WHERE " & CampoCodice & "=" & ValoreCodice
+        strsql = strsql & " WHERE " & CampoCodice & "=@ValoreCodice"
         Dim CMD As MySqlCommand
         CMD = New MySqlCommand(strsql, MysqlConn)
+        CMD.Parameters.AddWithValue("@ValoreCodice", ValoreCodice)
         Dim Err2 As Exception
         Try
 
@@ -1338,6 +1343,7 @@ ColonnaSuccessiva:
 
         Catch ex As Exception
             Err2 = ex
+            Throw
 
 
             Dim S As String
@@ -1391,6 +1397,7 @@ ColonnaSuccessiva:
     Public Sub New(ByVal _conn As System.Data.OleDb.OleDbConnection)
 
         ConOledb = _conn
+        myconnection.Open()
 
     End Sub
 
