@@ -16,6 +16,7 @@ Public Class CLS_Faq
 
         lst.View = View.Details
         lst.Items.Clear()
+        lst.Columns.Clear()
         FRM.Text = My.Resources._CLS_Faq.ListaFaq
 
         ' Width 0 hides the key column while the item text still carries CodFaq for the row.
