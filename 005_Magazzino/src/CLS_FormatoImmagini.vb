@@ -43,6 +43,7 @@ Public Class CLS_FormatoImmagini
                 .Close()
             End With
         End If
+        myReader.Close()
         If Err.Number <> 0 Then Err.Raise(Err.Number, "cragglolometraggi.FOrmatoMiniatura", Err.Description)
 
     End Sub
