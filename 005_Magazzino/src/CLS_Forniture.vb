@@ -57,7 +57,7 @@ Public Class CLS_Forniture
 
         ' The RIGHT JOIN keeps supplies without a storage location, and their MagDesc is shown
         ' empty. The "where 1 = 1" lets every optional filter begin with " and".
-        strsql = " SELECT COdFOrnitura,codice,RCodArticolo,articoli.RcodFornitore," &
+        strsql = " SELECT COdFOrnitura,codice,RCodArticolo,Forniture.RcodFornitore," &
                 "Magazzino.Descrizione as MagDesc, Anagrafiche.nominativo, Forniture.Prezzo, " &
 " Forniture.sconto, Forniture.iva, Forniture.NoteFornitura, Forniture.Totale, " &
 " Articoli.Descrizione as ArtDesc" &
@@ -87,7 +87,7 @@ Public Class CLS_Forniture
             With mydata
                 ' Null numbers are shown as 0, and & "" turns Null text into "".
                 itmX = lst.Items.Add(mydata("COdFOrnitura"))
-                str = itmX.SubItems.Add(IIf(IsDBNull(.Item("RcodFornitore")), 0, .Item("RcodFornitore")))
+                str = itmX.SubItems.Add(IIf(IsDBNull(.Item("RCodArticolo")), 0, .Item("RCodArticolo")))
                 str = itmX.SubItems.Add(IIf(IsDBNull(.Item("RcodFornitore")), 0, .Item("RcodFornitore")))
                 str = itmX.SubItems.Add(.Item("NOminativo") & "")
                 str = itmX.SubItems.Add(.Item("ArtDesc") & "")
@@ -140,7 +140,7 @@ Public Class CLS_Forniture
 " ON Anagrafiche.codfornitore = Forniture.RCodFornitore) ON Magazzino.CodMagazzino " &
 " = Forniture.RCOdMagazzino where 1 = 1 "
 
-        strsql = " SELECT COdFOrnitura,codice,RCodArticolo,articoli.RcodFornitore," &
+        strsql = " SELECT COdFOrnitura,codice,RCodArticolo,Forniture.RcodFornitore," &
                 "Magazzino.Descrizione as MagDesc, Anagrafiche.nominativo, Forniture.Prezzo, " &
 " Forniture.sconto, Forniture.iva, Forniture.NoteFornitura, Forniture.Totale, " &
 " Articoli.Descrizione as ArtDesc" &
@@ -167,7 +167,7 @@ Public Class CLS_Forniture
         Do While mydata.Read
             With mydata
                 itmX = lst.Items.Add(mydata("RCodArticolo"))
-                str = itmX.SubItems.Add(IIf(IsDBNull(.Item("RcodFornitore")), 0, .Item("RcodFornitore")))
+                str = itmX.SubItems.Add(IIf(IsDBNull(.Item("RCodArticolo")), 0, .Item("RCodArticolo")))
                 str = itmX.SubItems.Add(IIf(IsDBNull(.Item("RcodFornitore")), 0, .Item("RcodFornitore")))
                 str = itmX.SubItems.Add(.Item("NOminativo") & "")
                 str = itmX.SubItems.Add(.Item("ArtDesc") & "")
@@ -227,6 +227,7 @@ Public Class CLS_Forniture
         m_data.CommandText = strsql
         m_data.Connection = myconnection
         Dim mydata As OleDbDataReader = m_data.ExecuteReader
+        Try
         Do While mydata.Read
             With mydata
                 itmX = lst.Items.Add(mydata("RCodArticolo"))
@@ -241,6 +242,9 @@ Public Class CLS_Forniture
             End With
         Loop
         mydata.Close()
+        Finally
+            mydata.Close()
+        End Try
         If Err.Number = 0 Then
 
         Else
@@ -278,7 +282,7 @@ Public Class CLS_Forniture
             Fornitore = .Item("nominativo") & ""
             Articolo = .Item("ArtDesc") & ""
             Prezzo = IIf(IsDBNull(.Item("Prezzo")), 0, .Item("Prezzo"))
-
+            Sconto = IIf(IsDBNull(.Item("Sconto")), 0, .Item("sconto"))
             IVa = IIf(IsDBNull(.Item("Iva")), 0, .Item("iva"))
             Totale = IIf(IsDBNull(.Item("Totale")), 0, .Item("totale"))
             Magazzino = .Item("MagDesc") & ""
@@ -330,10 +334,10 @@ Public Class CLS_Forniture
         End If
 
         If NoteFornitura <> "" Then
-            ' The field itself keeps the doubled quotes after this call, not only the SQL text.
-            NoteFornitura = Replace(NoteFornitura, "'", "''")
+            ' Only the SQL text gets the doubled quotes; the field keeps its value.
+            Dim noteSql As String = Replace(NoteFornitura, "'", "''")
             strSQlCampi = strSQlCampi & ",NoteFornitura"
-            strSQLValori = strSQLValori & ",'" & NoteFornitura & "'"
+            strSQLValori = strSQLValori & ",'" & noteSql & "'"
         End If
 
 
@@ -403,9 +407,9 @@ Public Class CLS_Forniture
         End If
 
         If NoteFornitura <> "" Then
-            NoteFornitura = Replace(NoteFornitura, "'", "''")
+            Dim noteSql As String = Replace(NoteFornitura, "'", "''")
             campoCorrente = "NoteFornitura"
-            strArticoli = strArticoli & "," & campoCorrente & "='" & NoteFornitura & "'"
+            strArticoli = strArticoli & "," & campoCorrente & "='" & noteSql & "'"
         Else
             strArticoli = strArticoli & ",NoteFornitura=Null"
         End If
