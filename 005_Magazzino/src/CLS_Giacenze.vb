@@ -194,6 +194,7 @@ Public Class CLS_Giacenze
 
         Dim lun As Integer
 
+        Try
         For lun = 0 To lst.Items.Count - 1
 
             If lst.Items(lun).Text <> "" Then
@@ -224,7 +225,9 @@ Public Class CLS_Giacenze
                 End If
             End If
         Next
-        conn.Close()
+        Finally
+            conn.Close()
+        End Try
 
         If Err.Number <> 0 Then
             Err.Raise(Err.Number, "clsgiacenze.CaricaGiacenze", Err.Description)
@@ -353,6 +356,7 @@ Public Class CLS_Giacenze
 
         Dim lun As Integer
 
+        Try
         For lun = 0 To lst.Items.Count - 1
 
             If lst.Items(lun).Text <> "" Then
@@ -378,7 +382,9 @@ Public Class CLS_Giacenze
             End If
 
         Next
-        conn.Close()
+        Finally
+            conn.Close()
+        End Try
 
         If Err.Number <> 0 Then
             Err.Raise(Err.Number, "clsgiacenze.CaricaGiacenze", Err.Description)
