@@ -42,8 +42,8 @@ Public Class CLS_ImmaginiArticoli
         Dim rs As OleDb.OleDbDataReader = CMD.ExecuteReader
         While rs.Read
 
-            ' If any step for a row throws, for example because the folder does not exist, the
-            ' rest of that row is skipped and the loop goes on with the next row.
+            ' If removing the folder for a row throws, for example because the folder does not
+            ' exist, the error is ignored and the articoli row is still deleted.
             Try
                 Dim response As System.Net.FtpWebResponse
                 Dim responseStream As System.IO.Stream
@@ -61,19 +61,19 @@ Public Class CLS_ImmaginiArticoli
                 'Scrivo le righe nella tabella mysql
                 responseStream = response.GetResponseStream
                 responseStream.Close()
-
-                '
-                MySqlComando = New MySql.Data.MySqlClient.MySqlCommand("delete from articoli where Codarticolo=" & rs("rcodarticolo"), sqlConn)
-                MySqlComando.ExecuteNonQuery()
             Catch ex As Exception
                 Dim messag As String = "cartella non esistente"
             End Try
+
+            '
+            MySqlComando = New MySql.Data.MySqlClient.MySqlCommand("delete from articoli where Codarticolo=" & rs("rcodarticolo"), sqlConn)
+            MySqlComando.ExecuteNonQuery()
         End While
         rs.Close()
 
 
-        ' ArticoliCancellati is emptied whatever happened above, so a row that failed is not
-        ' handled again on the next run.
+        ' ArticoliCancellati is emptied once every row has been handled, whether or not its
+        ' folder could be removed.
         strsql = "DELETE FROM ArticoliCancellati"
         Dim mycomm As New OleDbCommand(strsql, myconnection)
         mycomm.ExecuteNonQuery()
@@ -148,14 +148,12 @@ Public Class CLS_ImmaginiArticoli
 
 
                 Dim request As System.Net.FtpWebRequest
-                request = System.Net.WebRequest.Create(sito & "/ImgArt/" & dr("RcodArticolo"))
+                request = System.Net.WebRequest.Create(sito & "/ImgArt/" & FTPguid & "/" & dr("RcodArticolo"))
 
                 request.Credentials = New System.Net.NetworkCredential(user, pass)
 
 
                 request.Method = System.Net.WebRequestMethods.Ftp.MakeDirectory
-
-                response = request.GetResponse
 
                 response = request.GetResponse
 
@@ -312,9 +310,7 @@ Public Class CLS_ImmaginiArticoli
     End Sub
 
     Public Sub New(ByVal conn As OleDb.OleDbConnection)
-        myconnection = New OleDb.OleDbConnection(strConn)
-        myconnection.ConnectionString = strConn
-        myconnection.Open()
+        myconnection = conn
     End Sub
 
     Public Sub ChiudiConnessione()
