@@ -189,7 +189,7 @@ Public Class CLS_Impostazioni
                 SaldoPedaneInStampa = dr.Item("SaldoPedaneInStampa") & ""
                 IvaPredefinita = IIf(IsDBNull(dr.Item("IvaPredefinita")), 0, _
                 dr.Item("IvaPredefinita"))
-                LastAccess = IIf(IsDBNull(dr.Item("LastAccess")), 0, _
+                LastAccess = IIf(IsDBNull(dr.Item("LastAccess")), "", _
                dr.Item("LastAccess"))
             End With
         End If
