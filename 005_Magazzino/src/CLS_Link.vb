@@ -13,6 +13,7 @@ Public Class CLS_Link
     Public Sub CaricaLista(ByVal lst As ListView, ByVal FRM As Form, Optional ByVal Ricerca As String = "")
         lst.View = View.Details
         lst.Items.Clear()
+        lst.Columns.Clear()
         FRM.Text = My.Resources._CLS_Link.ListaLink
         ' Width 0 hides the code column, but CodLink stays as each item's Text, ready to pass to
         ' Modifica or Cancella.
