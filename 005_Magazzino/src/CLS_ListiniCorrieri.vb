@@ -154,6 +154,7 @@ Public Class CLS_ListiniCorrieri
             cmd.ExecuteNonQuery()
         Catch Errore As Exception
             MsgBox("Errore " & Err.Description & " " & Err.Source & " Inserisci")
+            Throw
         End Try
     End Sub
 
@@ -257,6 +258,7 @@ Public Class CLS_ListiniCorrieri
             cmd.ExecuteNonQuery()
         Catch Errore As Exception
             MsgBox("Errore " & Err.Description & " " & Err.Source & "InCancellazione Tabella:")
+            Throw
         End Try
     End Sub
 
@@ -297,6 +299,7 @@ Public Class CLS_ListiniCorrieri
             cmd.ExecuteNonQuery()
         Catch Errore As Exception
             MsgBox("Errore " & Err.Description & " " & Err.Source & " inserisciTraduzioneArticolo")
+            Throw
         End Try
     End Sub
 
