@@ -54,6 +54,7 @@ Public Class CLS_Magazzino
         ' inserts run, and a connection with an open data reader cannot run another command.
         Dim Conngiacenze As New OleDb.OleDbConnection()
         Conngiacenze.ConnectionString = strConn
+        Try
         Conngiacenze.Open()
 
         Dim cmd As OleDb.OleDbCommand
@@ -65,8 +66,10 @@ Public Class CLS_Magazzino
             cmd = New OleDb.OleDbCommand(strsql, Conngiacenze)
             cmd.ExecuteNonQuery()
         Loop
+        Finally
         Conngiacenze.Close()
         myreadGIA.Close()
+        End Try
     End Sub
 
     Public Sub CercaMagazzino(ByVal CodMagazzino As Long)
