@@ -37,8 +37,8 @@ Public Class CLS_NazioniCorrieri
         lst.Columns.Clear()
         ' The zero-width first column hides CodRigheNazioni, the key RimuoviCorriere expects.
         lst.Columns.Add("CodNazione", 0, HorizontalAlignment.Left)
-        lst.Columns.Add("Corrierr", 100, HorizontalAlignment.Left)
-        lst.Columns.Add("Quantita", 100, HorizontalAlignment.Left)
+        lst.Columns.Add("Nazione", 100, HorizontalAlignment.Left)
+        lst.Columns.Add("Corriere", 100, HorizontalAlignment.Left)
 
 
         Dim intcnt As Integer
