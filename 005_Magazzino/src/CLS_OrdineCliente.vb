@@ -79,8 +79,8 @@ Public Class CLS_OrdineCliente
         With CMD
             ' Keep this order in step with the column list; the names are not used for binding.
             .Parameters.Add("@RcodCliente", System.Data.OleDb.OleDbType.Integer).Value = RcodCliente
-            .Parameters.Add("@Notizie", System.Data.OleDb.OleDbType.VarChar).Value = Notizie
-            .Parameters.Add("@DataOrdine", System.Data.OleDb.OleDbType.Date).Value = IIf(DataOrdine & "" = "", DBNull.Value, DataOrdine)
+            .Parameters.Add("@Notizie", System.Data.OleDb.OleDbType.VarChar).Value = Notizie & ""
+            .Parameters.Add("@DataOrdine", System.Data.OleDb.OleDbType.Date).Value = IIf(DataOrdine = Date.MinValue, DBNull.Value, DataOrdine)
             If UseTransaction Then .Transaction = mvTrans
             .ExecuteNonQuery()
         End With
@@ -101,8 +101,8 @@ Public Class CLS_OrdineCliente
         CMD = New System.Data.OleDb.OleDbCommand(strSql, Conn)
         With CMD
             .Parameters.Add("@RcodCliente", System.Data.OleDb.OleDbType.Integer).Value = RcodCliente
-            .Parameters.Add("@Notizie", System.Data.OleDb.OleDbType.VarChar).Value = Notizie
-            .Parameters.Add("@DataOrdine", System.Data.OleDb.OleDbType.Date).Value = IIf(DataOrdine & "" = "", DBNull.Value, DataOrdine)
+            .Parameters.Add("@Notizie", System.Data.OleDb.OleDbType.VarChar).Value = Notizie & ""
+            .Parameters.Add("@DataOrdine", System.Data.OleDb.OleDbType.Date).Value = IIf(DataOrdine = Date.MinValue, DBNull.Value, DataOrdine)
             If UseTransaction Then .Transaction = mvTrans
             .ExecuteNonQuery()
         End With
@@ -110,7 +110,7 @@ Public Class CLS_OrdineCliente
     End Sub
 
     Public Sub ModificaRiga(ByVal CodOrdine As Int16, Optional ByVal UseTransaction As Boolean = False)
-        strSql = "UPDATE OrdiniRighe SET RcodOrdine=@RcodOrdine,RcodArticolo=@RcodArticolo, Numero=@Numero,Evaso=@Evaso,DescArticolo=@DescArticolo   WHERE RcodOrdine = " & RcodOrdine
+        strSql = "UPDATE OrdiniRighe SET RcodOrdine=@RcodOrdine,RcodArticolo=@RcodArticolo, Numero=@Numero,Evaso=@Evaso,DescArticolo=@DescArticolo   WHERE CodRigaOrdine = " & CodRigaOrdine
         CMD = New System.Data.OleDb.OleDbCommand(strSql, Conn)
          With CMD
             ' Positional binding: the order must match the SET list.
@@ -118,7 +118,7 @@ Public Class CLS_OrdineCliente
             .Parameters.Add("@RcodArticolo", System.Data.OleDb.OleDbType.Integer).Value = RcodArticolo
             .Parameters.Add("@Numero", System.Data.OleDb.OleDbType.Integer).Value = Numero
             .Parameters.Add("@Evaso", System.Data.OleDb.OleDbType.Boolean).Value = Evaso
-            .Parameters.Add("@DescArticolo", System.Data.OleDb.OleDbType.VarChar).Value = DescArticolo
+            .Parameters.Add("@DescArticolo", System.Data.OleDb.OleDbType.VarChar).Value = DescArticolo & ""
 
 
             If UseTransaction Then .Transaction = mvTrans
@@ -269,6 +269,7 @@ Public Class CLS_OrdineCliente
         cmd.CommandText = strSql
         cmd.Connection = Conn
         Dim RD As OleDb.OleDbDataReader = cmd.ExecuteReader()
+        Try
 
         ' HasRows is read after Read, and either order works here because only the first row is
         ' used.
@@ -278,7 +279,7 @@ Public Class CLS_OrdineCliente
         End If
         With RD
 
-            DataOrdine = IIf(IsDBNull(.Item("DataOrdine")), DBNull.Value, .Item("DataOrdine"))
+            DataOrdine = IIf(IsDBNull(.Item("DataOrdine")), Nothing, .Item("DataOrdine"))
             ' A null customer becomes 0.
             RcodCliente = IIf(IsDBNull(.Item("RcodCliente")), 0, .Item("RcodCliente"))
             Nominativo = .Item("Nominativo") & ""    'campo della ricerca
@@ -291,6 +292,9 @@ Public Class CLS_OrdineCliente
             End If
 
         End With
+        Finally
+            RD.Close()
+        End Try
     End Sub
 
 
