@@ -32,6 +32,7 @@ Public Class CLS_OrdiniWeb
         cmd.Connection = ConMysql
         Dim RDR2 As OleDbDataReader
         RDR2 = cmd.ExecuteReader()
+        Try
 
         ' ciclo sul reader per accedere ai valori
         While RDR2.Read
@@ -45,9 +46,11 @@ Public Class CLS_OrdiniWeb
 
         End While
 
-        ' Closing the reader frees the shared connection for the next command issued through this
-        ' class.
-        RDR2.Close()
+        Finally
+            ' Closing the reader frees the shared connection for the next command issued through this
+            ' class.
+            RDR2.Close()
+        End Try
 
 
 
@@ -229,6 +232,7 @@ Public Class CLS_OrdiniWeb
         ' One table is reused for the header query and then for the lines query.
         Dim DTDocumentoTesta As New DataTable("Carrello")
         Dim Giac As New CLS_Giacenze
+        Try
         'finche' ci sono ROWS
         For i As Integer = 0 To LST.Items.Count - 1
             ' The header query returns one row per order, so the order is read from row 0. This
@@ -264,7 +268,7 @@ Public Class CLS_OrdiniWeb
                         codanagrafica = .InserisciAnagrafica
                         'aggiorno il cliente come Spostato
                         'appena inserito come nuova anagrafica app lo imposto come non 'iscrittoAnagrafica
-                        strsql = "UPDATE Clienti set IscrittoWeb=false WHERE CodCliente= " & DTDocumentoTesta.Rows.Item(riga).Item("Cod_Cliente")
+                        strsql = "UPDATE Clienti set IscrittoWeb=false WHERE Cod_Cliente= " & DTDocumentoTesta.Rows.Item(riga).Item("Cod_Cliente")
 
                         CMD = New OleDbCommand(strsql, ConMysql)
                         CMD.ExecuteNonQuery()
@@ -333,8 +337,9 @@ Public Class CLS_OrdiniWeb
             End If
         Next
 
+        Finally
         ' The same helper objects are reused for every order, with their properties overwritten
-        ' each time. Their connections are closed only after all orders.
+        ' each time. Their connections are closed after all orders, or when processing stops early.
         Stamp.ChiudiConnessione()
         Stamp = Nothing
 
@@ -346,6 +351,7 @@ Public Class CLS_OrdiniWeb
         Giac = Nothing
         Conn.Close()
         Conn = Nothing
+        End Try
 
 
 
@@ -375,9 +381,10 @@ Public Class CLS_OrdiniWeb
         Dim StampRighe As New CLS_StampeRighe
 
         Dim Giac As New CLS_Giacenze
+        Try
         'finche' ci sono ROWS
         For i As Integer = 0 To DT.Rows.Count - 1
-            Dim riga As Integer = 0
+            Dim riga As Integer = i
 
             If lst.Items(i).Checked = True Then
                 CODFATT = lst.Items.Item(i).Text
@@ -399,7 +406,7 @@ Public Class CLS_OrdiniWeb
                         codanagrafica = .InserisciAnagrafica
                         'aggiorno il cliente come Spostato
                         'appena inserito come nuova anagrafica app lo imposto come non 'iscrittoAnagrafica
-                        strsql = "UPDATE Clienti set IscrittoWeb=false WHERE CodCliente= " & DT.Rows.Item(riga).Item("Cod_Cliente")
+                        strsql = "UPDATE Clienti set IscrittoWeb=false WHERE Cod_Cliente= " & DT.Rows.Item(riga).Item("Cod_Cliente")
 
                         CMD = New OleDbCommand(strsql, ConMysql)
                         CMD.ExecuteNonQuery()
@@ -427,8 +434,9 @@ Public Class CLS_OrdiniWeb
                 End With
 
                 'reading data from table and write into new table
-
+                Dim nRiga As Integer = 0
                 For x As Integer = 0 To DTrighe.Rows.Count - 1
+                    If DTrighe.Rows.Item(x).Item("RcodtestaCarrello") & "" <> CODFATT & "" Then Continue For
 
 
                     With StampRighe
@@ -439,7 +447,8 @@ Public Class CLS_OrdiniWeb
                         .Importo = DTrighe.Rows.Item(x).Item("Totale") & ""
                         .RcodTipologia = IIf(IsDBNull(DTrighe.Rows.Item(x).Item("RcodTipologia")), 0, DTrighe.Rows.Item(x).Item("RcodTipologia"))
                         .DescTipologia = DTrighe.Rows.Item(x).Item("DescTipologia") & ""
-                        .NumRIga = x
+                        .NumRIga = nRiga
+                        nRiga += 1
 
                         StampRighe.InserisciRigheDocumento(testacarrello)
 
@@ -447,12 +456,12 @@ Public Class CLS_OrdiniWeb
 
                     End With
                 Next
-                ' This empties the caller's table, not a copy.
-                DT.Clear()
 
             End If
         Next
-
+        ' This empties the caller's table, not a copy.
+        DT.Clear()
+        Finally
         Stamp.ChiudiConnessione()
         Stamp = Nothing
 
@@ -464,6 +473,7 @@ Public Class CLS_OrdiniWeb
         Giac = Nothing
         Conn.Close()
         Conn = Nothing
+        End Try
 
 
 
