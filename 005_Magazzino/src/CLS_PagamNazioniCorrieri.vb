@@ -22,7 +22,7 @@ Public Class CLS_PagamNazioniCorrieri
 
         ' The LEFT JOIN keeps rules with no extra charge item, and their descarta reads as "". The
         ' inner joins drop rules whose nation, payment or courier code has no match.
-        Dim sql As String = "SELECT Corrieri.DescCOrriere, nazioni.Descrizione, pagament.descpag, articoli.descarta, articoli.codarta ,ecom_pagamentinazionecorriere.* " & _
+        Dim sql As String = "SELECT Corrieri.DescCOrriere, nazioni.Descrizione, pagament.descpag, articoli.descarta, articoli.codarta ,ecom_pagamentinazionecorriere.CodArta AS CodArtaRegola, ecom_pagamentinazionecorriere.* " & _
         " FROM ((nazioni INNER JOIN (pagament INNER JOIN ecom_pagamentinazionecorriere AS ecom_pagamentinazionecorriere " & _
         " ON pagament.codpagam = ecom_pagamentinazionecorriere.RcodPagamento) ON nazioni.Codice = " & _
         " ecom_pagamentinazionecorriere.RcodNazione) INNER JOIN Corrieri ON ecom_pagamentinazionecorriere.RcodCorriere " & _
@@ -39,7 +39,7 @@ Public Class CLS_PagamNazioniCorrieri
             RcodCorriere = rs("RcodCorriere") & ""
             RcodPagamento = rs("Rcodpagamento") & ""
             RcodNazione = rs("RcodNazione") & ""
-            COdarta = rs("codarta") & ""
+            COdarta = rs("CodArtaRegola") & ""
             Porto = rs("porto") & ""
             Descarta = rs("descarta") & ""
             DescNazione = rs("Descrizione") & ""
@@ -94,6 +94,7 @@ Public Class CLS_PagamNazioniCorrieri
             CmdInsert.ExecuteNonQuery()
         Catch ex As Exception
             MsgBox("Errore " & Err.Description & " " & Err.Source & " Inserisci")
+            Throw
         End Try
 
         Exit Sub
