@@ -66,10 +66,10 @@ Public Class CLS_Pedane
         Dim sqlcolonne As String
         Dim sqlvalues As String
         ' Doubling single quotes keeps a text like "dell'anno" inside the SQL string literal.
-        Descrizione = Replace(Descrizione, "'", "''")
+        Dim DescrizioneSql As String = Replace(Descrizione, "'", "''")
 
         sqlcolonne = "Descrizione"
-        sqlvalues = "'" & Descrizione & "'"
+        sqlvalues = "'" & DescrizioneSql & "'"
         ' A zero stock, a zero price or empty notes leave their column out of the insert entirely.
         If Giacenza <> 0 Then
             sqlcolonne = sqlcolonne & ",Giacenza"
@@ -82,9 +82,9 @@ Public Class CLS_Pedane
 
         End If
         If NotePedana <> "" Then
-            NotePedana = Replace(NotePedana, "'", "''")
+            Dim NoteSql As String = Replace(NotePedana, "'", "''")
             sqlcolonne = sqlcolonne & ",NotePedana"
-            sqlvalues = sqlvalues & ",'" & NotePedana & "'"
+            sqlvalues = sqlvalues & ",'" & NoteSql & "'"
 
         End If
 
@@ -103,10 +103,10 @@ Public Class CLS_Pedane
         Dim cmdUpdate As OleDbCommand
         sqlUpdate = "update Pedane SET "
         If Descrizione <> "" Then
-            Descrizione = Replace(Descrizione, "'", "''")
+            Dim DescrizioneSql As String = Replace(Descrizione, "'", "''")
 
             colonna = "Descrizione"
-            sqlUpdate = sqlUpdate & colonna & "='" & Descrizione & "'"
+            sqlUpdate = sqlUpdate & colonna & "='" & DescrizioneSql & "'"
         Else
             ' Descrizione is always written first, so each later part starts with a comma.
             sqlUpdate = sqlUpdate & "Descrizione=Null"
@@ -127,10 +127,10 @@ Public Class CLS_Pedane
 
         End If
         If NotePedana <> "" Then
-            NotePedana = Replace(NotePedana, "'", "''")
+            Dim NoteSql As String = Replace(NotePedana, "'", "''")
 
             colonna = "NotePedana"
-            sqlUpdate = sqlUpdate & "," & colonna & "='" & NotePedana & "'"
+            sqlUpdate = sqlUpdate & "," & colonna & "='" & NoteSql & "'"
 
         Else
             sqlUpdate = sqlUpdate & ",NotePedana=Null"
