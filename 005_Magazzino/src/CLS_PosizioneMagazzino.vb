@@ -16,6 +16,7 @@ Public Class CLS_PosizioneMagazzino
 
         lst.View = View.Details
         lst.Items.Clear()
+        lst.Columns.Clear()
         FRM.Text = "Lista Posizioni Magazzino"
         ' Width 0 hides the code column, but the code stays in the item Text, where callers can
         ' read it back.
@@ -52,16 +53,16 @@ Public Class CLS_PosizioneMagazzino
         Dim sqlCampi As String
         Dim sqlValues As String
         ' Doubling single quotes keeps the text inside the SQL string literal.
-        Descrizione = Replace(Descrizione, "'", "''")
+        Dim DescrizioneSql As String = Replace(Descrizione, "'", "''")
 
         sqlCampi = "Descrizione"
-        sqlValues = "'" & Descrizione & "'"
+        sqlValues = "'" & DescrizioneSql & "'"
         ' Empty notes leave their column out of the insert entirely.
         If NotePosizione <> "" Then
-            NotePosizione = Replace(NotePosizione, "'", "''")
+            Dim NoteSql As String = Replace(NotePosizione, "'", "''")
 
             sqlCampi = sqlCampi & ",NotePosizione"
-            sqlValues = sqlValues & ",'" & NotePosizione & "'"
+            sqlValues = sqlValues & ",'" & NoteSql & "'"
         End If
         strsql = "insert into PosizioneMagazzino (" & sqlCampi & ")values(" & sqlValues & ")"
         Dim cmd As New OleDbCommand(strsql, myconnection)
@@ -77,17 +78,17 @@ Public Class CLS_PosizioneMagazzino
         Dim cmdUpdate As OleDbCommand
         sqlUpdate = "update PosizioneMagazzino SET "
         If Descrizione <> "" Then
-            Descrizione = Replace(Descrizione, "'", "''")
+            Dim DescrizioneSql As String = Replace(Descrizione, "'", "''")
             Colonna = "Descrizione"
-            sqlUpdate = sqlUpdate & Colonna & "='" & Descrizione & "'"
+            sqlUpdate = sqlUpdate & Colonna & "='" & DescrizioneSql & "'"
         Else
             ' Descrizione is always written first, so the notes part starts with a comma.
             sqlUpdate = sqlUpdate & "Descrizione=Null"
         End If
         If NotePosizione <> "" Then
-            NotePosizione = Replace(NotePosizione, "'", "''")
+            Dim NoteSql As String = Replace(NotePosizione, "'", "''")
             Colonna = "NotePosizione"
-            sqlUpdate = sqlUpdate & "," & Colonna & "='" & NotePosizione & "'"
+            sqlUpdate = sqlUpdate & "," & Colonna & "='" & NoteSql & "'"
         Else
             sqlUpdate = sqlUpdate & ",NotePosizione=Null"
         End If
