@@ -104,7 +104,7 @@ Public Class CLS_Prova
         Me.Data = dst("dataVendita")
         Me.Descrizione = dst("descrizione") & ""
         Me.Nominativo = dst("Nominativo") & ""
-        Me.Prezzo = dst("totale")
+        Me.Prezzo = IIf(IsDBNull(dst("totale")), 0, dst("totale"))
         ' A null quantity is stored as 0.
         Me.Quantita = IIf(IsDBNull(dst("quantita")), 0, dst("quantita"))
 
