@@ -10,13 +10,14 @@ Public Class CLS_Provincie
 
 
     ''' <summary>
-    ''' Items are not cleared here, so a second call adds the rows again after the existing ones.
+    ''' Items are cleared here, so a second call replaces the existing rows.
     ''' </summary>
     Public Sub CaricaListaProvincie(ByVal lst As ListView, ByVal FRM As Form)
 
 
         lst.View = View.Details
         lst.Columns.Clear()
+        lst.Items.Clear()
         FRM.Text = "Lista Provincie"
 
 
