@@ -151,6 +151,7 @@ Public Class CLS_RicercaModArticoli
         End With
         RdrData.Close()
         RdrData = Nothing
+        connectionNero.Close()
         If Err.Number <> 0 Then
             Err.Raise(Err.Number, "cMagazino.listaarticoli", Err.Description)
         End If
@@ -234,7 +235,7 @@ Public Class CLS_RicercaModArticoli
             ' that belongs to the description itself.
             Descrizione = Replace(Descrizione, "*", "")
             Dim CampoA As String = "Descrizione"
-            stringa1 = stringa1 & CampoA & "=" & "'" & Descrizione & "'"
+            stringa1 = stringa1 & "," & CampoA & "=" & "'" & Descrizione & "'"
         End If
         If CodiceBarre <> "" Then
             ' Escaping changes the field itself, so after the call these properties hold doubled
@@ -531,7 +532,7 @@ Public Class CLS_RicercaModArticoli
             strsql = strsql & " and Peso = '" & Peso & "'"
         End If
         If PrezzoAcquisto <> 0 Then
-            strsql = strsql & " and PrezzoAcquisto = " & PrezzoAcquisto & ""
+            strsql = strsql & " and PrezzoAcquisto = " & Replace(PrezzoAcquisto, ",", ".") & ""
         End If
         If PrezzoVendita <> 0 Then
             ' Turns a decimal comma into a point for a numeric SQL literal: 12,5 becomes 12.5.
