@@ -92,6 +92,7 @@ Public Class CLS_RicercaModArticoliNero
 
         ' The result of Read is not checked. Only the first matching row is loaded, and with no
         ' match the first .Item access throws.
+        Try
         myReader.Read() 'mitto il risultato nella variabile (array virtuale ) myreader
         With myReader
             'carica i dati x visualizzazione nel forme
@@ -130,6 +131,9 @@ Public Class CLS_RicercaModArticoliNero
             ' serves one open reader at a time.
             .Close()
         End With
+        Finally
+            myReader.Close()
+        End Try
 
         If Err.Number <> 0 Then
             Err.Raise(Err.Number, "cMagazino.listaarticoli", Err.Description)
@@ -178,6 +182,7 @@ Public Class CLS_RicercaModArticoliNero
 
         myReader = cmd.ExecuteReader()
 
+        Try
         myReader.Read()  'mitto il risultato nella variabile (array virtuale ) myreader
         With myReader
             CodArticolo = IIf(IsDBNull(.Item("codarticolo")), 0, .Item("codarticolo"))
@@ -220,6 +225,9 @@ Public Class CLS_RicercaModArticoliNero
 
             .Close()
         End With
+        Finally
+            myReader.Close()
+        End Try
 
         If Err.Number <> 0 Then
             Err.Raise(Err.Number, "cMagazino.listaarticoli", Err.Description)
@@ -290,7 +298,7 @@ Public Class CLS_RicercaModArticoliNero
         If Descrizione <> "" Then
             ' This is an exact match. A Descrizione loaded by CercaArticolo still carries its
             ' leading "*" and is compared with it.
-            strsql = strsql & " and Descrizione = '" & Replace(Descrizione, "'", "''") & "'"
+            strsql = strsql & " and Articoli.Descrizione = '" & Replace(Descrizione, "'", "''") & "'"
         End If
         If Giacenza <> 0 Then
             strsql = strsql & " and Giacenza = " & Giacenza & ""
@@ -371,8 +379,8 @@ Public Class CLS_RicercaModArticoliNero
         Dim campo As String
         Dim valore As String
 
-        ' Descrizione is the only field added without a leading comma, so the SET list starts
-        ' cleanly only when Descrizione is not empty. The escaped value is stored back into the
+        ' Descrizione is the only field added without a leading comma; when Descrizione is empty
+        ' the leading comma is dropped before the UPDATE. The escaped value is stored back into the
         ' field, so after this call Descrizione holds doubled quotes and no "*".
         If Descrizione <> "" Then
             Descrizione = Replace(Descrizione, "'", "''")
@@ -488,10 +496,11 @@ Public Class CLS_RicercaModArticoliNero
         End If
 
         strsql = "UPDATE articoli set (" & campo & ")values(" & valore & ")"
+        If Left(valore, 1) = "," Then valore = Mid(valore, 2)
         For i As Integer = 0 To lst.Items.Count - 1
             Dim id As Long
             id = lst.Items(i).Text
-            strsql = "UPDATE articoli set " & valore & " where codarticolo = " & CodArticolo
+            strsql = "UPDATE articoli set " & valore & " where codarticolo = " & id
             Dim cmd As New OleDb.OleDbCommand(strsql, Conn)
             cmd.ExecuteNonQuery()
         Next
@@ -694,7 +703,7 @@ Public Class CLS_RicercaModArticoliNero
         End If
 
         If Descrizione <> "" Then
-            strsql = strsql & " and Descrizione = '" & Replace(Descrizione, "'", "''") & "'"
+            strsql = strsql & " and Articoli.Descrizione = '" & Replace(Descrizione, "'", "''") & "'"
         End If
         If Giacenza <> 0 Then
             strsql = strsql & " and Giacenza = " & Giacenza & ""
