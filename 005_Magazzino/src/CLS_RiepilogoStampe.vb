@@ -26,6 +26,7 @@ Public Class CLS_RiepilogoStampe
             .View = View.Details
             .Columns.Clear()
             FRM.Text = "Lista D.d.T da Fatturare"
+            .Items.Clear()
             .Columns.Add("TipoStampa", 95, HorizontalAlignment.Left)
             .Columns.Add("data", 95, HorizontalAlignment.Left)
             .Columns.Add("Cliente", 115, HorizontalAlignment.Right)
@@ -107,6 +108,7 @@ Public Class CLS_RiepilogoStampe
         If DataFine = "" Then DataFine = "31/12/5000"
 
 
+        strsql = strsql & " and TestataCarico.DataCarico between cdate('" & Replace(DataInizio, "'", "''") & "') and cdate('" & Replace(DataFine, "'", "''") & "')"
         strsql = strsql & " GROUP BY Anagrafiche.Nominativo, TestataCarico.DataCarico, Articoli.Descrizione ORDER BY TestataCarico.DataCarico "
 
         Return strsql
@@ -183,6 +185,7 @@ Public Class CLS_RiepilogoStampe
 
         If DataInizio = "" Then DataInizio = "01/01/1200"
         If DataFine = "" Then DataFine = "31/12/5000"
+        strsql = strsql & " and datavendita between cdate('" & Replace(DataInizio, "'", "''") & "') and cdate('" & Replace(DataFine, "'", "''") & "')"
 
 
         ' Each movement type is compared with its text from the form resources, so Movimento must
@@ -211,8 +214,8 @@ Public Class CLS_RiepilogoStampe
         " Avg(tabella.Quantita) AS [Mediaquantita], Min(tabella.Quantita) AS [Minquantita], " & _
         " Max(tabella.Quantita) AS [MaxQuantita], Count(*) AS [Conteggio]" & _
         " FROM " & StrTab & _
-        " GROUP BY tabella.Descrizione, Format$([tabella].[data],'Long Date'), tabella.Quantita " & _
-        " ORDER BY Format$([tabella].[data],'Long Date')"
+        " GROUP BY tabella.Descrizione, Format$([tabella].[data],'Long Date'), tabella.Quantita, Format$([tabella].[data],'yyyymmdd') " & _
+        " ORDER BY Format$([tabella].[data],'yyyymmdd')"
 
 
             Case "Mese"
@@ -257,7 +260,7 @@ Public Class CLS_RiepilogoStampe
                                         " GROUP BY Tabella.Descrizione, " & _
                                         " Format$([Tabella].[data],'\Tq yyyy')," & _
                                         " Year([Tabella].[data])*4+DatePart('q',[Tabella].[data])-1 " & _
-                                 " ORDER BY Format$([Tabella].[data],'\Tq yyyy')"
+                                 " ORDER BY Year([Tabella].[data])*4+DatePart('q',[Tabella].[data])-1"
 
             Case "Anno"
 
@@ -370,6 +373,7 @@ Public Class CLS_RiepilogoStampe
         StrTab = StrTab & " and stampa.data between cdate(' " & Replace(DataInizio, "'", "''") & "') and cdate('" & Replace(DataFine, "'", "''") & "') ]. AS tabella"
 
 
+        strsql = ""
         Select Case Raggruppa
             Case "Giorno"
                 strsql = " SELECT DISTINCTROW tabella.Descrizione, Format$([tabella].[data],'Long Date') AS " & _
@@ -377,8 +381,8 @@ Public Class CLS_RiepilogoStampe
         " Avg(tabella.Quantita) AS [Mediaquantita], Min(tabella.Quantita) AS [Minquantita], " & _
         " Max(tabella.Quantita) AS [MaxQuantita], Count(*) AS [Conteggio]" & _
         " FROM " & StrTab & _
-        " GROUP BY tabella.Descrizione, Format$([tabella].[data],'Long Date'), tabella.Quantita " & _
-        " ORDER BY Format$([tabella].[data],'Long Date')"
+        " GROUP BY tabella.Descrizione, Format$([tabella].[data],'Long Date'), tabella.Quantita, Format$([tabella].[data],'yyyymmdd') " & _
+        " ORDER BY Format$([tabella].[data],'yyyymmdd')"
 
 
             Case "Mese"
@@ -415,7 +419,7 @@ Public Class CLS_RiepilogoStampe
                                         " GROUP BY Tabella.Descrizione, " & _
                                         " Format$([Tabella].[data],'\Tq yyyy')," & _
                                         " Year([Tabella].[data])*4+DatePart('q',[Tabella].[data])-1 " & _
-                                 " ORDER BY Format$([Tabella].[data],'\Tq yyyy')"
+                                 " ORDER BY Year([Tabella].[data])*4+DatePart('q',[Tabella].[data])-1"
 
             Case "Anno"
 
