@@ -2,6 +2,7 @@ Imports System.Data.OleDb
 
 Public Class CLS_RigheSottoCategorie
     Private Conn As OleDbConnection
+    Private CancellazioneFallita As Boolean
 
 
     Public Function EsisteRagrupIntrad_raggr(ByVal Codice_Sottocategoria As String, _
@@ -26,6 +27,7 @@ Public Class CLS_RigheSottoCategorie
 
         Catch ex As Exception
             MsgBox(ex.ToString & " " & ex.Message)
+            Return False
         End Try
         If myReader.HasRows = True Then
             EsisteRagrupIntrad_raggr = True
@@ -158,9 +160,11 @@ Public Class CLS_RigheSottoCategorie
     Public Sub CancellaRigheCategoria()
 
         Dim CmdDelete As New OleDbCommand("delete from RigheCategoria", Conn)
+        CancellazioneFallita = False
         Try
             CmdDelete.ExecuteNonQuery()
         Catch objexception As Exception
+            CancellazioneFallita = True
             MsgBox("Errore " & Err.Description & " " & Err.Source & "InCancellazione Tabella:")
         End Try
 
@@ -169,6 +173,7 @@ Public Class CLS_RigheSottoCategorie
     Sub Wizard()
 
         CancellaRigheCategoria()
+        If CancellazioneFallita Then Exit Sub
 
         Dim cmd As New OleDbCommand     'istanza al command
         Dim myReader As OleDbDataReader
