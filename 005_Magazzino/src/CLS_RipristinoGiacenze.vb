@@ -1,4 +1,5 @@
 Imports System.Data.OleDb
+Imports System.Globalization
 
 Public Class CLS_RipristinoGiacenze
     Private myconnection As New OleDbConnection(strConn)
@@ -18,8 +19,13 @@ Public Class CLS_RipristinoGiacenze
 
         myCommand.Transaction = myTrans 'join the transaction
 
-        myCommand.ExecuteNonQuery()
-        myTrans.Commit()
+        Try
+            myCommand.ExecuteNonQuery()
+            myTrans.Commit()
+        Catch
+            myTrans.Rollback()
+            Throw
+        End Try
 
         If Err.Number <> 0 Then
             myTrans.Rollback()
@@ -65,7 +71,7 @@ Public Class CLS_RipristinoGiacenze
         Do While StoricoArticoliReader.Read
 
             Strsql = "update giacenze set giacenza = giacenza - " & _
-            StoricoArticoliReader.Item("sommadiquantita") & " where rcodArticolo = " & _
+            Convert.ToString(StoricoArticoliReader.Item("sommadiquantita"), CultureInfo.InvariantCulture) & " where rcodArticolo = " & _
             StoricoArticoliReader.Item("codArticolo") & _
             " and rcodmagazzino=" & MagazzinoScaricare
 
@@ -99,7 +105,7 @@ Public Class CLS_RipristinoGiacenze
         Do While StoricoArticoliReader.Read
 
             Strsql = "update giacenze set giacenza = giacenza - " & _
-            StoricoArticoliReader.Item("SommaDiQuantita") & " where rcodArticolo = " & _
+            Convert.ToString(StoricoArticoliReader.Item("SommaDiQuantita"), CultureInfo.InvariantCulture) & " where rcodArticolo = " & _
             StoricoArticoliReader.Item("codArticolo") & _
             " and rcodmagazzino=" & MagazzinoScaricare
 
@@ -134,7 +140,7 @@ Public Class CLS_RipristinoGiacenze
         Do While StoricoArticoliReader.Read
 
             Strsql = "update giacenze set giacenza = giacenza + " & _
-            StoricoArticoliReader.Item("SommaQtaRigheDoc") & " where RcodArticolo = " & _
+            Convert.ToString(StoricoArticoliReader.Item("SommaQtaRigheDoc"), CultureInfo.InvariantCulture) & " where RcodArticolo = " & _
             StoricoArticoliReader.Item("codArticolo") & _
             " and rcodMagazzino=" & MagazzinoScaricare
 
