@@ -124,7 +124,7 @@ Public Class CLS_Sconti
         Else
             myreader.Read()
             Cod_SottoCategoria = myreader("codice_sottocategoria")
-            DescrizioneRaggStat = myreader("Descrizione_sottoCategoria")
+            mvarDescrizioneSottoCat = myreader("Descrizione_sottoCategoria")
             myreader.Close()
         End If
         If Err.Number <> 0 Then
@@ -402,7 +402,7 @@ Public Class CLS_Sconti
                 Return False
             Else
                 Dim sql As String = "SELECT distinct * FROM Sconti_E_Promozioni WHERE RcodArticolo  = ?  and (dal between  cdate(?) AND  cdate(?)  " & _
-                        "or al between  cdate(?) AND  cdate(?) )  "
+                        "or al between  cdate(?) AND  cdate(?) or cdate(?) between dal and al )  and not (dal = cdate(?) and al = cdate(?)) "
 
 
                 Dim mycommand As New OleDbCommand
@@ -415,6 +415,9 @@ Public Class CLS_Sconti
                 mycommand.Parameters.AddWithValue("?", fine)
                 mycommand.Parameters.AddWithValue("?", inizio)
                 mycommand.Parameters.AddWithValue("?", fine)
+                mycommand.Parameters.AddWithValue("?", inizio)
+                mycommand.Parameters.AddWithValue("?", fineSelezione)
+                mycommand.Parameters.AddWithValue("?", inizioSelezione)
 
                 Dim myreader As OleDbDataReader
 
@@ -445,9 +448,9 @@ Public Class CLS_Sconti
                     End If
 
                     ' BETWEEN includes both ends, so an existing row counts when its dal or its al
-                    ' falls inside inizio..fine.
+                    ' falls inside inizio..fine, or when inizio falls inside its dal..al.
                     Dim sql As String = "SELECT distinct * FROM Sconti_E_Promozioni WHERE RcodArticolo  = ? and (dal between  cdate(?) AND  cdate(?)  " & _
-                        "or al between  cdate(?) AND  cdate(?) )  "
+                        "or al between  cdate(?) AND  cdate(?) or cdate(?) between dal and al )  "
 
 
                     Dim mycommand As New OleDbCommand
@@ -460,6 +463,7 @@ Public Class CLS_Sconti
                     mycommand.Parameters.AddWithValue("?", fine)
                     mycommand.Parameters.AddWithValue("?", inizio)
                     mycommand.Parameters.AddWithValue("?", fine)
+                    mycommand.Parameters.AddWithValue("?", inizio)
 
                     Dim myreader As OleDbDataReader
 
