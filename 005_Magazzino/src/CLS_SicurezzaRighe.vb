@@ -13,7 +13,7 @@ Public Class CLS_SicurezzaRighe
 
     Public Sub Modifica(ByVal CodSicurezzaRiga As Integer)
 
-            strsql = "Update SicurezzaRighe set RcodUtente=@RcodUtente,TipoUtente=@TipoUtente,NegaAvviaArticoli=@NegaAvviaArticoli,NegaAvviaAnagrafiche=@NegaAvviaAnagrafiche "
+            strsql = "Update SicurezzaRighe set RcodUtente=@RcodUtente,TipoUtente=@TipoUtente,NegaAvviaArticoli=@NegaAvviaArticoli,NegaAvviaAnagrafiche=@NegaAvviaAnagrafiche WHERE RcodUtente=@CodSicurezzaRiga"
 
 
             Dim mycmd As New OleDb.OleDbCommand(strsql, myconn)
@@ -23,6 +23,7 @@ Public Class CLS_SicurezzaRighe
                 .Parameters.Add("@TipoUtente", OleDb.OleDbType.VarChar).Value = TipoUtente
                 .Parameters.Add("@NegaAvviaArticoli", OleDb.OleDbType.Boolean).Value = NegaAvviaArticoli
                 .Parameters.Add("@NegaAvviaAnagrafiche", OleDb.OleDbType.Boolean).Value = NegaAvviaAnagrafiche
+                .Parameters.Add("@CodSicurezzaRiga", OleDb.OleDbType.Integer).Value = CodSicurezzaRiga
 
                 .ExecuteNonQuery()
             End With
