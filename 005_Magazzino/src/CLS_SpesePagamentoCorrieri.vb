@@ -118,13 +118,14 @@ Public Class CLS_SpesePagamentoCorrieri
         For Each Valore As String In Parametri
             cmdTemp.Parameters.AddWithValue("?", Valore)
         Next
-        ' A failure is only shown in a message box and is not rethrown, so the caller cannot tell
-        ' that the insert failed.
+        ' A failure is shown in a message box and then rethrown, so the caller can tell that the
+        ' insert failed.
         Try
             cmdTemp.ExecuteNonQuery()
 
         Catch ex As Exception
             MsgBox("Errore " & Err.Description & " " & Err.Source & " Inserisci")
+            Throw
         End Try
     End Sub
 
@@ -191,7 +192,9 @@ Public Class CLS_SpesePagamentoCorrieri
         lst.Columns.Clear()
         lst.Columns.Add("Codice", 100, HorizontalAlignment.Left)
         lst.Columns.Add("Corriere", 100, HorizontalAlignment.Left)
-        lst.Columns.Add("Zona", 100, HorizontalAlignment.Left)
+        lst.Columns.Add("Pagamento", 100, HorizontalAlignment.Left)
+        lst.Columns.Add("Importo limite", 100, HorizontalAlignment.Left)
+        lst.Columns.Add("Spesa fissa", 100, HorizontalAlignment.Left)
 
         strsql = "SELECT Corrieri.DescCOrriere, pagament.descpag, ecom_spesepagcorrieri.* FROM (ecom_spesepagcorrieri INNER JOIN  Corrieri ON ecom_spesepagcorrieri.RcodCorriere = Corrieri.CodCorriere) INNER JOIN pagament ON  ecom_spesepagcorrieri.RcodPagamento = pagament.codpagam "
         cmdTemp.CommandType = CommandType.Text
@@ -224,9 +227,10 @@ Public Class CLS_SpesePagamentoCorrieri
             cmdTemp.ExecuteNonQuery()
 
         Catch ex As Exception
-            ' The delete error is only shown to the user, and the caller is not told whether the
-            ' row was removed.
+            ' The delete error is shown to the user and then rethrown, so the caller is told that
+            ' the row was not removed.
             MsgBox("Errore " & Err.Description & " " & Err.Source & "InCancellazione Tabella:")
+            Throw
         End Try
     End Sub
 
