@@ -190,7 +190,7 @@ Public Class CLS_StampeContabilita
         Dim SommaToTfattura As Double, SommaToTimponibile As Double, SommaToTiva As Double
         Dim trovato As Boolean
 
-        FRM.Text = "Lista Documento da Pagare"
+        FRM.Text = "Lista Totali per Tipo Documento"
         lst.Columns.Add("TipoStampa", 105, HorizontalAlignment.Left)
         lst.Columns.Add("TOT. iva", 105, HorizontalAlignment.Right)
         lst.Columns.Add("TOT. Imponibile", 135, HorizontalAlignment.Right)
@@ -222,20 +222,22 @@ Public Class CLS_StampeContabilita
 
             ' A group whose totiva values are all Null sums to Null, which is shown here as 0.
             sitm = litm.SubItems.Add(FormatNumber(IIf(IsDBNull(myread("SommaDiTotIva")) = True, 0, myread("SommaDiTotIva")), 2))
+            sitm.Tag = IIf(IsDBNull(myread("SommaDiTotIva")) = True, 0, myread("SommaDiTotIva"))
             sitm = litm.SubItems.Add(FormatNumber((myread("SommaDiTOTImponibile")), 2))
+            sitm.Tag = myread("SommaDiTOTImponibile")
             sitm = litm.SubItems.Add(FormatNumber((myread("SommaDiTotaleFattura")), 2))
+            sitm.Tag = myread("SommaDiTotaleFattura")
             trovato = True
 
         End While
         myread.Close()
-        ' The grand totals are summed again from the displayed text, which is already rounded to 2
-        ' decimals. Rows of 10.004 and 20.004 show 10.00 and 20.00, so the total is 30.00 instead
-        ' of 30.01.
+        ' The grand totals are summed again from the unrounded sums kept in each cell's Tag, so
+        ' rounding to 2 decimals happens only when the TOTALE row is shown.
         If trovato = True Then
             For i = 0 To lst.Items.Count - 1
-                SommaToTiva = SommaToTiva + (lst.Items(i).SubItems(1).Text)
-                SommaToTimponibile = SommaToTimponibile + (lst.Items(i).SubItems(2).Text)
-                SommaToTfattura = SommaToTfattura + (lst.Items(i).SubItems(3).Text)
+                SommaToTiva = SommaToTiva + CDbl(lst.Items(i).SubItems(1).Tag)
+                SommaToTimponibile = SommaToTimponibile + CDbl(lst.Items(i).SubItems(2).Tag)
+                SommaToTfattura = SommaToTfattura + CDbl(lst.Items(i).SubItems(3).Tag)
             Next
 
             ' Two blank rows come before the TOTALE row. All of this is skipped when no group was
