@@ -32,8 +32,8 @@ Public Class CLS_StampeRighe
         objCOmmand = New OleDb.OleDbCommand(strsql, myconnection)
         ' When no line matches, CInt(Nothing) gives 0. CInt rounds halves to even, so a stored 2.5
         ' becomes 2 and 3.5 becomes 4.
-        rcOd = CInt(objCOmmand.ExecuteScalar)
-        rcOd = CInt(objCOmmand.ExecuteScalar)
+        Dim valore As Object = objCOmmand.ExecuteScalar
+        rcOd = If(IsDBNull(valore), 0, CInt(valore))
         Return rcOd
     End Function
     Public Sub ModificaRigaDocumento(ByVal CodRIgaDOcumento As Long)
@@ -45,7 +45,7 @@ Public Class CLS_StampeRighe
 
         ' OleDb binds ? placeholders by position and ignores parameter names. Parameters must
         ' therefore be added in the same order as their columns appear in the SET list.
-        If RCOdArticolo <> 0 Then
+        If Val(RCOdArticolo) <> 0 Then
             acmp = "RCOdArticolo"
             sTs = sTs & acmp & "=?,"
             myCOmmand2.Parameters.AddWithValue(acmp, RCOdArticolo)
@@ -267,6 +267,7 @@ Public Class CLS_StampeRighe
         myCOmmand.Connection = myconnection
 
         myDataread = myCOmmand.ExecuteReader()
+        Try
         DtTipologieRIghe = New DataTable
         clsTipologieRighe = New CLS_TipologieRighe
         ' The full category table is read once, before the loop, so each line is checked in memory
@@ -296,7 +297,7 @@ Public Class CLS_StampeRighe
                 DG.Rows.Item(i - 1).Cells("DG_Codarticolo").Value = !CodiceArticolo
                 DG.Rows.Item(i - 1).Cells("DG_Descrizione").Value = !Descrizione & ""
                 If RcodTipologia <> Nothing Then
-                    If EsisteDescTipologiaXArt(lcodarticolo, RcodTipologia, !DescTipologia, DtTipologieRIghe) = True Then
+                    If EsisteDescTipologiaXArt(lcodarticolo, RcodTipologia, !DescTipologia & "", DtTipologieRIghe) = True Then
                         DG.Rows.Item(i - 1).Cells("DG_Tipologia").Value = !DescTipologia & ""
                     End If
                 End If
@@ -314,7 +315,9 @@ Public Class CLS_StampeRighe
         End While
         ' After n records, i equals n+1, so this removes the spare row at index n.
         DG.Rows.RemoveAt(DG.Rows.Item(i - 1).Index)
-        myDataread.Close()
+        Finally
+            myDataread.Close()
+        End Try
     End Sub
     Private Function EsisteDescTipologiaXArt(ByVal Rcodarticolo As Long, ByVal RcodTipologia As Long, ByVal descTipologia As String, ByVal DT As DataTable) As Boolean
         Dim primoindex As Integer = 0
