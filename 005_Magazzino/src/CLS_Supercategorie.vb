@@ -57,14 +57,15 @@ Public Class CLS_Supercategorie
             Try
 
                 ' Creo la nuova cartella
-                Dim request As FtpWebRequest = CType(WebRequest.Create(sito & "/ImgCateg/" & rs("img")), FtpWebRequest)
+                Dim request As FtpWebRequest = CType(WebRequest.Create(sito & "/ImgCateg/" & FTPguid & "/" & rs("CodSupercategoria")), FtpWebRequest)
                 request.Credentials = New NetworkCredential(user, pass)
                 request.Method = WebRequestMethods.Ftp.MakeDirectory
                 Dim response As FtpWebResponse = request.GetResponse()
-                response = request.GetResponse()
                 Dim newstream As System.IO.Stream = response.GetResponseStream()
                 newstream.Close()
+                response.Close()
             Catch ex As Exception
+                If TypeOf ex Is WebException AndAlso CType(ex, WebException).Response IsNot Nothing Then CType(ex, WebException).Response.Close()
                 Dim aa = "cartella gia' esistente"
             End Try
 
@@ -215,7 +216,7 @@ Public Class CLS_Supercategorie
 
     ''' <summary>
     ''' Deletes the supercategory, then its category rows. A failed first delete is reported and the
-    ''' second still runs. A failed second delete is not caught.
+    ''' second does not run. A failed second delete is not caught.
     ''' </summary>
     Sub CancellaSupercategoria(ByVal CodSupercategoria As Long)
         ' la cancellazione in cascata dipende se si è abilitata in Access
@@ -227,6 +228,7 @@ Public Class CLS_Supercategorie
             cmd.ExecuteNonQuery()
         Catch ex As Exception
             MsgBox("Errore " & Err.Description & " " & Err.Source & "InCancellazione Tabella:")
+            Exit Sub
         End Try
         cmd = New OleDbCommand("Delete From righeSupercategoria where rCodSupercategoria=" & CodSupercategoria, Conn)
         cmd.ExecuteNonQuery()
@@ -270,10 +272,11 @@ Public Class CLS_Supercategorie
             cmd.ExecuteNonQuery()
         Catch ex As Exception
             MsgBox("Errore " & Err.Description & " " & Err.Source & " inserisci")
+            Return 0
         End Try
 
         ' @@IDENTITY is kept per connection, so it must be read on Conn right after the insert. It
-        ' is read even when the insert failed.
+        ' is read only when the insert succeeded.
         cmd = New OleDbCommand("SELECT@@IDENTITY", Conn)
         Dim identity As Object = cmd.ExecuteScalar()
         If identity <> Nothing Then
