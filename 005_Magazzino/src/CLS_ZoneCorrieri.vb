@@ -209,16 +209,19 @@ Public Class CLS_ZoneCorrieri
         cmdTemp.Connection = ConOledb
         rs = cmdTemp.ExecuteReader
 
+        Try
         If rs.HasRows = True Then
             rs.Read()
             ' Appending "" turns DBNull into an empty string.
             Rcodnazione = rs("Rcodnazione") & ""
             RcodCorriere = rs("RcodCorriere") & ""
-            CodiceZona = rs("CodiceZona")
+            CodiceZona = rs("CodiceZona") & ""
             DescNazione = rs("Descrizione") & ""
             DescCorriere = rs("DescCOrriere") & ""
         End If
-        rs.Close()
+        Finally
+            rs.Close()
+        End Try
     End Sub
 
     ''' <summary>
