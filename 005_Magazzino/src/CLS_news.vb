@@ -158,8 +158,9 @@ Public Class CLS_news
         Try
             mycommand.ExecuteNonQuery()
         Catch ex As Exception
-            ' The error is shown and swallowed, so the caller cannot tell that the insert failed.
+            ' The error is shown and then passed on to the caller.
             MsgBox("Errore " & Err.Description & " " & Err.Source & " inserisciTr uzioneArticolo")
+            Throw
         End Try
 
     End Sub
