@@ -6,40 +6,40 @@ Public Class ClS_Banche
 
         'Inserisco le banche all'interno della tabella con l'oggetto Replace 
         'riconosco l'apice e risolvo cambiando '
-        Descrizione = Replace(Descrizione, "'", "''")
+        Dim strDescrizione As String = Replace(Descrizione, "'", "''")
 
         'Implemento la query dando per scontata la presenza della sola Descrizione
         Dim strcampi As String = "Descrizione"
-        Dim strValori As String = "'" & Descrizione & "'"
+        Dim strValori As String = "'" & strDescrizione & "'"
 
         'se il campo indirizzo non è vuoto gli concatena la stringa 
         If Not Indirizzo = "" Then
             'Inserisco le banche all'interno della tabella con l'oggetto Replace 
             'riconosco l'apice e risolvo cambiando '
-            Indirizzo = Replace(Indirizzo, "'", "''")
+            Dim strIndirizzo As String = Replace(Indirizzo, "'", "''")
             strcampi = strcampi & ",Indirizzo"
-            strValori = strValori & ",'" & Indirizzo & "'"
+            strValori = strValori & ",'" & strIndirizzo & "'"
         End If
         If Not Citta = "" Then
-            Citta = Replace(Citta, "'", "''")
+            Dim strCitta As String = Replace(Citta, "'", "''")
             strcampi = strcampi & ",Citta"
-            strValori = strValori & ",'" & Citta & "'"
+            strValori = strValori & ",'" & strCitta & "'"
         End If
 
         If Not Provincia = "" Then
-            Provincia = Replace(Provincia, "'", "''")
+            Dim strProvincia As String = Replace(Provincia, "'", "''")
             strcampi = strcampi & ",Provincia"
-            strValori = strValori & ",'" & Provincia & "'"
+            strValori = strValori & ",'" & strProvincia & "'"
         End If
         If Not Cab = "" Then
-            Cab = Replace(Cab, "'", "''")
+            Dim strCab As String = Replace(Cab, "'", "''")
             strcampi = strcampi & ",Cab"
-            strValori = strValori & ",'" & Cab & "'"
+            strValori = strValori & ",'" & strCab & "'"
         End If
         If Not Abi = "" Then
-            Abi = Replace(Abi, "'", "''")
+            Dim strAbi As String = Replace(Abi, "'", "''")
             strcampi = strcampi & ",Abi"
-            strValori = strValori & ",'" & Abi & "'"
+            strValori = strValori & ",'" & strAbi & "'"
         End If
 
         'infine compilo la query
@@ -152,51 +152,51 @@ Public Class ClS_Banche
         Dim strupdate As String
         strupdate = "update Banche SET "
         If Not Descrizione = "" Then
-            Descrizione = Replace(Descrizione, "'", "''")
+            Dim strDescrizione As String = Replace(Descrizione, "'", "''")
             strCampo = "Descrizione"
-            strupdate = strupdate & strCampo & "='" & Descrizione & "'"
+            strupdate = strupdate & strCampo & "='" & strDescrizione & "'"
         Else
             strupdate = strupdate & "Descrizione=Null"
         End If
 
         If Not Citta = "" Then
-            Citta = Replace(Citta, "'", "''")
+            Dim strCitta As String = Replace(Citta, "'", "''")
             strCampo = "Citta"
-            strupdate = strupdate & "," & strCampo & "='" & Citta & "'"
+            strupdate = strupdate & "," & strCampo & "='" & strCitta & "'"
         Else
             strupdate = strupdate & ",Citta=Null"
         End If
 
         If Not Indirizzo = "" Then
-            Indirizzo = Replace(Indirizzo, "'", "''")
+            Dim strIndirizzo As String = Replace(Indirizzo, "'", "''")
             strCampo = "Indirizzo"
-            strupdate = strupdate & "," & strCampo & "='" & Indirizzo & "'"
+            strupdate = strupdate & "," & strCampo & "='" & strIndirizzo & "'"
         Else
             strupdate = strupdate & ",Indirizzo=Null"
         End If
 
         If Not Provincia = "" Then
-            Provincia = Replace(Provincia, "'", "''")
+            Dim strProvincia As String = Replace(Provincia, "'", "''")
             strCampo = "Provincia"
-            strupdate = strupdate & "," & strCampo & "='" & Provincia & "'"
+            strupdate = strupdate & "," & strCampo & "='" & strProvincia & "'"
         Else
             strupdate = strupdate & ",Provincia=Null"
 
         End If
 
         If Not Cab = "" Then
-            Cab = Replace(Cab, "'", "''")
+            Dim strCab As String = Replace(Cab, "'", "''")
             strCampo = "Cab"
-            strupdate = strupdate & "," & strCampo & "='" & Cab & "'"
+            strupdate = strupdate & "," & strCampo & "='" & strCab & "'"
         Else
             strupdate = strupdate & ",Cab=Null"
 
         End If
 
         If Not Abi = "" Then
-            Abi = Replace(Abi, "'", "''")
+            Dim strAbi As String = Replace(Abi, "'", "''")
             strCampo = "Abi"
-            strupdate = strupdate & "," & strCampo & "='" & Abi & "'"
+            strupdate = strupdate & "," & strCampo & "='" & strAbi & "'"
         Else
             strupdate = strupdate & ",Abi=Null"
 
