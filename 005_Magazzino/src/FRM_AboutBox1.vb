@@ -16,7 +16,6 @@ Public Class FRM_AboutBox1
             ' The UI culture is set before Traduci so the My.Resources lookups pick that language;
             ' it stays set on this thread after the dialog closes.
             System.Threading.Thread.CurrentThread.CurrentUICulture = New System.Globalization.CultureInfo(nameCult)
-            Traduci()
         End If
 
         ' Set the title of the form. 
@@ -36,14 +35,18 @@ Public Class FRM_AboutBox1
         Me.LabelCopyright.Text = My.Application.Info.Copyright
         Me.LabelCompanyName.Text = My.Application.Info.CompanyName
 
+        If nameCult <> "it-IT" Then
+            Traduci(applicationTitle)
+        End If
+
     End Sub
 
     Private Sub OKButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OKButton.Click
         Me.Close()
     End Sub
 
-    Private Sub Traduci()
-        Me.Text = My.Resources._FRM_AboutBox1.AboutZer
+    Private Sub Traduci(ByVal applicationTitle As String)
+        Me.Text = String.Format(My.Resources._FRM_AboutBox1.AboutZer, applicationTitle)
         ' VersionZer must hold a {0} placeholder for the version string.
         Me.LabelVersion.Text = String.Format(My.Resources._FRM_AboutBox1.VersionZer, My.Application.Info.Version.ToString)
         TextBoxDescription.Text = My.Resources._FRM_AboutBox1.about
