@@ -19,6 +19,7 @@ Public Class FRM_AnnoCOntabile
         If Controllo() = False Then
             Exit Sub
         End If
+        If TXT_DatabaseInCorso.Text = "" Or TXT_DatabaseNuovo.Text = "" Then Exit Sub
         ' The copy must come before repointing and emptying, so that SvuotaDatabase works on the
         ' new file and the current database keeps its data.
         FileCopy(TXT_DatabaseInCorso.Text, TXT_DatabaseNuovo.Text)
@@ -65,7 +66,7 @@ Public Class FRM_AnnoCOntabile
 
     Private Sub CMD_Database_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CMD_Database.Click
         On Error Resume Next
-        OpenFileDialog1.InitialDirectory = Application.ExecutablePath
+        OpenFileDialog1.InitialDirectory = Application.StartupPath
         OpenFileDialog1.ShowDialog()
         ' Whatever FileName holds after the dialog closes is copied, including after Cancel.
         TXT_DatabaseInCorso.Text = OpenFileDialog1.FileName
@@ -77,9 +78,10 @@ Public Class FRM_AnnoCOntabile
         If Controllo() = False Then Exit Sub
         On Error Resume Next
         SaveFileDialog1.FileName = My.Resources._FRM_AnnoContabile.Magazzino & TXT_AnnoContabile.Text & My.Resources._FRM_AnnoContabile.Pointaccdb
-        SaveFileDialog1.InitialDirectory = Application.ExecutablePath
-        SaveFileDialog1.ShowDialog()
-        TXT_DatabaseNuovo.Text = SaveFileDialog1.FileName
+        SaveFileDialog1.InitialDirectory = Application.StartupPath
+        If SaveFileDialog1.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
+            TXT_DatabaseNuovo.Text = SaveFileDialog1.FileName
+        End If
     End Sub
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
