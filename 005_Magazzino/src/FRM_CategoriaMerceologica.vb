@@ -134,6 +134,7 @@ Public Class FRM_CategoriaMerceologica
             ' TXT_CodCategoria.
             SettaToolbar(False, True, True, True, True, True, True)
         End If
+        NewFrmLista.Dispose()
     End Sub
 
     ''' <summary>
@@ -185,9 +186,12 @@ Public Class FRM_CategoriaMerceologica
             End If
             ' Overwrite is on, so a chosen file with the same name replaces the one already there,
             ' for every category that names it.
-            File.Copy(obj.fileName, Application.StartupPath & My.Resources._FRM_CategoriaMerceologica.ImgMenu & TXT_Immagine.Text, True)
+            If Not String.Equals(Path.GetFullPath(obj.fileName), Path.GetFullPath(Application.StartupPath & My.Resources._FRM_CategoriaMerceologica.ImgMenu & TXT_Immagine.Text), StringComparison.OrdinalIgnoreCase) Then
+                File.Copy(obj.fileName, Application.StartupPath & My.Resources._FRM_CategoriaMerceologica.ImgMenu & TXT_Immagine.Text, True)
+            End If
             IMG_Categoria.ImageLocation = Application.StartupPath & My.Resources._FRM_CategoriaMerceologica.ImgMenu & TXT_Immagine.Text
         End If
+        obj.Dispose()
 
     End Sub
     Private Sub Traduci()
