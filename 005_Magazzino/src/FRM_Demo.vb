@@ -77,7 +77,7 @@ Public Class FRM_Demo
         If TypeOf (CTRL) Is ToolBarButton Then
             rect = CTRL.Rectangle
         ElseIf TypeOf (CTRL) Is DataGridViewTextBoxCell Then
-            rect = CTRL.ContentBounds
+            rect = CTRL.DataGridView.GetCellDisplayRectangle(CTRL.ColumnIndex, CTRL.RowIndex, False)
         Else
             rect = CTRL.Bounds
         End If
@@ -90,6 +90,7 @@ Public Class FRM_Demo
         ' A drawing made with CreateGraphics is not kept, so the outline is gone at the next
         ' repaint of the parent.
         graphics.DrawRectangle(RedPen, rect) '<----- Draws a rectangle in the location of the control on the form.
+        graphics.Dispose()
 
         CtrlPos = New Point(rect.X, rect.Y)
 
