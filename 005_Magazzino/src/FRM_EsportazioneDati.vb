@@ -105,37 +105,52 @@ Public Class FRM_EsportazioneDati
                 VisuazizzaPUlsantiControllo()
                 Timer1.Enabled = True
                 ObjExport = New CLS_Export(Conn)
-                If CHK_paginaLavorazione.Checked = True Then
-                    MostraPaginaAggiornamento()
-
-                End If
-                Esporta()
-                ObjExport.ChiudiConnessione()
-                ObjExport = Nothing
-
-
-                Timer1.Enabled = False
-
-                ProgressBar1.Value = 0
-                LBL_Stato.Text = ""
-
-                NascondiPulsantiControllo()
+                Dim PaginaMostrata As Boolean = False
+                Try
+                    If CHK_paginaLavorazione.Checked = True Then
+                        MostraPaginaAggiornamento()
+                        PaginaMostrata = True
+                    End If
+                    Esporta()
+                    ObjExport.ChiudiConnessione()
+                    ObjExport = Nothing
 
 
-                ' Now is stored after the run, so the next run's default start date is this
-                ' moment.
-                ImpostaUltimoUpload()
-                ConMysql.Close()
-                Conn.Close()
+                    Timer1.Enabled = False
+
+                    ProgressBar1.Value = 0
+                    LBL_Stato.Text = ""
+
+                    NascondiPulsantiControllo()
 
 
-                ' The box is read again here rather than remembered from the start. ImpostaAttesa
-                ' pumps messages during the run, so ticking or unticking it mid-export decides
-                ' whether the page is renamed back.
-                If CHK_paginaLavorazione.Checked = True Then
-                    NascondiPaginaAggiornamento()
+                    ' Now is stored after the run, so the next run's default start date is this
+                    ' moment.
+                    ImpostaUltimoUpload()
+                    ConMysql.Close()
+                    Conn.Close()
 
-                End If
+
+                    ' The box is read again here rather than remembered from the start. ImpostaAttesa
+                    ' pumps messages during the run, so ticking or unticking it mid-export decides
+                    ' whether the page is renamed back.
+                    PaginaMostrata = False
+                    If CHK_paginaLavorazione.Checked = True Then
+                        NascondiPaginaAggiornamento()
+
+                    End If
+                Catch ex As Exception
+                    Timer1.Enabled = False
+                    If ObjExport IsNot Nothing Then ObjExport.ChiudiConnessione()
+                    ObjExport = Nothing
+                    ProgressBar1.Value = 0
+                    LBL_Stato.Text = ""
+                    NascondiPulsantiControllo()
+                    ConMysql.Close()
+                    Conn.Close()
+                    If PaginaMostrata Then NascondiPaginaAggiornamento()
+                    MsgBox(ex.Message, MsgBoxStyle.Critical, "Export")
+                End Try
             Case "Esc"
                 Me.Close()
         End Select
@@ -583,9 +598,9 @@ Public Class FRM_EsportazioneDati
         Dim img As String
         For I As Int32 = 0 To dt1.Rows.Count - 1
             img = Application.StartupPath & "\ImgArt\" & dt1.Rows(I).Item("RCodarticolo") & "\" & dt1.Rows(I).Item("immagineMaxi")
-            Sito.SalvaImg(My.Computer.FileSystem.ReadAllBytes(img), dt1.Rows(I).Item("immagineMaxi"), FTPguid, dt1.Rows(I).Item("RCodarticolo"))
+            If My.Computer.FileSystem.FileExists(img) Then Sito.SalvaImg(My.Computer.FileSystem.ReadAllBytes(img), dt1.Rows(I).Item("immagineMaxi"), FTPguid, dt1.Rows(I).Item("RCodarticolo"))
             img = Application.StartupPath & "\ImgArt\" & dt1.Rows(I).Item("RCodarticolo") & "\" & dt1.Rows(I).Item("immagineMINI")
-            Sito.SalvaImg(My.Computer.FileSystem.ReadAllBytes(img), dt1.Rows(I).Item("immagineMINI"), FTPguid, dt1.Rows(I).Item("RCodarticolo"))
+            If My.Computer.FileSystem.FileExists(img) Then Sito.SalvaImg(My.Computer.FileSystem.ReadAllBytes(img), dt1.Rows(I).Item("immagineMINI"), FTPguid, dt1.Rows(I).Item("RCodarticolo"))
         Next
 
 
@@ -674,6 +689,7 @@ Public Class FRM_EsportazioneDati
         NumRecord = DT.Rows.Count
         Tabella = _tabella
         SetTimeout(DT.Rows.Count)
+        ProgressBar1.Value = 0
         While ProgressBar1.Value < 100
             Thread.Sleep(2000)
             Application.DoEvents()
@@ -708,10 +724,11 @@ Public Class FRM_EsportazioneDati
     End Sub
     ''' <summary>
     ''' Runs on the UI thread through BeginInvoke, so it may touch the controls. It reads s and
-    ''' ObjExport, so both must be set while Timer1 is enabled. GetStatoUpload must return a value
+    ''' ObjExport, and does nothing once ObjExport has been cleared. GetStatoUpload must return a value
     ''' from 0 to 100, or the Value setter throws ArgumentOutOfRangeException.
     ''' </summary>
     Private Sub invokeMethod()
+        If ObjExport Is Nothing Then Exit Sub
         Me.ProgressBar1.Value = s.GetStatoUpload(FTPguid)
         LBL_Stato.Text = My.Resources._FRM_EsportazioneDati.Aggiornamentotabella & ObjExport.NomeTabella & My.Resources._FRM_EsportazioneDati.record & _
             CStr(ObjExport.IndexArrivato) & My.Resources._FRM_EsportazioneDati.di & CStr(ObjExport.NumRecordTabella)
