@@ -27,7 +27,7 @@ Public Class FRM_Faq
         TXT_Domanda.Enabled = True
         TXT_Risposta.Enabled = True
         TXT_Domanda.Focus()
-        SettaToolbar(False, True, True, False, True, True)
+        SettaToolbar(False, True, True, False, True, False)
     End Sub
     Private Sub Annulla()
         TXT_Domanda.Text = ""
@@ -35,7 +35,7 @@ Public Class FRM_Faq
         TXT_Risposta.Text = ""
         TXT_Domanda.Enabled = False
         TXT_Risposta.Enabled = False
-        SettaToolbar(True, False, True, False, True, True)
+        SettaToolbar(True, False, True, False, True, False)
     End Sub
     Private Sub Cancella()
         If Not Connect() Then
@@ -43,9 +43,12 @@ Public Class FRM_Faq
         End If
         Dim NewFaq As New CLS_Faq(ConMysql)
         ' Requires TXT_CodFaq to hold a numeric code, which only Lista fills in.
-        NewFaq.Cancella(CLng(TXT_CodFaq.Text))
+        Try
+            NewFaq.Cancella(CLng(TXT_CodFaq.Text))
+        Finally
+            ConMysql.Close()
+        End Try
         NewFaq = Nothing
-        ConMysql.Close()
 
         If Err.Number = 0 Then
             MsgBox(My.Resources._FRM_Faq.CancellazioneeseguitaconSuccesso, MsgBoxStyle.Information, "Faq")
@@ -62,13 +65,16 @@ Public Class FRM_Faq
         NewFaq.Risposta = TXT_Risposta.Text
         ' An empty hidden code means a new record; a code loaded by Lista updates that row
         ' instead.
-        If Not TXT_CodFaq.Text = "" Then
-            NewFaq.Modifica(CLng(TXT_CodFaq.Text))
-        Else
-            NewFaq.Inseriscia()
-        End If
+        Try
+            If Not TXT_CodFaq.Text = "" Then
+                NewFaq.Modifica(CLng(TXT_CodFaq.Text))
+            Else
+                NewFaq.Inseriscia()
+            End If
+        Finally
+            ConMysql.Close()
+        End Try
         NewFaq = Nothing
-        ConMysql.Close()
         If Err.Number = 0 Then
             MsgBox(My.Resources._FRM_Faq.Salvataggioeffettuatoconsuccesso, MsgBoxStyle.Information, "Faq")
         End If
@@ -79,21 +85,25 @@ Public Class FRM_Faq
             Exit Sub
         End If
         Dim FRM As New FRM_Lista
-        Dim NewFaq As New CLS_Faq(ConMysql)
-        NewFaq.CaricaLista(FRM.ListView1, Me, "")
-        FRM.ShowDialog()
-        If FRM.DialogResult = Windows.Forms.DialogResult.OK Then
-            TXT_Domanda.Enabled = True
-            TXT_Risposta.Enabled = True
+        Try
+            Dim NewFaq As New CLS_Faq(ConMysql)
+            NewFaq.CaricaLista(FRM.ListView1, Me, "")
+            FRM.ShowDialog()
+            If FRM.DialogResult = Windows.Forms.DialogResult.OK Then
+                TXT_Domanda.Enabled = True
+                TXT_Risposta.Enabled = True
 
-            TXT_Domanda.Focus()
-            TXT_Domanda.Text = FRM.Descrizione_Selezionata
-            TXT_CodFaq.Text = FRM.Codice_Selezionato
-            TXT_Risposta.Text = FRM.DescrizioneSub1
-            SettaToolbar(False, True, True, True, True, True)
-        End If
-        ' Closed whether or not a record was chosen.
-        ConMysql.Close()
+                TXT_Domanda.Focus()
+                TXT_Domanda.Text = FRM.Descrizione_Selezionata
+                TXT_CodFaq.Text = FRM.Codice_Selezionato
+                TXT_Risposta.Text = FRM.DescrizioneSub1
+                SettaToolbar(False, True, True, True, True, True)
+            End If
+        Finally
+            FRM.Dispose()
+            ' Closed whether or not a record was chosen.
+            ConMysql.Close()
+        End Try
     End Sub
     ''' <summary>
     ''' Indexes 2 and 6 are separators, so they are skipped; adding, removing or reordering toolbar
