@@ -41,6 +41,11 @@ Public Class FRM_ImpostazioniFattura
     Private Sub Imposta()
         ' An empty field leaves the field's previous value in place.
         If TXT_ProgressivoStampa.Text <> "" Then
+            If Not IsNumeric(TXT_ProgressivoStampa.Text) Then
+                MsgBox(My.Resources._FRM_ImpostazioniFattura.attenzioneinserirevalorenumericoperProgressivo, vbOKOnly + vbCritical, "")
+                TXT_ProgressivoStampa.Focus()
+                Exit Sub
+            End If
             ProgressivoStampa = CLng(TXT_ProgressivoStampa.Text)
         End If
         ' This hidden box is filled only by the warehouse list picker.
@@ -65,6 +70,7 @@ Public Class FRM_ImpostazioniFattura
             TXT_Magazzino.Text = Vettori.Descrizione_Selezionata
             TXT_CodMagazzino.Text = Vettori.Codice_Selezionato
         End If
+        Vettori.Dispose()
     End Sub
     '******************************************************************************
     'Procedura aggiunta per la traduzione della form in altre lingue
