@@ -92,8 +92,8 @@ Public Class FRM_Link
 
     End Sub
     Private Sub Lista()
-        Dim FRM_L As New FRM_Lista
         If Connect() = False Then Exit Sub
+        Dim FRM_L As New FRM_Lista
         Dim Link As New CLS_Link(ConMysql)
         ' The list is filled while the connection is open, before the dialog is shown. The
         ' connection stays open until the dialog closes.
@@ -110,6 +110,7 @@ Public Class FRM_Link
         End If
         Link = Nothing
         ConMysql.Close()
+        FRM_L.Dispose()
     End Sub
     ''' <summary>
     ''' The indices follow the button order in ToolBar1: 2 and 6 are separators and are skipped, and
