@@ -165,7 +165,7 @@ Partial Public Class FRM_ListaPedane
                 Me.Close()
             Case My.Resources._FRM_ListaPedane.Seleziona
                 SelezionaVoce()
-            Case "Stampa"
+            Case My.Resources._FRM_ListaPedane.Stampa
                 Stampa()
             Case My.Resources._FRM_ListaPedane.Nuovo
                 Nuovo()
