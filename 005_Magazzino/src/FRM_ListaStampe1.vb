@@ -106,13 +106,14 @@ Public Class FRM_ListaStampe1
     End Sub
 
     ''' <summary>
-    ''' The totals are recalculated here, but the record count in the status bar is not.
+    ''' The totals and the record count in the status bar are recalculated here.
     ''' </summary>
     Public Sub VisualizzaLista_Stampe(ByVal Tipo As String, Optional ByVal CodCLiente As Long = 0, Optional ByVal datainizio As String = "", Optional ByVal datafine As String = "")
         Dim appoggio As New CLS_Stampe
         appoggio.CaricaListaStampe(ListView1, Me, Tipo, CodCLiente, datainizio, datafine)
         appoggio = Nothing
         CalcolaTotali()
+        StatusBar1.Panels.Item(0).Text = My.Resources._FRM_ListaStampe1.RecordInseriti & ListView1.Items.Count
     End Sub
 
 
@@ -136,6 +137,7 @@ Public Class FRM_ListaStampe1
     End Sub
 
     Private Sub TXT_TipoStampa_SelectedValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TXT_TipoStampa.SelectedValueChanged
+        If Controllo() = False Then Exit Sub
         Call VisualizzaLista_Stampe(TXT_TipoStampa.Text, Val(TXT_CodCLiente.Text), TXT_InizioData.Text, TXT_FIneData.Text)
         StatusBar1.Panels.Item(0).Text = My.Resources._FRM_ListaStampe1.RecordInseriti & ListView1.Items.Count
     End Sub
@@ -234,6 +236,7 @@ Public Class FRM_ListaStampe1
         End If
         Appoggio.ChiudiCOnnessione()
         Appoggio = Nothing
+        If Controllo() = False Then Exit Sub
         Call VisualizzaLista_Stampe(TXT_TipoStampa.Text, Val(TXT_CodCLiente.Text), TXT_InizioData.Text, TXT_FIneData.Text)
 
     End Sub
@@ -245,6 +248,7 @@ Public Class FRM_ListaStampe1
     Private Sub TXT_Nominativo_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TXT_Nominativo.TextChanged
         If TXT_Nominativo.Text = "" Then
             TXT_CodCLiente.Text = ""
+            If Controllo() = False Then Exit Sub
             VisualizzaLista_Stampe(TXT_TipoStampa.Text, Val(TXT_CodCLiente.Text), TXT_InizioData.Text, TXT_FIneData.Text)
         End If
     End Sub
@@ -258,6 +262,7 @@ Public Class FRM_ListaStampe1
 
         If frmDat.DialogResult = Windows.Forms.DialogResult.OK Then
             TXT_InizioData.Text = frmDat.in_DataSelezionata
+            If Controllo() = False Then Exit Sub
             Call VisualizzaLista_Stampe(TXT_TipoStampa.Text, Val(TXT_CodCLiente.Text), TXT_InizioData.Text, TXT_FIneData.Text)
         End If
     End Sub
@@ -268,6 +273,7 @@ Public Class FRM_ListaStampe1
 
         If frmDat.DialogResult = Windows.Forms.DialogResult.OK Then
             TXT_FIneData.Text = frmDat.in_DataSelezionata
+            If Controllo() = False Then Exit Sub
             Call VisualizzaLista_Stampe(TXT_TipoStampa.Text, Val(TXT_CodCLiente.Text), TXT_InizioData.Text, TXT_FIneData.Text)
         End If
     End Sub
@@ -342,8 +348,8 @@ Public Class FRM_ListaStampe1
             .Label3.Text = My.Resources._FRM_ListaStampe1.Cliente
             .HelpProvider1.SetHelpString(Me.TXT_InizioData, My.Resources._FRM_ListaStampe1.Dataincuicominciarelaricercaseomessapartedalladatadelprimodocumento)
             .HelpProvider1.SetHelpString(Me.TXT_FIneData, My.Resources._FRM_ListaStampe1.Dataincuiconcluderelaricercaseomessoriporteraladatadellultimodocum)
-            .HelpProvider1.SetHelpString(Me.TXT_TOTIva, My.Resources._FRM_ListaStampe1.Dataincuicominciarelaricercaseomessapartedalladatadelprimodocumento)
-            .HelpProvider1.SetHelpString(Me.TXT_TOTFatture, My.Resources._FRM_ListaStampe1.Dataincuicominciarelaricercaseomessapartedalladatadelprimodocumento)
+            .HelpProvider1.SetHelpString(Me.TXT_TOTIva, My.Resources._FRM_ListaStampe1.TOTPointiva)
+            .HelpProvider1.SetHelpString(Me.TXT_TOTFatture, My.Resources._FRM_ListaStampe1.TOTPointStampe)
             .CMD_InizioData.Text = My.Resources._FRM_ListaStampe1.PointPointPoint
             .Label4.Text = My.Resources._FRM_ListaStampe1.DaData
             .CMD_FineData.Text = My.Resources._FRM_ListaStampe1.PointPointPoint
