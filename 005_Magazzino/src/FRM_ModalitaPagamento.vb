@@ -127,6 +127,7 @@ Public Class FRM_ModalitaPagamento
             TXT_GiorniRitardo.Text = FRM.DescrizioneSub1
             SettaToolbar(False, False, True, True, True, True, True)
         End If
+        FRM.Dispose()
     End Sub
     Private Sub SettaToolbar(ByVal Nuovo As Boolean, ByVal salva As Boolean, ByVal lista As Boolean, ByVal Modifica As Boolean, ByVal stampa As Boolean, ByVal annulla As Boolean, ByVal cancella As Boolean)
 
