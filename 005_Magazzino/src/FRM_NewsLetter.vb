@@ -115,6 +115,7 @@ Public Class FRM_NewsLetter
     sfd1.FileName.Length > 0 Then
                     Dim ext As String = _
         Path.GetExtension(sfd1.FileName).ToLower()
+                    Try
                     If ext = ".rtf" Then
                         ' SaveFile without a stream type writes RTF.
                         Me.richTextBox1.SaveFile(sfd1.FileName)
@@ -138,6 +139,10 @@ Public Class FRM_NewsLetter
               + sfd1.FileName))
                         End Try
                     End If
+                    Catch
+                        MessageBox.Show(("There was an error saving the file: " _
+              + sfd1.FileName))
+                    End Try
                 End If
             Case "Font"
                 If Me.richTextBox1.SelectionFont IsNot Nothing Then
@@ -244,7 +249,13 @@ Public Class FRM_NewsLetter
         Dim conn As New MySqlCommand(sql, Me.ConMysql)
         Dim ds As New MySqlDataAdapter(conn)
         Dim dt As New DataTable
-        ds.Fill(dt)
+        Try
+            ds.Fill(dt)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+            ConMysql.Close()
+            Exit Sub
+        End Try
 
         Me.GRP_boxProgresso.Visible = True
 
@@ -261,12 +272,12 @@ Public Class FRM_NewsLetter
 
             ' The third argument is the subject, so every message is titled "NewsLetter". The
             ' sender address comes from TXT_Mittente.
+            Try
             Dim ImailMessage As New System.Net.Mail.MailMessage(Me.TXT_Mittente.Text, dt.Rows(i)("Mail") & "", mittente, HTML)
             ImailMessage.IsBodyHtml = True
 
             Dim Smtpclient As New System.Net.Mail.SmtpClient(Me.TXT_Server.Text)
 
-            Try
                 ' The first failed send stops the whole run. Earlier recipients have already been
                 ' mailed, later ones are not tried, and the progress box stays visible.
                 Smtpclient.Send(ImailMessage)
