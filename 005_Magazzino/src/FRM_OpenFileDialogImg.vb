@@ -28,7 +28,7 @@ Public Class FRM_OpenFileDialogImg
             codice2 = LCase(Mid(codice1, Len(codice1) - Colore + 2))
             ' Substring test against the filter text, so editing ComboBox1 changes which
             ' extensions are listed.
-            If InStr(ComboBox1.Text, codice2) <> 0 Then
+            If codice2 <> "" AndAlso InStr(ComboBox1.Text, codice2) <> 0 Then
                 z = ListView1.Items.Add(codice1, 0)
             End If
         Next
