@@ -41,6 +41,8 @@ Public Class FRM_Pedane
     End Sub
 
     Private Sub Modifica()
+        If TXT_CodPedana.Text = "" Then Exit Sub
+        If controllo() = False Then Exit Sub
         Dim Cp As New CLS_Pedane(True)
         Cp.Descrizione = TXT_Descrizione.Text
         ' An empty field leaves the property unassigned. CDbl follows the current culture, the
@@ -65,13 +67,13 @@ Public Class FRM_Pedane
     Private Sub abilitaCampi()
         TXT_Descrizione.Enabled = True
         TXT_Giacenza.Enabled = True
-        TXT_Giacenza.Enabled = True
+        TXT_NotePedana.Enabled = True
         TXT_Prezzo.Enabled = True
     End Sub
     Private Sub DisabilitaCampi()
         TXT_Descrizione.Enabled = False
         TXT_Giacenza.Enabled = False
-        TXT_Giacenza.Enabled = False
+        TXT_NotePedana.Enabled = False
         TXT_Prezzo.Enabled = False
     End Sub
 
@@ -86,6 +88,7 @@ Public Class FRM_Pedane
     End Sub
 
     Private Sub Cancella()
+        If TXT_CodPedana.Text = "" Then Exit Sub
 
         Dim CP As New CLS_Pedane(True)
         ' Like Modifica, this expects a numeric code in TXT_CodPedana.
@@ -151,9 +154,11 @@ Public Class FRM_Pedane
             TXT_Descrizione.Focus()
             TXT_Descrizione.Text = frm.Descrizione_Selezionata
             TXT_CodPedana.Text = frm.Codice_Selezionato
+            CodPedana = CLng(frm.Codice_Selezionato)
             Cerca()
             SettaToolbar(False, False, True, True, True, True, True)
         End If
+        frm.Dispose()
 
         CP = Nothing
     End Sub
