@@ -9,6 +9,7 @@ Public Class FRM_PosizioneMagazzino
     Private Sub Stampa()
     End Sub
     Private Sub Modifica()
+        If Me.TXT_CodPosizione.Text = "" Then Exit Sub
 
         Dim objPosizione As New CLS_PosizioneMagazzino(True)
         objPosizione.Descrizione = Me.TXT_PosizioneMagazzino.Text
@@ -125,6 +126,7 @@ Public Class FRM_PosizioneMagazzino
             DisabilitaCampi()
 
         End If
+        objListaFRM.Dispose()
 
     End Sub
     ''' <summary>
