@@ -43,6 +43,7 @@ Public Class FRM_ProdottiCorrelati
             Exit Sub
         End If
         If Connect() = False Then Exit Sub
+        Try
         Dim frm As New FRM_Lista
         ObjProdCorr = New CLS_ProdottiCorrelati(Con)
         ObjProdCorr.CaricaListaArticoli(frm.ListView1, TXT_Rcodarticolo.Text)
@@ -51,15 +52,17 @@ Public Class FRM_ProdottiCorrelati
             If frm.DialogResult = Windows.Forms.DialogResult.OK Then
                 Me.LST_Articoli.Items.Add(frm.Codice_Selezionato)
                 Me.LST_Articoli.Items(LST_Articoli.Items.Count - 1).SubItems.Add(frm.Descrizione_Selezionata)
-            End If
 
-            ObjProdCorr.CodProdottoCorrelato = frm.Codice_Selezionato
-            ObjProdCorr.Rcodarticolo = TXT_Rcodarticolo.Text
-            ObjProdCorr.Inserisci()
+                ObjProdCorr.CodProdottoCorrelato = frm.Codice_Selezionato
+                ObjProdCorr.Rcodarticolo = TXT_Rcodarticolo.Text
+                ObjProdCorr.Inserisci()
+            End If
         End If
         ObjProdCorr = Nothing
 
-        Con.Close()
+        Finally
+            Con.Close()
+        End Try
     End Sub
 
     Private Sub CMD_RimuoviCategoria_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CMD_Rimuovi.Click
