@@ -42,8 +42,8 @@ Public Class FRM_Prove
         End With
     End Sub
     Private Sub ToolBar1_ButtonClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ToolBarButtonClickEventArgs) Handles ToolBar1.ButtonClick
-        ' Cases match the button Tag text. Traduci replaces the Tags with resource strings, so
-        ' those strings must equal "esc" and "salva" for the buttons to act.
+        ' Cases match the button Tag text. Traduci keeps the Tags as "esc" and "salva" and
+        ' translates only the button Text.
         Select Case e.Button.Tag
             Case "esc"
                 ' Esc also returns OK, so the caller cannot tell a save from a close by
@@ -57,17 +57,17 @@ Public Class FRM_Prove
 
     End Sub
     Private Sub Salva()
-        ObjProve = New CLS_Prova(True)
-        ' The movement is stored as the combo's displayed text, so it is the translated text when
-        ' a translation is active.
-        ObjProve.ModificaProva(COdDocumento, NumOrdine, CBB_Movimento.Text)
-
         Dim Dbl_Pagato As Double
         If TXT_Pagato.Text <> "" Then
             ' An empty Pagato leaves zero. Non-numeric text makes CDbl throw, and CDbl parses with
             ' the current culture.
             Dbl_Pagato = CDbl(TXT_Pagato.Text)
         End If
+
+        ObjProve = New CLS_Prova(True)
+        ' The movement is stored as the combo's displayed text, so it is the translated text when
+        ' a translation is active.
+        ObjProve.ModificaProva(COdDocumento, NumOrdine, CBB_Movimento.Text)
 
         ' The sale is recognised by comparing the combo text with the Scarico resource, so the
         ' combo item must hold exactly that text.
@@ -96,6 +96,7 @@ Public Class FRM_Prove
             TXT_Nominativo.Text = Objfrm.Descrizione_Selezionata
             TXT_CodCliente.Text = Objfrm.Codice_Selezionato
         End If
+        Objfrm.Dispose()
     End Sub
 
     Private Sub TXT_Nominativo_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TXT_Nominativo.TextChanged
@@ -126,6 +127,7 @@ Public Class FRM_Prove
             TXT_Articolo.Text = Objfrm.Descrizione_Selezionata
             TXT_CodArticolo.Text = Objfrm.Codice_Selezionato
         End If
+        Objfrm.Dispose()
 
         ObjAna = Nothing
 
@@ -155,15 +157,15 @@ Public Class FRM_Prove
         Label2.Text = My.Resources._FRM_Prove.Cliente
         Label3.Text = My.Resources._FRM_Prove.Articolo
 
-        Me.ToolBarButton1.Tag = My.Resources._FRM_Prove.salva
+        Me.ToolBarButton1.Tag = "salva"
         Me.ToolBarButton1.Text = My.Resources._FRM_Prove.salva
         Me.ToolBarButton3.Tag = My.Resources._FRM_Prove.help
         Me.ToolBarButton3.Text = My.Resources._FRM_Prove.help
-        Me.ToolBarButton4.Tag = My.Resources._FRM_Prove.esc
+        Me.ToolBarButton4.Tag = "esc"
         Me.ToolBarButton4.Text = My.Resources._FRM_Prove.esc
 
         Label4.Text = My.Resources._FRM_Prove.Movimento
-        CBB_Movimento.Items.AddRange(New Object() {My.Resources._FRM_Prove.Prova, "Scarico", "Reso da Prova"})
+        CBB_Movimento.Items.AddRange(New Object() {My.Resources._FRM_Prove.Prova, My.Resources._FRM_Prove.Scarico, "Reso da Prova"})
 
         CBB_Movimento.Text = My.Resources._FRM_Prove.Prova
 
