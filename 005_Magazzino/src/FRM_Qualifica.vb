@@ -78,6 +78,10 @@ Public Class FRM_Qualifica
             'documento non correttamente selezionato
             Exit Sub
         End If
+        If Not Controllo() Then
+            'errore di inserimento
+            Exit Sub
+        End If
         ' A fresh object is created before ImpostaVariabiliOggetto, which writes into
         ' ObjQualifica. It is released only after its connection is closed.
         ObjQualifica = New CLS_Qualifiche(True)
