@@ -106,6 +106,7 @@ Handles ToolBar1.ButtonClick
             ' Modifica and Cancella can act on the picked code.
             SettaToolbar(False, False, True, True, True, True, True)
         End If
+        myForm.Dispose()
     End Sub
 
     Private Sub SettaToolbar(ByVal Nuovo As Boolean, ByVal salva As Boolean, ByVal lista As Boolean, ByVal Modifica As Boolean, _
