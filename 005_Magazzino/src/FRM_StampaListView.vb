@@ -115,9 +115,8 @@ Public Class FRM_StampaListView
                 If DimensioneColonna > 0 Then
 
 
-                    ' When a row has fewer subitems than columns, the lookup throws and is
-                    ' ignored. testored then keeps the text of the previous column of the same
-                    ' row.
+                    ' When a row has fewer subitems than columns, the lookup throws and the
+                    ' cell is printed empty.
                     Try
                         If NumColonna = 0 Then
                             testored = Listview1.Items(riga).Text
@@ -125,7 +124,7 @@ Public Class FRM_StampaListView
                             testored = Listview1.Items(riga).SubItems(NumColonna).Text
                         End If
                     Catch ex As Exception
-
+                        testored = ""
                     End Try
 
                     If CanGrow(NumColonna) = True Then
@@ -328,9 +327,10 @@ Public Class FRM_StampaListView
 
     Private Sub ToolBar1_ButtonClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ToolBarButtonClickEventArgs) Handles ToolBar1.ButtonClick
 
-        ' ToolBarButton9 has no Tag, so Tag.ToString fails for it. On Error Resume Next lets that
-        ' error, and any print or dialog error, pass without a message.
-        On Error Resume Next
+        ' ToolBarButton9 has no Tag, so it is skipped. Print, dialog and export errors are shown
+        ' in a message.
+        If e.Button.Tag Is Nothing Then Return
+        Try
         Select Case e.Button.Tag.ToString
             Case "stampa"
 
@@ -341,9 +341,9 @@ Public Class FRM_StampaListView
             Case "zoom+"
                 PrintPreviewControl1.Zoom = PrintPreviewControl1.Zoom + 0.5
             Case "zoom-"
-                ' PrintPreviewControl rejects a zoom of zero or less. Here the exception is
-                ' discarded and the zoom stays as it was.
-                PrintPreviewControl1.Zoom = PrintPreviewControl1.Zoom - 0.5
+                ' PrintPreviewControl rejects a zoom of zero or less, so the zoom is lowered
+                ' only while it is above 0.5.
+                If PrintPreviewControl1.Zoom > 0.5 Then PrintPreviewControl1.Zoom = PrintPreviewControl1.Zoom - 0.5
             Case "imposta"
                 PageSetupDialog1.ShowDialog()
             Case "export"
@@ -352,6 +352,9 @@ Public Class FRM_StampaListView
                 VisualizzaTotali()
 
         End Select
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Stampa")
+        End Try
 
     End Sub
 
@@ -430,6 +433,7 @@ Public Class FRM_StampaListView
         Catch ex As Exception
             ' The Catch fills Err, so Err.Description holds the exception message.
             MsgBox(Err.Description)
+            w.Close()
             Exit Sub
         End Try
 
@@ -437,9 +441,8 @@ Public Class FRM_StampaListView
 
     End Sub
     Private Sub EsportaXml(ByVal FileName As String)
-        ' As in EsportaTXT, an existing file is appended to, so a second export into it follows
-        ' the first document.
-        Dim w As System.IO.StreamWriter = System.IO.File.AppendText(FileName)
+        ' Unlike EsportaTXT, an existing file is replaced by the new document.
+        Dim w As System.IO.StreamWriter = System.IO.File.CreateText(FileName)
         Dim i As Integer
         Dim riga As String
         Dim DimColonna As Long
@@ -462,11 +465,11 @@ Public Class FRM_StampaListView
                         Colonna = Replace(Listview1.Columns(i).Text, " ", "")
                         If i = 0 Then
                             riga = Listview1.Items(k).Text
-                            riga = Replace(riga, "&", "&amp;")
+                            riga = Replace(Replace(Replace(riga, "&", "&amp;"), "<", "&lt;"), ">", "&gt;")
                             w.WriteLine("<" & Colonna & ">" & riga & "</" & Colonna & ">")
                         Else
                             riga = Listview1.Items(k).SubItems(i).Text
-                            riga = Replace(riga, "&", "&amp;")
+                            riga = Replace(Replace(Replace(riga, "&", "&amp;"), "<", "&lt;"), ">", "&gt;")
                             w.WriteLine("<" & Colonna & ">" & riga & "</" & Colonna & ">")
                         End If
 
@@ -485,6 +488,7 @@ Public Class FRM_StampaListView
 
         Catch ex As Exception
             MsgBox(Err.Description)
+            w.Close()
             Exit Sub
         End Try
 
@@ -492,9 +496,8 @@ Public Class FRM_StampaListView
     End Sub
 
     Private Sub EsportaHTML(ByVal FIleName As String)
-        ' OpenOrCreate does not truncate. If the existing file is longer than the new HTML, its
-        ' remaining bytes stay after the closing tag.
-        Dim fs As System.IO.FileStream = New System.IO.FileStream(FIleName, System.IO.FileMode.OpenOrCreate, System.IO.FileAccess.Write)
+        ' Create truncates an existing file, so none of its old bytes stay after the closing tag.
+        Dim fs As System.IO.FileStream = New System.IO.FileStream(FIleName, System.IO.FileMode.Create, System.IO.FileAccess.Write)
         Dim bs As System.IO.BufferedStream = New System.IO.BufferedStream(fs)
         Dim w As New System.IO.StreamWriter(bs)
         Dim i As Integer
@@ -503,6 +506,7 @@ Public Class FRM_StampaListView
 
 
 
+        Try
         'intestazione
         w.WriteLine("<html>")
         w.WriteLine("<head>")
@@ -550,10 +554,12 @@ Public Class FRM_StampaListView
         w.WriteLine("</body>")
         w.WriteLine("</html>")
 
-        ' Closing the writer first flushes its buffer through bs to fs.
-        w.Close()
-        bs.Close()
-        fs.Close()
+        Finally
+            ' Closing the writer first flushes its buffer through bs to fs.
+            w.Close()
+            bs.Close()
+            fs.Close()
+        End Try
 
     End Sub
 #End Region
@@ -577,17 +583,20 @@ Public Class FRM_StampaListView
 
         End If
         FileName = SaveFileDialog1.FileName
-        ' The format comes from the last three characters and the match is case-sensitive. Only
-        ' "htm", "txt" and "xml" write a file; a .pdf or .html name writes nothing.
-        tipo = Microsoft.VisualBasic.Right(FileName, 3)
+        ' The format comes from the extension, in any case. Only .htm, .html, .txt and .xml write
+        ' a file; any other extension is reported and nothing is written.
+        tipo = LCase(System.IO.Path.GetExtension(FileName))
 
-        If tipo = "htm" Then
+        If tipo = ".htm" OrElse tipo = ".html" Then
             EsportaHTML(FileName)
 
-        ElseIf tipo = "txt" Then
+        ElseIf tipo = ".txt" Then
             EsportaTXT(FileName)
-        ElseIf tipo = "xml" Then
+        ElseIf tipo = ".xml" Then
             EsportaXml(FileName)
+        Else
+            MsgBox("Formato non supportato per l'esportazione", MsgBoxStyle.Exclamation, "Esportazione")
+            Return
         End If
 
         If Err.Number = 0 Then
@@ -603,8 +612,8 @@ Public Class FRM_StampaListView
     End Sub
 
     Private Sub MNUDiminuisci_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MNUDiminuisci.Click
-        ' This handler has no error trap, so a zoom at or below 0.5 makes the control throw here.
-        PrintPreviewControl1.Zoom = PrintPreviewControl1.Zoom - 0.5
+        ' The control rejects a zoom of zero or less, so the zoom is lowered only above 0.5.
+        If PrintPreviewControl1.Zoom > 0.5 Then PrintPreviewControl1.Zoom = PrintPreviewControl1.Zoom - 0.5
     End Sub
 
 
@@ -667,6 +676,7 @@ Public Class FRM_StampaListView
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         If TXT_Pagina.Text <> "" Then
 
+            If Not IsNumeric(TXT_Pagina.Text) Then Exit Sub
             Dim paginaRichiesta As Int64 = TXT_Pagina.Text
             If paginaRichiesta > PagineStampate Then
                 Exit Sub
@@ -719,12 +729,12 @@ Public Class FRM_StampaListView
         Dim TMPPagine As Int64
         TMPPagine = TXT_Pagina.Text
 
-        ' The box holds a one-based page number, while StartPage is zero-based.
-        PrintPreviewControl1.StartPage = TMPPagine - 1
+        ' The box holds a one-based page number, while StartPage and Pagina are zero-based.
+        PrintPreviewControl1.StartPage = Max(TMPPagine - 1, 0)
 
-        Pagina = TXT_Pagina.Text
+        Pagina = TMPPagine - 1
 
-        If Pagina = 0 Then Pagina = 1
+        If Pagina < 0 Then Pagina = 0
 
 
     End Sub
