@@ -33,7 +33,7 @@ Public Class FRM_StampaRD
 
         ReportViewer1.ProcessingMode = Microsoft.Reporting.WinForms.ProcessingMode.Local
         Me.ReportViewer1.LocalReport.ReportPath = "Fattura.rdlc"
-        Me.ReportViewer1.LocalReport.ReportEmbeddedResource = "Fattura.rdlc"
+        Me.ReportViewer1.LocalReport.ReportEmbeddedResource = Me.GetType().Namespace & ".Fattura.rdlc"
         ' Removes the three sources added in InitializeComponent, so each name is registered once.
         Me.ReportViewer1.LocalReport.DataSources.Clear()
         ' Tables are taken by position, so reordering the tables in DS changes which data each
