@@ -59,14 +59,13 @@ Public Class FRM_Stampe
         strTemp = fil_name
         NomeOrdine = strTemp
         With accXApp
-
+            Try
             ' PassDb is the database password argument.
             .OpenCurrentDatabase(NomeOrdine, , PassDb)
             .DoCmd.Minimize()
             .Visible = False
             Dim numero As Integer = 1
             Dim sqltesta As String = strsql
-            Try
                 ' strsql goes in the OpenArgs position, not WhereCondition. It only filters
                 ' anything if the report reads OpenArgs.
                 .DoCmd.OpenReport("" & db_name & "", Access.AcView.acViewPreview, "", "", Access.AcWindowMode.acHidden, "" & sqltesta & "")
