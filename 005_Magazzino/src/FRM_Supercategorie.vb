@@ -125,13 +125,13 @@ Public Class FRM_Supercategorie
                     LST_Categorie.Items.Add(Frm.Codice_Selezionato)
                     LST_Categorie.Items(LST_Categorie.Items.Count - 1).SubItems.Add(Frm.Descrizione_Selezionata)
 
-                End If
+                    ObjSupercateg = New CLS_Supercategorie
+                    ' Writes the link under COdSUpercategoria, the field, not the text box.
+                    ObjSupercateg.InserisciRIgaSupercategoria(COdSUpercategoria, Frm.Codice_Selezionato)
+                    ObjSupercateg.ChiudiConnessione()
+                    ObjSupercateg = Nothing
 
-                ObjSupercateg = New CLS_Supercategorie
-                ' Writes the link under COdSUpercategoria, the field, not the text box.
-                ObjSupercateg.InserisciRIgaSupercategoria(COdSUpercategoria, Frm.Codice_Selezionato)
-                ObjSupercateg.ChiudiConnessione()
-                ObjSupercateg = Nothing
+                End If
 
             End If
         End If
@@ -286,6 +286,17 @@ Public Class FRM_Supercategorie
             ' which leaves the form in insert mode.
             TXT_CodSUpercategoria.Text = ObjSupercateg.InserisciSupercategoria
             COdSUpercategoria = CLng(Val(TXT_CodSUpercategoria.Text))
+            ' An image chosen before the first save sits in the root folder; it goes under the new code.
+            If Not COdSUpercategoria = 0 AndAlso Not TXT_Immagine.Text = "" AndAlso _
+            My.Computer.FileSystem.FileExists(DirectoryImmaginiCateg & "\" & TXT_Immagine.Text) Then
+                If Not My.Computer.FileSystem.DirectoryExists(DirectoryImmaginiCateg & "\" & TXT_CodSUpercategoria.Text) Then
+                    My.Computer.FileSystem.CreateDirectory(DirectoryImmaginiCateg & "\" & TXT_CodSUpercategoria.Text)
+                End If
+                My.Computer.FileSystem.MoveFile(DirectoryImmaginiCateg & "\" & TXT_Immagine.Text, DirectoryImmaginiCateg & "\" & _
+                    TXT_CodSUpercategoria.Text & "\" & TXT_Immagine.Text, True)
+                IMG_Immagine.ImageLocation = DirectoryImmaginiCateg & "\" & _
+                    TXT_CodSUpercategoria.Text & "\" & TXT_Immagine.Text
+            End If
         End If
         ObjSupercateg.ChiudiConnessione()
 
@@ -353,6 +364,8 @@ Public Class FRM_Supercategorie
             ' ora controllo che esista già l'immagine con quel numeto se esite 
             ' sicuramente è stata sovrascritta questa nuova.-
 
+            If Not String.Equals(System.IO.Path.GetFullPath(Frm.fileName), System.IO.Path.GetFullPath(DirectoryImmaginiCateg & "\" & _
+            TXT_CodSUpercategoria.Text & "\" & appo), StringComparison.OrdinalIgnoreCase) Then
             If My.Computer.FileSystem.FileExists(DirectoryImmaginiCateg & "\" & _
             TXT_CodSUpercategoria.Text & "\" & appo) Then
                 ' CopyFile without overwrite throws when the target exists, so an image of the
@@ -366,6 +379,7 @@ Public Class FRM_Supercategorie
 
             My.Computer.FileSystem.CopyFile(Frm.fileName, DirectoryImmaginiCateg & "\" & _
                 TXT_CodSUpercategoria.Text & "\" & appo)
+            End If
 
             'Valorizzo il TXT_Immagine
             TXT_Immagine.Text = appo
