@@ -9,6 +9,7 @@ Public Class FRM_SvuotaDatabase
         Dim Comando As OleDb.OleDbCommand
         Dim Tabella As DataTable
         Dim NomeTabella As String
+        Dim Errore As String = ""
         If MsgBox(My.Resources._FRM_SvuotaDatabase.Seisicurodisvuotareildatabaseognidatosalvatoverracancellato, MsgBoxStyle.Critical + MsgBoxStyle.YesNo, "svuota") = MsgBoxResult.No Then
             Exit Sub
         End If
@@ -28,6 +29,7 @@ Public Class FRM_SvuotaDatabase
         ' The outer loop repeats the whole pass once per schema row, so a DELETE that failed in
         ' one pass is tried again in every later pass.
         For indice = 0 To Tabella.Rows.Count - 1
+            Errore = ""
             For Siglla = 0 To Tabella.Rows.Count - 1
                 ' Column 2 of the schema table is the table name; Access system tables start with
                 ' "MSys" and are skipped.
@@ -36,12 +38,12 @@ Public Class FRM_SvuotaDatabase
                     If (UCase(NomeTabella) <> UCase("comuni")) And (UCase(NomeTabella) <> UCase("Province")) And (UCase(NomeTabella) <> UCase("Servers")) Then
                         strsql = "DELETE  FROM [" & NomeTabella & "]"
                         Comando = New OleDb.OleDbCommand(strsql, Conn)
-                        ' Errors are ignored so that one failing table does not stop the others.
+                        ' Errors do not stop the other tables; the last pass's errors are reported at the end.
                         Try
                             Comando.ExecuteNonQuery()
                             Application.DoEvents()
                         Catch ex As Exception
-
+                            If Tabella.Rows(Siglla).Item(3) = "TABLE" Then Errore = NomeTabella & ": " & ex.Message
                         End Try
                         Try
                             ' Runs after every deleted table: Servers keeps its rows but loses
@@ -56,23 +58,24 @@ Public Class FRM_SvuotaDatabase
                 End If
             Next
             'lo carichiamo nella variabile che viene letta dalla invokeMethod
-            indiceProgress = Siglla
+            indiceProgress = indice + 1
             '"BeginInvoke" non aspetta il risultato!! continua e quando ha un risultato lo manda al update
             ProgressBar1.BeginInvoke(New InvokeDelegate(AddressOf invokeMethod))
         Next
 
         ProgressBar1.Visible = False
         Conn.Close()
-        MsgBox(My.Resources._FRM_SvuotaDatabase.Puliziacompletata, MsgBoxStyle.Information, My.Resources._FRM_SvuotaDatabase.Svuotadatabase)
+        If Errore <> "" Then
+            MsgBox(Errore, MsgBoxStyle.Critical, My.Resources._FRM_SvuotaDatabase.Svuotadatabase)
+        Else
+            MsgBox(My.Resources._FRM_SvuotaDatabase.Puliziacompletata, MsgBoxStyle.Information, My.Resources._FRM_SvuotaDatabase.Svuotadatabase)
+        End If
     End Sub
 
     Private Sub invokeMethod()
-        ' A value of 100 or more is shown as 0.
-        If indiceProgress = 100 Then
-            indiceProgress -= 100
-        End If
-        If indiceProgress > 100 Then
-            indiceProgress = 0
+        ' A value above the bar's maximum is shown as the maximum.
+        If indiceProgress > ProgressBar1.Maximum Then
+            indiceProgress = ProgressBar1.Maximum
         End If
         'per il progresbar
         ProgressBar1.Value = indiceProgress
