@@ -29,13 +29,13 @@ Public Class FRM_TestUP
         strDataOld = Now.Date.ToString
         strData = Now.Date.ToString
 
-        strsql = "Select * from articoli where web=true and  DataInserimento>cdate('" & strData & "') OR DataUltimaModifica > cdate('" & strDataOld & "')"
+        strsql = "Select * from articoli where web=true and  (DataInserimento>cdate('" & strData & "') OR DataUltimaModifica > cdate('" & strDataOld & "'))"
 
         dt = DtArt.Get_DtArticoli(strsql)
         a.SetArticoli(dt, FTPguid)
         ' This uses the same date filter as the article query, so the stock rows match the
         ' articles just sent.
-        strsql = "SELECT  Giacenze.CodGiacenza,Giacenze.RcodArticolo, Sum(Giacenze.Giacenza) AS Giacenza, Giacenze.RcodTipologia  FROM Giacenze INNER JOIN articoli ON Giacenze.RcodArticolo = articoli.CodArticolo  where articoli.web=true and articoli.DataInserimento>cdate('" & strData & "') OR articoli.DataUltimaModifica > cdate('" & strDataOld & "') GROUP BY Giacenze.RcodArticolo, Giacenze.RcodTipologia , Giacenze.CodGiacenza"
+        strsql = "SELECT  Giacenze.CodGiacenza,Giacenze.RcodArticolo, Sum(Giacenze.Giacenza) AS Giacenza, Giacenze.RcodTipologia  FROM Giacenze INNER JOIN articoli ON Giacenze.RcodArticolo = articoli.CodArticolo  where articoli.web=true and (articoli.DataInserimento>cdate('" & strData & "') OR articoli.DataUltimaModifica > cdate('" & strDataOld & "')) GROUP BY Giacenze.RcodArticolo, Giacenze.RcodTipologia , Giacenze.CodGiacenza"
         dt.Clear()
         dt = clsExp.Get_DT("Giacenze", Conn, strsql)
         a.SetGiacenze(dt, FTPguid)
