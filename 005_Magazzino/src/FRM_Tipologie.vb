@@ -39,6 +39,7 @@ Public Class FRM_Tipologie
         Dim [LIB] As New CLS_Tipologie
 
         [LIB].Cancella(TXT_CodTipologia.Text)
+        [LIB].ChiudiConnessione()
         [LIB] = Nothing
         If Err.Number = 0 Then
             MsgBox("Cancellazione eseguita con Successo", MsgBoxStyle.Information, "Tipologie")
@@ -66,6 +67,7 @@ Public Class FRM_Tipologie
         [Lib] = Nothing
 
         MsgBox("salvataggio eseguito con Successo", MsgBoxStyle.Information, "Tipologie")
+        If TXT_CodTipologia.Text = "" Then Call Annulla()
     End Sub
     Private Sub Lista()
 
@@ -86,6 +88,9 @@ Public Class FRM_Tipologie
             SettaToolbar(False, True, True, True, True, True, True)
 
         End If
+        [LIB].ChiudiConnessione()
+        [LIB] = Nothing
+        FRMDialogLista.Dispose()
 
     End Sub
     ''' <summary>
