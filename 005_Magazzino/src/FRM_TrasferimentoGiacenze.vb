@@ -160,17 +160,17 @@ Public Class FRM_TrasferimentoGiacenze
 
  
     Private Sub Salva()
+        ' Pushes the cell being edited into its Value so the check and the loop below read it.
+        DataGridView1.CommitEdit(DataGridViewDataErrorContexts.Commit)
+        TXT_AMagazzino.Focus()
         If ControlloTrasferimento() = False Then
             Exit Sub
         End If
         Dim i As Integer
 
-        ' Pushes the cell being edited into its Value so the loop below reads it.
-        DataGridView1.CommitEdit(DataGridViewDataErrorContexts.Commit)
-        TXT_AMagazzino.Focus()
-
         conn.ConnectionString = strConn
         conn.Open()
+        Try
 
         Dim Qtastr As String
         Dim CodArticolo As Long
@@ -180,8 +180,8 @@ Public Class FRM_TrasferimentoGiacenze
 
             Qtastr = (DataGridView1.Rows(i).Cells("COl_QTA").Value)
             CodArticolo = (DataGridView1.Rows(i).Cells("COl_Rcodarticolo").Value)
-            ' A type code of 0 means no type. The UPDATEs then leave out the type filter and touch
-            ' every row of that article in that warehouse.
+            ' A type code of 0 means no type. The UPDATEs then touch only the rows of that article
+            ' in that warehouse whose type is missing.
             Codtipologia = IIf(IsDBNull(DataGridView1.Rows(i).Cells("COl_RcodTipologia").Value), 0, DataGridView1.Rows(i).Cells("COl_RcodTipologia").Value)
 
             ' Rows with an empty quantity are skipped and no stock is moved for them.
@@ -193,6 +193,8 @@ Public Class FRM_TrasferimentoGiacenze
 
                     strsql = strsql & " AND RcodTipologia=?"
 
+                Else
+                    strsql = strsql & " AND (RcodTipologia IS NULL OR RcodTipologia NOT IN (SELECT CodTipologia FROM Tipologie))"
                 End If
 
                 Dim cmd As New OleDb.OleDbCommand(strsql, conn)
@@ -214,6 +216,8 @@ Public Class FRM_TrasferimentoGiacenze
 
                     strsql = strsql & " AND RcodTipologia=?"
 
+                Else
+                    strsql = strsql & " AND (RcodTipologia IS NULL OR RcodTipologia NOT IN (SELECT CodTipologia FROM Tipologie))"
                 End If
 
                 Dim cmd1 As New OleDb.OleDbCommand(strsql, conn)
@@ -230,14 +234,17 @@ Public Class FRM_TrasferimentoGiacenze
             
         Next
         
-        conn.Close()
+            CaricaDatagridRighe(DataGridView1)
+        Finally
+            conn.Close()
+        End Try
 
         MsgBox(My.Resources._FRM_TrasferimentoGiacenze.Trasferimentoeffettuatoconsuccesso, MsgBoxStyle.Information, "Trasferimento")
 
     End Sub
 
     ''' <summary>
-    ''' A row passes when its quantity is empty, or numeric and not above the stock shown. After the
+    ''' A row passes when its quantity is empty, or numeric, not negative and not above the stock shown. After the
     ''' rows, both warehouses must be chosen and must differ.
     ''' </summary>
     Private Function ControlloTrasferimento() As Boolean
@@ -253,7 +260,7 @@ Public Class FRM_TrasferimentoGiacenze
                 Return False
             End If
             If Qtastr <> "" Then
-                If CInt(Qtastr) > DataGridView1.Rows(i).Cells("COL_Effettiva").Value Then
+                If CDbl(Qtastr) < 0 OrElse CDbl(Qtastr) > DataGridView1.Rows(i).Cells("COL_Effettiva").Value Then
                     MsgBox(My.Resources._FRM_TrasferimentoGiacenze.AttenzioneinserirevalorenumericougualeominorealladisponibilitAdiquestomagazzinoperiltrasferimentonellarticolo & " :" & DataGridView1.Rows(i).Cells(2).Value)
 
                     Return False
