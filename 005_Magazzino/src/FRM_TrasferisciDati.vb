@@ -7,7 +7,7 @@ Public Class FRM_TrasferisciDati
     Handles CMD_DaDatabase.Click
 
         ' Only .accdb files are listed, whatever the label text says.
-        OpenFileDialog1.Filter = "mdb files (*.accdb)|*.accdb"
+        If nameCult = "it-IT" Then OpenFileDialog1.Filter = "mdb files (*.accdb)|*.accdb"
         OpenFileDialog1.FileName = ""
         OpenFileDialog1.ShowDialog()
         ' FileName is cleared before the dialog, so Cancel leaves it empty and the path already in
@@ -35,7 +35,7 @@ Public Class FRM_TrasferisciDati
     End Sub
 
     Private Sub CMD_ADatabase_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CMD_ADatabase.Click
-        OpenFileDialog1.Filter = "mdb files (*.accdb)|*.accdb"
+        If nameCult = "it-IT" Then OpenFileDialog1.Filter = "mdb files (*.accdb)|*.accdb"
         OpenFileDialog1.FileName = ""
         OpenFileDialog1.ShowDialog()
         If OpenFileDialog1.FileName <> "" Then
