@@ -210,18 +210,22 @@ Partial Public Class Form1
             ObjArticoliNero = New CLS_RicercaModArticoliNero(True)
 
 
-            ObjArticoliNero.CancellaArticolo(CLng(TXT_codArticolo.Text))
-
-            ObjArticoliNero.ChiudiConnessione()
-            ObjArticoliNero = Nothing
+            Try
+                ObjArticoliNero.CancellaArticolo(CLng(TXT_codArticolo.Text))
+            Finally
+                ObjArticoliNero.ChiudiConnessione()
+                ObjArticoliNero = Nothing
+            End Try
         Else
 
             ObjArticoli = New CLS_RicercaModArticoli(True)
 
-            ObjArticoli.CancellaArticolo(CLng(TXT_codArticolo.Text))
-
-            ObjArticoli.ChiudiCOnnessione()
-            ObjArticoli = Nothing
+            Try
+                ObjArticoli.CancellaArticolo(CLng(TXT_codArticolo.Text))
+            Finally
+                ObjArticoli.ChiudiCOnnessione()
+                ObjArticoli = Nothing
+            End Try
         End If
 
 
