@@ -427,7 +427,7 @@ Partial Public Class FRM_Fattura
                 CancellaStampa()
 
 
-            Case 110 Or key = 190 ' VIRGOLA
+            Case 110, 190 ' VIRGOLA
                 SendKeys.SendWait(vbBack)
                 SendKeys.SendWait(",")
 
@@ -447,6 +447,7 @@ Partial Public Class FRM_Fattura
             Case &HD 'Enter
                 SendKeys.Send(My.Resources._FRM_Fattura.tab)
                 ACode = 0
+                e.Handled = True
 
             Case &H1B ' Esc
                 Me.Close()
