@@ -68,9 +68,9 @@ Public Class FRM_Giacenze
     ''' clicked. Matching ignores case: "bul" matches "Bullone" in that column.
     ''' </summary>
     Private Sub Ricerca_Colonna(ByRef Colonna As Integer)
-        If (ListView1.Items.Count > 1) And TXT_Ricerca.Text = "" Then
-            ListView1.Items.Item(1).Selected = True
-            ListView1.Items.Item(1).EnsureVisible()
+        If (ListView1.Items.Count > 0) And TXT_Ricerca.Text = "" Then
+            ListView1.Items.Item(0).Selected = True
+            ListView1.Items.Item(0).EnsureVisible()
         End If
 
         Dim LC As String
@@ -85,7 +85,7 @@ Public Class FRM_Giacenze
         Dim i As Integer
 
         With ListView1
-            For i = 1 To .Items.Count - 1
+            For i = 0 To .Items.Count - 1
                 ' Column 0 is the item's own Text. Other columns are read from SubItems.
                 If Colonna = 0 Then
                     If LCase(Mid(.Items(i).Text, 1, L)) = LC Then
@@ -122,7 +122,7 @@ Public Class FRM_Giacenze
                 TXT_Ricerca.Text = ""
             Case "Esc"
                 Me.Close()
-            Case My.Resources._FRM_Giacenze.Seleziona
+            Case "Seleziona"
                 SelezionaVoce()
             Case "Salva"
                 Salva()
@@ -146,6 +146,8 @@ Public Class FRM_Giacenze
     Private Sub ImpostaGiacenza()
         If ListView1.SelectedItems.Count = 0 Then
             MsgBox("no item selected")
+        ElseIf Not IsNumeric(TXT_Giacenze.Text) Then
+            MsgBox(My.Resources._FRM_Giacenze.Attenzioneinserirevalorenumerico, MsgBoxStyle.Critical, "")
         Else
             Dim ObjGiac As New CLS_Giacenze
             ' Only the on-screen value in column 3 changes. Nothing reaches the database until
@@ -159,12 +161,15 @@ Public Class FRM_Giacenze
     End Sub
     Private Sub Salva()
         Dim ObjSQL2 As New CLS_Giacenze
-        ' After saving, the list is reloaded with an empty filter, so the current sort and search
-        ' selection are not kept.
-        ObjSQL2.SalvaGiacenze(ListView1)
-        ObjSQL2.CaricaGiacenzaArticoli(ListView1, Me, "")
-        ObjSQL2.ChiudiConnessione()
-        ObjSQL2 = Nothing
+        Try
+            ' After saving, the list is reloaded with an empty filter, so the current sort and search
+            ' selection are not kept.
+            ObjSQL2.SalvaGiacenze(ListView1)
+            ObjSQL2.CaricaGiacenzaArticoli(ListView1, Me, "")
+        Finally
+            ObjSQL2.ChiudiConnessione()
+            ObjSQL2 = Nothing
+        End Try
         If Err.Number = 0 Then MsgBox(My.Resources._FRM_Giacenze.Salvataggioeseguitoconsuccesso, MsgBoxStyle.Information, "")
     End Sub
     Private Sub ListView1_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles ListView1.DoubleClick
@@ -173,7 +178,7 @@ Public Class FRM_Giacenze
     End Sub
 
     Private Sub ListView1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ListView1.Click
-        If ListView1.Items.Count = 0 Then Exit Sub
+        If ListView1.SelectedItems.Count = 0 Then Exit Sub
         ' Fills the edit box with the quantity from column 3 of the clicked row.
         TXT_Giacenze.Text = ListView1.SelectedItems.Item(0).SubItems(3).Text
     End Sub
