@@ -35,13 +35,15 @@ Public Class FRM_Sicurezza
 
             If Not Connect() Then Exit Sub
 
+            Try
             ObjSicurezzaRighe = New CLS_SicurezzaRighe(Conn)
             Call ObjSicurezzaRighe.CercaImpostazioni(objFrmLista.Codice_Selezionato)
             ' Overwrites the user type and module checkboxes with the stored values for this user.
             Call CaricaVariabiliSicurezzaRIghe()
             ObjSicurezzaRighe = Nothing
-
-            Conn.Close()
+            Finally
+                Conn.Close()
+            End Try
         End If
 
         Call objCAnagrafiche.ChiudiCOnnessione()
@@ -64,6 +66,7 @@ Public Class FRM_Sicurezza
 
         If Not Connect() Then Exit Sub
 
+        Try
         ObjSicurezza = New CLS_Sicurezza(Conn)
         ObjSicurezzaRighe = New CLS_SicurezzaRighe(Conn)
 
@@ -83,7 +86,9 @@ Public Class FRM_Sicurezza
             Call ObjSicurezzaRighe.Inserisci()
         End If
 
-        Conn.Close()
+        Finally
+            Conn.Close()
+        End Try
         MsgBox("Impostazioni salvate Correttamente", MsgBoxStyle.Information, "Impostazioni")
     End Sub
 
@@ -140,12 +145,15 @@ Public Class FRM_Sicurezza
     Private Sub CaricaImpostazioni()
         If Not Connect() Then Exit Sub
 
+        Try
         ObjSicurezza = New CLS_Sicurezza(Conn)
         Call ObjSicurezza.CercaImpostazioni()
 
         Call CaricaVariabiliSicurezza()
 
-        Conn.Close()
+        Finally
+            Conn.Close()
+        End Try
         ObjSicurezza = Nothing
     End Sub
 
