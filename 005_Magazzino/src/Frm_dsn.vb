@@ -17,7 +17,7 @@ Public Class Frm_dsn
         ' Code For Create DSN (With Local registry access)
         'Note: It doesn't work for system DSN!
         Try
-            Registry.LocalMachine.CreateSubKey("Software\oledb\oledb.ini\Magazzino1")
+            Registry.LocalMachine.CreateSubKey("Software\oledb\oledb.ini\Magazzino1").Close()
             Dim subkey As RegistryKey = Registry.LocalMachine.CreateSubKey("Software\oledb\oledb.ini\Magazzino1")
             subkey.SetValue("dbq", PathDB.Text)
             ' Close Registry
@@ -75,6 +75,7 @@ Public Class Frm_dsn
                 DialogResult = System.Windows.Forms.DialogResult.No
                 Me.Close()
             End If
+            Return
         End Try
 
         MsgBox(My.Resources._Frm_dsn.CreazioneDSNriuscitaconsuccessoriavviareilprogramma, MsgBoxStyle.Information, My.Resources._Frm_dsn.CreaDSN)
@@ -142,13 +143,13 @@ Public Class Frm_dsn
     End Sub
 
     Private Sub CMD_Apri_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CMD_Apri.Click
-        ' If the dialog is cancelled, FileName keeps the value set here, and that value goes into
-        ' PathDB.
+        ' If the dialog is cancelled, PathDB keeps its current value.
         On Error Resume Next
         OpenFileDialog1.FileName = My.Resources._Frm_dsn.Pointaccdb
         OpenFileDialog1.InitialDirectory = Application.StartupPath
-        OpenFileDialog1.ShowDialog()
-        PathDB.Text = OpenFileDialog1.FileName
+        If OpenFileDialog1.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
+            PathDB.Text = OpenFileDialog1.FileName
+        End If
     End Sub
 
     ''' <summary>
