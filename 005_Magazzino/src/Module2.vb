@@ -18,7 +18,7 @@ Module Module2
     Public Declare Function SQLCreateDataSource Lib "oledbCP32.DLL" (ByVal hwndParent As Integer,
  <MarshalAs(UnmanagedType.VBByRefStr)> ByRef lpszDSN As String) As Integer
 
-    Private Declare Function SQLConfigDataSource Lib "oledbCP32.DLL" (ByVal hwndParent As Long, ByVal fRequest As Long, <MarshalAs(UnmanagedType.VBByRefStr)> ByRef lpszDriver As String, <MarshalAs(UnmanagedType.VBByRefStr)> ByRef lpszAttributes As String) As Long
+    Private Declare Function SQLConfigDataSource Lib "oledbCP32.DLL" (ByVal hwndParent As Integer, ByVal fRequest As Integer, <MarshalAs(UnmanagedType.VBByRefStr)> ByRef lpszDriver As String, <MarshalAs(UnmanagedType.VBByRefStr)> ByRef lpszAttributes As String) As Integer
 
 
     Function Build_SystemDSN(ByVal DSN_NAME As String, ByVal Db_Path As String)
@@ -31,9 +31,9 @@ Module Module2
         ' ODBC expects the driver name, and each keyword=value attribute, to end with a null
         ' character.
         SSQLDriver = "Microsoft Access Driver (*.accdb)" & Chr(0)
-        SAttributes = "DSN=" & DSN_NAME & Chr(0) & " DBQ=" & Db_Path & Chr(0)
+        SAttributes = "DSN=" & DSN_NAME & Chr(0) & "DBQ=" & Db_Path & Chr(0)
 
-        nRet = SQLConfigDataSource(0, oledb_ADD_SYS_DSN, SSQLDriver, "DSN=MyExample Uid=Admin pwd=u DBQ=C:\Programmi\Microsoft Visual Studio\VB98\example.accdb")
+        nRet = SQLConfigDataSource(0, oledb_ADD_SYS_DSN, SSQLDriver, SAttributes)
         ' SQLConfigDataSource returns 1 on success. Any other result only shows a message.
         If nRet <> 1 Then
             MsgBox("DSN Creation Failed")
@@ -51,10 +51,10 @@ Module Module2
         SSQLDriver = "Microsoft Access Driver (*.accdb)" & Chr(0)
         SAttributes = "DSN=" & DSN_NAME & Chr(0)
         SAttributes = SAttributes & "Uid=Admin" & Chr(0) & "pwd=" & Chr(0)
-        SAttributes = SAttributes & "DBQ=" & System.Windows.Forms.Application.StartupPath & "\example.accdb & Chr(0)"
+        SAttributes = SAttributes & "DBQ=" & System.Windows.Forms.Application.StartupPath & "\example.accdb" & Chr(0)
 
         ' The request code asks ODBC to remove the named system data source instead of adding it.
-        nRet = SQLConfigDataSource(0, oledb_REMOVE_SYS_DSN, SSQLDriver, "DSN=My Example Uid=Admin pwd= DBQ=C:\Programmi\Microsoft Visual Studio\VB98\example.accdb ")
+        nRet = SQLConfigDataSource(0, oledb_REMOVE_SYS_DSN, SSQLDriver, SAttributes)
         If nRet <> 1 Then
             MsgBox("DSN Creation Failed")
 
