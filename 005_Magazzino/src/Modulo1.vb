@@ -122,6 +122,7 @@ Module Modulo1
         Connessione = New OleDb.OleDbConnection(strConn)
         Connessione.ConnectionString = strConn
         Connessione.Open()
+        Try
         ' Overwrites the shared strsql, which keeps the last statement afterwards.
         Modulo1.strsql = "DELETE * FROM stampa "
         ComandoSql = New OleDb.OleDbCommand(Modulo1.strsql, Connessione)
@@ -142,6 +143,9 @@ Module Modulo1
         Modulo1.strsql = "DELETE * FROM sconti_E_Promozioni "
         ComandoSql4 = New OleDb.OleDbCommand(Modulo1.strsql, Connessione)
         ComandoSql4.ExecuteNonQuery()
+        Finally
+            Connessione.Close()
+        End Try
 
     End Sub
 
@@ -189,9 +193,9 @@ Module Modulo1
         Dim strNumconverted As Double = 0
         Dim i, LEN_str As Integer
         LEN_str = Len(Numero)
-        For i = 0 To LEN_str
+        For i = 1 To LEN_str
 
-            If Len(Numero) - i = 0 Then
+            If Len(Numero) - i < 0 Then
                 Exit For
             End If
             If Mid(Numero, i, 1) = "," Then
@@ -200,7 +204,7 @@ Module Modulo1
             If Mid(Numero, i, 1) = "." Then
                 Mid(Numero, i, 1) = ","
             End If
-            strNumreverse = Mid(Numero, i, 1) & strNumreverse
+            strNumreverse = strNumreverse & Mid(Numero, i, 1)
 
         Next
         Return strNumreverse
@@ -319,6 +323,7 @@ Module Modulo1
                     DirPat = Key.GetValue("dbq")
 
                 End If
+                Key.Close()
             End If
 
             ' The count rises before this check, so the third failure exits without a dialog and
@@ -339,6 +344,7 @@ Module Modulo1
                     DirPat = Key.GetValue("dbq")
 
                 End If
+                Key.Close()
             End If
 
 
