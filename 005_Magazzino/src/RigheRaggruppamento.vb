@@ -35,12 +35,12 @@ Public Class RigheRaggruppamento
         Catch ex As Exception
             MsgBox(ex.ToString & " " & ex.Message)
         End Try
-        If rs.HasRows Then
+        If rs IsNot Nothing AndAlso rs.HasRows Then
             EsisteRagrupIntrad_raggr = True
         Else
             EsisteRagrupIntrad_raggr = False
         End If
-        rs.Close()
+        If rs IsNot Nothing Then rs.Close()
         conn.Close()
     End Function
     Public Sub CaricaListRaggruppamenti(ByVal lst As ListView)
