@@ -168,7 +168,7 @@ Public Class CLS_OrdineFornitore
         strValori += ",'" & Progressivo & "'"
 
 
-        strSql = "insert into TestataOrdine (" & strCampi & ")values(" & strValori & ")"
+        strSql = "insert into TestataOrdine (" & strCampi.TrimStart(","c) & ")values(" & strValori.TrimStart(","c) & ")"
         Dim cmd As New OleDbCommand(strSql, Conn)
         Try
             cmd.ExecuteNonQuery()
@@ -176,9 +176,10 @@ Public Class CLS_OrdineFornitore
             ' is looked up from that header.
             InserisciRigheDocumento(lst, Progressivo)
         Catch ex As Exception
-            ' Failures are shown to the user and not rethrown, so callers cannot tell that the
+            ' Failures are shown to the user and then rethrown, so callers can tell that the
             ' insert failed.
             MsgBox(Err.Description & " " & ex.Message, MsgBoxStyle.Critical, "Stampa.inserisciFattura")
+            Throw
 
         End Try
 
@@ -220,12 +221,11 @@ Public Class CLS_OrdineFornitore
                     paramValori += ",'" & Replace(paramcCodOrdine, "'", "''") & "'"
                 Else
                     paramNominativo += ",Descrizione"
-                    paramdescrizione = Replace(paramdescrizione, "'", "''")
                     paramValori += ",'" & paramdescrizione & "'"
 
                 End If
 
-                If paramdescrizione <> "" Then
+                If paramcCodOrdine <> "" And paramdescrizione <> "" Then
                     paramNominativo += ",Descrizione"
                     paramValori += ",'" & paramdescrizione & "'"
 
@@ -355,7 +355,7 @@ Public Class CLS_OrdineFornitore
                 With R
                     RCodFornitore = IIf(IsDBNull(R("RCodFornitore")), 0, R("RCodFornitore"))
                     Progressivo = IIf(IsDBNull(R("Progressivo")), 0, R("Progressivo"))
-                    Data = IIf(IsDBNull(R("Data")), 0, R("Data"))
+                    Data = IIf(IsDBNull(R("Data")), "", R("Data"))
                     Validita = (R("Validita") & "")
                     RcodPagamento = IIf(IsDBNull(R("RcodPagamento")), 0, R("RcodPagamento"))
                     Pagamento = (R("ModalitaPagamento") & "")
@@ -397,6 +397,7 @@ Public Class CLS_OrdineFornitore
             .Connection = Conn
 
             Dim R As OleDbDataReader = .ExecuteReader
+            Try
             While R.Read
                 With R
                     Dim indLv As ListViewItem
@@ -404,7 +405,7 @@ Public Class CLS_OrdineFornitore
                     indLv = lst.Items.Add(R("CodRigaOrdine"))
                     indLvSubItm = indLv.SubItems.Add(R("rCodArticolo") & "")
                     indLvSubItm = indLv.SubItems.Add(R("CodiceArticolo") & "")
-                    indLvSubItm = indLv.SubItems.Add(IIf(IsDBNull(R("Descrizione")), R("Descrizione"), R("Descrizione")))
+                    indLvSubItm = indLv.SubItems.Add(R("Descrizione") & "")
                     indLvSubItm = indLv.SubItems.Add(R("UnitaMisura") & "")
                     ' A NULL quantity is shown as 0.
                     indLvSubItm = indLv.SubItems.Add(IIf(IsDBNull(R("quantita")), 0, R("quantita")))
@@ -412,7 +413,9 @@ Public Class CLS_OrdineFornitore
 
                 End With
             End While
-            R.Close()
+            Finally
+                R.Close()
+            End Try
 
 
         End With
