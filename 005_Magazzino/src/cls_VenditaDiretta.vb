@@ -43,7 +43,7 @@ Public Class CLS_VenditaDiretta
 
         If Contante <> 0 Then
             campi = campi & ",Contante"
-            valori = valori & "," & CStr(Contante) & ""
+            valori = valori & ",'" & CStr(Contante) & "'"
         End If
 
         If RcodCliente <> 0 Then
@@ -486,7 +486,7 @@ Public Class CLS_VenditaDiretta
         End If
         If Contante <> 0 Then
             campo = "Contante"
-            sqlModifica = sqlModifica & campo & "=" & Contante & ","
+            sqlModifica = sqlModifica & campo & "='" & Contante & "',"
         Else
             campo = "Contante"
             sqlModifica = sqlModifica & campo & "=Null,"
@@ -502,7 +502,7 @@ Public Class CLS_VenditaDiretta
         End If
         If RestoCOntante <> 0 Then
             campo = "RestoCOntante"
-            sqlModifica = sqlModifica & campo & "=" & RestoCOntante & ","
+            sqlModifica = sqlModifica & campo & "='" & RestoCOntante & "',"
         Else
             campo = "RestoCOntante"
             sqlModifica = sqlModifica & campo & "=Null,"
@@ -560,12 +560,13 @@ Public Class CLS_VenditaDiretta
         Else
 
 
+            Try
             While myReader.Read
                 With myReader
                     num += 1
                     row = lst.Items.Add(myReader("CodArticolo"))
                     SubItem = row.SubItems.Add(num)
-                    SubItem = row.SubItems.Add(CStr(myReader("descrizione")) & "")
+                    SubItem = row.SubItems.Add(myReader("descrizione") & "")
 
 
                     SubItem = row.SubItems.Add(myReader("Movimento") & "")
@@ -578,7 +579,9 @@ Public Class CLS_VenditaDiretta
                     SubItem = row.SubItems.Add(IIf(IsDBNull(myReader("Totale")), 0, myReader("Totale")))
                 End With
             End While
-            myReader.Close()
+            Finally
+                myReader.Close()
+            End Try
         End If
 
     End Sub
