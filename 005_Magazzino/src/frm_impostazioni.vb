@@ -157,6 +157,7 @@ Public Class FRM_Impostazioni
             ' prende il codice del magazzino e lo inserisce nella textbox codice magazzino che è invisibile
             TXT_CodMagazzino.Text = Objform.Codice_Selezionato
         End If
+        Objform.Dispose()
 
     End Sub
 
