@@ -265,7 +265,7 @@ Partial Class FRM_ListaStampe1
         'TXT_TOTIva
         '
         Me.TXT_TOTIva.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
-        Me.HelpProvider1.SetHelpString(Me.TXT_TOTIva, "Data in cui cominciare la ricerca se omessa parte dalla data del primo documento")
+        Me.HelpProvider1.SetHelpString(Me.TXT_TOTIva, "TOT. iva")
         Me.TXT_TOTIva.Location = New System.Drawing.Point(376, 376)
         Me.TXT_TOTIva.Name = "TXT_TOTIva"
         Me.HelpProvider1.SetShowHelp(Me.TXT_TOTIva, True)
@@ -275,7 +275,7 @@ Partial Class FRM_ListaStampe1
         'TXT_TOTFatture
         '
         Me.TXT_TOTFatture.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
-        Me.HelpProvider1.SetHelpString(Me.TXT_TOTFatture, "Data in cui cominciare la ricerca se omessa parte dalla data del primo documento")
+        Me.HelpProvider1.SetHelpString(Me.TXT_TOTFatture, "TOT. Stampe")
         Me.TXT_TOTFatture.Location = New System.Drawing.Point(544, 376)
         Me.TXT_TOTFatture.Name = "TXT_TOTFatture"
         Me.HelpProvider1.SetShowHelp(Me.TXT_TOTFatture, True)
