@@ -102,6 +102,7 @@ Public Class FRM_ListaDocumentiPagare
 
     End Sub
     Private Sub TXT_TipoStampa_SelectedValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TXT_TipoStampa.SelectedValueChanged
+        If Controllo() = False Then Exit Sub
         VisualizzaLista_Stampe(TXT_TipoStampa.Text, Val(TXT_CodCLiente.Text), TXT_InizioData.Text, TXT_FIneData.Text)
 
     End Sub
@@ -188,6 +189,7 @@ Public Class FRM_ListaDocumentiPagare
         ' the name is what drops the customer filter and reloads the list.
         If TXT_Nominativo.Text = "" Then
             TXT_CodCLiente.Text = ""
+            If Controllo() = False Then Exit Sub
             VisualizzaLista_Stampe(TXT_TipoStampa.Text, Val(TXT_CodCLiente.Text), TXT_InizioData.Text, TXT_FIneData.Text)
         End If
 
@@ -198,6 +200,7 @@ Public Class FRM_ListaDocumentiPagare
         h.ShowDialog()
         If h.DialogResult = Windows.Forms.DialogResult.OK Then
             Me.TXT_InizioData.Text = h.in_DataSelezionata
+            If Controllo() = False Then Exit Sub
             VisualizzaLista_Stampe(TXT_TipoStampa.Text, Val(TXT_CodCLiente.Text), TXT_InizioData.Text, TXT_FIneData.Text)
         End If
     End Sub
@@ -207,6 +210,7 @@ Public Class FRM_ListaDocumentiPagare
         h.ShowDialog()
         If h.DialogResult = Windows.Forms.DialogResult.OK Then
             Me.TXT_FIneData.Text = h.in_DataSelezionata
+            If Controllo() = False Then Exit Sub
             VisualizzaLista_Stampe(TXT_TipoStampa.Text, Val(TXT_CodCLiente.Text), TXT_InizioData.Text, TXT_FIneData.Text)
         End If
     End Sub
@@ -249,6 +253,7 @@ Public Class FRM_ListaDocumentiPagare
         End If
         k.ChiudiCOnnessione()
         k = Nothing
+        If Controllo() = False Then Exit Sub
         VisualizzaLista_Stampe(TXT_TipoStampa.Text, Val(TXT_CodCLiente.Text), TXT_InizioData.Text, TXT_FIneData.Text)
     End Sub
 
