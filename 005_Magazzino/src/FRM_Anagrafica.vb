@@ -731,6 +731,7 @@ Public Class FRM_Anagrafica
                 ' Enter sends the same resource string as Up and Down.
                 SendKeys.Send(My.Resources._FRM_Anagrafica.tab)
                 KeyAscii = 0
+                e.Handled = True
             Case 27
                 ' Esc closes the form with no save prompt, the same as the Esc toolbar button.
                 Me.Close()
