@@ -344,6 +344,7 @@ Public Class FRM_Carico
             Case Keys.Enter
                 SendKeys.Send(My.Resources._FRM_Carico.tab)
                 digit = 0
+                e.Handled = True
             Case Keys.Escape
                 Me.Close()
         End Select
