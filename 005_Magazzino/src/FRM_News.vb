@@ -136,11 +136,14 @@ Public Class FRM_News
         ObjNews = New CLS_news(ConMysql)
 
         Call SalvaVariabiliOggetto()
-        ObjNews.Inseriscitestatanews()
+        Try
+            ObjNews.Inseriscitestatanews()
+        Finally
+            ConMysql.Close()
+        End Try
 
         ObjNews = Nothing
 
-        ConMysql.Close()
         annulla()
         DisabilitaCampi()
         StatoFormVisual()
