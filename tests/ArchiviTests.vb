@@ -228,6 +228,8 @@ Public Class ArchiviTests
         Esegui(frm, "Nuovo")
         Scrivi(frm, "TXT_Tipologia", "Rosso")
         Esegui(frm, "Salva")
+        ' saved once: Salva waits for Nuovo or the list, so a second press stores no copy
+        Assert.False(Ctl(Of ToolBar)(frm, "ToolBar1").Buttons(1).Enabled)
         Scelta("Rosso")
         Esegui(frm, "Lista")
         Scrivi(frm, "TXT_Tipologia", "Rosso scuro")
