@@ -335,6 +335,17 @@ Public Class MagazzinoTests
         f.Close()
         Assert.Equal(6, Num("SELECT Giacenza FROM Giacenze WHERE RcodMagazzino=1 AND RcodArticolo=" & vite))
         Assert.Equal(4, Num("SELECT Giacenza FROM Giacenze WHERE RcodMagazzino=2 AND RcodArticolo=" & vite))
+
+        ' accanto a una riga Rosso (5), si sposta solo la riga senza tipologia
+        BaseDati.Sql("INSERT INTO Tipologie VALUES (1, 'Rosso'); INSERT INTO Giacenze (RcodArticolo, RcodMagazzino, Giacenza, RcodTipologia) VALUES (" & vite & ", 1, 5, 1), (" & vite & ", 2, 0, 1)")
+        f = New FRM_TrasferimentoGiacenze
+        f.Show()
+        Con(Sub() C(Of Button)(f, "CMD_ListaDaMagazzini").PerformClick(), Scegli("Magazzino principale"))
+        Con(Sub() C(Of Button)(f, "CMD_ListaaMagazzini").PerformClick(), Scegli("Nord"))
+        C(Of DataGridView)(f, "DataGridView1").Rows.Cast(Of DataGridViewRow).Single(Function(r) IsDBNull(r.Cells("COl_RcodTipologia").Value)).Cells("COl_QTA").Value = "4"
+        Con(Sub() Premi(f, "Salva"))
+        f.Close()
+        Assert.Equal("2.0 5.0 8.0 0.0", BaseDati.Sql("SELECT group_concat(Giacenza, ' ') FROM (SELECT Giacenza FROM Giacenze WHERE RcodArticolo=" & vite & " ORDER BY RcodMagazzino, RcodTipologia IS NOT NULL)"))
     End Sub
 
     <Fact>
@@ -360,6 +371,18 @@ Public Class MagazzinoTests
         C(Of TextBox)(f, "TXT_PrezzoFisso").Text = "9,90"
         Con(Sub() C(Of Button)(f, "CMD_Aggiorna").PerformClick())
         Assert.Equal(2, Num("SELECT count(*) FROM sconti_E_Promozioni WHERE PrezzoFisso=9.9 AND dal='2026-12-01 00:00:00'"))
+
+        ' un periodo dentro quello salvato (10/12-20/12) è rifiutato
+        f.AggiornaListaSceltaArticoli()
+        scelta.Items(0).Checked = True
+        schede.SelectedIndex = 0
+        schede.SelectedIndex = 1
+        C(Of TextBox)(f, "MSK_DataDa").Text = "10/12/2026"
+        C(Of TextBox)(f, "MSK_dataa").Text = "20/12/2026"
+        C(Of TextBox)(f, "TXT_PrezzoFisso").Text = "7"
+        Con(Sub() C(Of Button)(f, "CMD_Aggiorna").PerformClick())
+        Assert.Contains("gia stati inseriti", Messaggi.Last())
+        Assert.Equal(2, Num("SELECT count(*) FROM sconti_E_Promozioni"))
 
         schede.SelectedIndex = 2
         Dim albero = C(Of TreeView)(f, "TreeView1"), dettaglio = C(Of ListView)(f, "LST_DettaglioArticoli")
