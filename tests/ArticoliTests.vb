@@ -94,6 +94,23 @@ Public Class ArticoliTests
     End Sub
 
     <Fact>
+    Public Sub LaFornituraModificataTieneLoSconto()
+        Dim f = Apri(Of FRM_Articoli)("Archivi")
+        Esegui(f, "Nuovo")
+        Ctl(Of TextBox)(f, "TXT_Descrizione").Text = "Vite"
+        Premi(f, "Salva")
+        Sql("INSERT INTO Anagrafiche (CodAnagrafica, Nominativo, Fornitore) VALUES (5, 'Fornitore Neri', 1), (6, 'Fornitore Gialli', 1);" &
+            "INSERT INTO Forniture (RcodArticolo, RcodFornitore, Prezzo, Sconto) SELECT CodArticolo, 5, 2, 10 FROM Articoli")
+        Premi(f, "Lista", "Vite")
+        Ctl(Of TabControl)(f, "TabControl1").SelectTab("TabForniture")
+        Ctl(Of ListView)(f, "ListView1").Items(0).Selected = True
+        Dim barra = Ctl(Of ToolBar)(f, "ToolBar_Fornitori")
+        Rispondi(Sub() Esegui(f, "ToolBar_Fornitori_ButtonClick", barra, New ToolBarButtonClickEventArgs(barra.Buttons.Cast(Of ToolBarButton).First(Function(b) Equals(b.Tag, "Modifica")))),
+                 Scegli("Fornitore Gialli"))
+        Assert.Equal("6|10.0", Sql("SELECT RcodFornitore||'|'||ifnull(Sconto, 'Null') FROM Forniture")) ' cambia il fornitore, lo sconto resta
+    End Sub
+
+    <Fact>
     Public Sub SenzaDescrizioneNonSalva()
         Dim f = Apri(Of FRM_Articoli)("Archivi")
         Esegui(f, "Nuovo")

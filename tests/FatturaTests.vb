@@ -85,6 +85,15 @@ Public Class FatturaTests
     End Sub
 
     <Fact>
+    Public Sub IlPrimoClienteScrittoSiSalvaConLaFattura()
+        BaseDati.Sql("DELETE FROM Anagrafiche; DELETE FROM sqlite_sequence WHERE name = 'Anagrafiche'") ' come in una base nuova
+        Ctl(Of TextBox)(F, "TXT_Nominativo").Text = "Luigi Bianchi" ' scritto, mai scelto dalla lista
+        Rispondi(Sub() Esegui(F, "DataGridView1_CellClick", F, New DataGridViewCellEventArgs(0, 0)), Scegli("Vite"))
+        Tasto(Keys.F9)
+        Assert.Equal("1 Luigi Bianchi", BaseDati.Sql("SELECT RcodCliente || ' ' || Nominativo FROM Stampa JOIN Anagrafiche ON CodAnagrafica = RcodCliente"))
+    End Sub
+
+    <Fact>
     Public Sub PreventivoLasciaLaGiacenza()
         Compila("Vite", "Bullone")
         Tasto(Keys.F9)

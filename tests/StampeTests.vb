@@ -68,6 +68,9 @@ Public Class StampeTests
         Assert.Equal({"Vite", "Dado"}, Articoli())
         Ctl(Of CheckBox)(f, "CHK_ProvaResa").Checked = False
         Assert.Equal({"Vite"}, Articoli())
+        Ctl(Of CheckBox)(f, "CHK_ProvaResa").Checked = True
+        Ctl(Of TextBox)(f, "TXT_InizioData").Text = "01/04/2026" ' la vendita di marzo resta fuori
+        Assert.Equal({"Dado"}, Articoli())
     End Sub
 
     <Fact>
@@ -77,6 +80,7 @@ Public Class StampeTests
         Dim xml = Path.Combine(Path.GetTempPath, "RiepilogoForniture.xml")
         IO.File.Delete(xml)
         Rispondi(Sub() Esegui(f, "Stampa"), Sub(w) Esegui(w, "EsportaXml", xml))
+        Rispondi(Sub() Esegui(f, "Stampa"), Sub(w) Esegui(w, "EsportaXml", xml)) ' la seconda sostituisce la prima
         Assert.Equal(2, XDocument.Load(xml).Root.Elements("Stampe").Count)
     End Sub
 
