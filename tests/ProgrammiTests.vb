@@ -55,7 +55,7 @@ Public Class ProgrammiTests
     ''' <summary>The local database is found at the registry's dbq, as Magazzino's Frm_dsn leaves it.</summary>
     <Fact>
     Public Sub AggiornamentiMostraIlRecordODiceCheNonCe()
-        Dim chiave = "Software\oledb\oledb.ini\Magazzino1"
+        Dim chiave = "Software\ODBC\ODBC.INI\Magazzino1"
         Registry.LocalMachine.CreateSubKey(chiave).SetValue("dbq", BaseDati.File)
         Using sito As New MySqlConnection("Server=127.0.0.1;Database=magazzinoweb;Uid=magazzino;Pwd=magazzino")
             sito.Open()

@@ -139,10 +139,10 @@ Public Class StrumentiDatabaseTests
         Ctl(Of TextBox)(f, "PathDB").Text = altro
         Try
             Rispondi(Sub() Esegui(f, "PulsanteOK_Click", Nothing, EventArgs.Empty))
-            Assert.Equal(altro, Registry.LocalMachine.OpenSubKey("Software\oledb\oledb.ini\Magazzino1").GetValue("dbq"))
+            Assert.Equal(altro, Registry.LocalMachine.OpenSubKey("Software\ODBC\ODBC.INI\Magazzino1").GetValue("dbq"))
             Assert.Contains(altro, Connessione.GetValue(Nothing))
         Finally
-            Registry.LocalMachine.DeleteSubKeyTree("Software\oledb")
+            Registry.LocalMachine.DeleteSubKeyTree("Software\ODBC\ODBC.INI\Magazzino1")
         End Try
     End Sub
 End Class

@@ -7,7 +7,7 @@ Module Modulo1
     Sub New()
         Dim dbq As String
         Try
-            Using RegKey As RegistryKey = Registry.LocalMachine.OpenSubKey("Software\oledb\oledb.ini\Magazzino1")
+            Using RegKey As RegistryKey = Registry.LocalMachine.OpenSubKey("Software\ODBC\ODBC.INI\Magazzino1")
                 If RegKey Is Nothing Then Throw New InvalidOperationException("Chiave di registro Magazzino1 non trovata.")
                 dbq = RegKey.GetValue("dbq")
                 If dbq Is Nothing Then Throw New InvalidOperationException("Valore dbq non trovato nel registro.")

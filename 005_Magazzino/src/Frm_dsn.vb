@@ -17,8 +17,8 @@ Public Class Frm_dsn
         ' Code For Create DSN (With Local registry access)
         'Note: It doesn't work for system DSN!
         Try
-            Registry.LocalMachine.CreateSubKey("Software\oledb\oledb.ini\Magazzino1").Close()
-            Dim subkey As RegistryKey = Registry.LocalMachine.CreateSubKey("Software\oledb\oledb.ini\Magazzino1")
+            Registry.LocalMachine.CreateSubKey("Software\ODBC\ODBC.INI\Magazzino1").Close()
+            Dim subkey As RegistryKey = Registry.LocalMachine.CreateSubKey("Software\ODBC\ODBC.INI\Magazzino1")
             subkey.SetValue("dbq", PathDB.Text)
             ' Close Registry
             subkey.Close()

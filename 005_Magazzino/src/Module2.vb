@@ -4,21 +4,21 @@ Imports Microsoft.Win32
 Module Module2
 
     ' Constants required by the ODBC functions
-    Public Const oledb_ADD_DSN As Short = 1                  ' Add data base
-    Public Const oledb_ADD_SYS_DSN As Short = 4 ' Add a new system data source
-    Public Const oledb_CONFIG_SYS_DSN As Long = 5 ' Configure (edit) a system data source
-    Public Const oledb_REMOVE_SYS_DSN As Long = 6  ' Remove a system data source
+    Public Const ODBC_ADD_DSN As Short = 1                  ' Add data base
+    Public Const ODBC_ADD_SYS_DSN As Short = 4 ' Add a new system data source
+    Public Const ODBC_CONFIG_SYS_DSN As Long = 5 ' Configure (edit) a system data source
+    Public Const ODBC_REMOVE_SYS_DSN As Long = 6  ' Remove a system data source
 
     'API declaration for creating system DSN
 
-    Public Declare Function SQLConfigDataSource Lib "oledbCP32.DLL" (ByVal hwndParent As Integer, ByVal fRequest As Short,
+    Public Declare Function SQLConfigDataSource Lib "ODBCCP32.DLL" (ByVal hwndParent As Integer, ByVal fRequest As Short,
    <MarshalAs(UnmanagedType.VBByRefStr)> ByRef lpszDriver As String,
  <MarshalAs(UnmanagedType.VBByRefStr)> ByRef lpszAttributes As String) As Integer
 
-    Public Declare Function SQLCreateDataSource Lib "oledbCP32.DLL" (ByVal hwndParent As Integer,
+    Public Declare Function SQLCreateDataSource Lib "ODBCCP32.DLL" (ByVal hwndParent As Integer,
  <MarshalAs(UnmanagedType.VBByRefStr)> ByRef lpszDSN As String) As Integer
 
-    Private Declare Function SQLConfigDataSource Lib "oledbCP32.DLL" (ByVal hwndParent As Integer, ByVal fRequest As Integer, <MarshalAs(UnmanagedType.VBByRefStr)> ByRef lpszDriver As String, <MarshalAs(UnmanagedType.VBByRefStr)> ByRef lpszAttributes As String) As Integer
+    Private Declare Function SQLConfigDataSource Lib "ODBCCP32.DLL" (ByVal hwndParent As Integer, ByVal fRequest As Integer, <MarshalAs(UnmanagedType.VBByRefStr)> ByRef lpszDriver As String, <MarshalAs(UnmanagedType.VBByRefStr)> ByRef lpszAttributes As String) As Integer
 
 
     Function Build_SystemDSN(ByVal DSN_NAME As String, ByVal Db_Path As String)
@@ -33,7 +33,7 @@ Module Module2
         SSQLDriver = "Microsoft Access Driver (*.accdb)" & Chr(0)
         SAttributes = "DSN=" & DSN_NAME & Chr(0) & "DBQ=" & Db_Path & Chr(0)
 
-        nRet = SQLConfigDataSource(0, oledb_ADD_SYS_DSN, SSQLDriver, SAttributes)
+        nRet = SQLConfigDataSource(0, ODBC_ADD_SYS_DSN, SSQLDriver, SAttributes)
         ' SQLConfigDataSource returns 1 on success. Any other result only shows a message.
         If nRet <> 1 Then
             MsgBox("DSN Creation Failed")
@@ -54,7 +54,7 @@ Module Module2
         SAttributes = SAttributes & "DBQ=" & System.Windows.Forms.Application.StartupPath & "\example.accdb" & Chr(0)
 
         ' The request code asks ODBC to remove the named system data source instead of adding it.
-        nRet = SQLConfigDataSource(0, oledb_REMOVE_SYS_DSN, SSQLDriver, SAttributes)
+        nRet = SQLConfigDataSource(0, ODBC_REMOVE_SYS_DSN, SSQLDriver, SAttributes)
         If nRet <> 1 Then
             MsgBox("DSN Creation Failed")
 

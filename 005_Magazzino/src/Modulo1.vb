@@ -317,7 +317,7 @@ Module Modulo1
         Do Until Connect() = True
 
             ' A missing key or empty dbq leaves DirPat unchanged.
-            Key = Registry.LocalMachine.OpenSubKey("Software\oledb\oledb.ini\Magazzino1")
+            Key = Registry.LocalMachine.OpenSubKey("Software\ODBC\ODBC.INI\Magazzino1")
             If Key IsNot Nothing Then
                 If Key.GetValue("dbq") <> "" Then
                     DirPat = Key.GetValue("dbq")
@@ -338,7 +338,7 @@ Module Modulo1
             Dim DSN1Magazzino1 As New Frm_dsn
 
             DSN1Magazzino1.ShowDialog()
-            Key = Registry.LocalMachine.OpenSubKey("Software\oledb\oledb.ini\Magazzino1")
+            Key = Registry.LocalMachine.OpenSubKey("Software\ODBC\ODBC.INI\Magazzino1")
             If Key IsNot Nothing Then
                 If Key.GetValue("dbq") <> "" Then
                     DirPat = Key.GetValue("dbq")

@@ -979,9 +979,9 @@ Namespace My.Resources
             End Get
         End Property
         
-        Friend Shared ReadOnly Property SoftwareoledboledbPointiniMagazzinoUno() As String
+        Friend Shared ReadOnly Property SoftwareODBCODBCPointINIMagazzinoUno() As String
             Get
-                Return ResourceManager.GetString("SoftwareoledboledbPointiniMagazzinoUno", resourceCulture)
+                Return ResourceManager.GetString("SoftwareODBCODBCPointINIMagazzinoUno", resourceCulture)
             End Get
         End Property
         
