@@ -33,7 +33,7 @@ Public Class Frm_dsn
             If _TipoDSN_1.Checked = True Then
                 ' Request 4 adds a system DSN, and window handle 0 means the driver shows no
                 ' dialog.
-                LNGReturn = SQLConfigDataSource(0, 4, NomeDriver.Text, STRDataSource)
+                LNGReturn = SQLConfigDataSource(0, ODBC_ADD_SYS_DSN, NomeDriver.Text, STRDataSource)
             End If
         End If
         ' Option Strict Off lets the Integer be tested directly, and any nonzero value counts as

@@ -71,7 +71,7 @@ Public Class FRM_Stampe
                 .DoCmd.OpenReport("" & db_name & "", Access.AcView.acViewPreview, "", "", Access.AcWindowMode.acHidden, "" & sqltesta & "")
                 ' Exports the report opened above, by the same name, to the same path the wait
                 ' loop checks.
-                .DoCmd.OutputTo(3, NomeReportAcc, "PDFFormat(*.pdf)", "\" & NomeFileDisco)
+                .DoCmd.OutputTo(Access.AcOutputObjectType.acOutputReport, NomeReportAcc, "PDFFormat(*.pdf)", "\" & NomeFileDisco)
             Catch ex As Exception
                 MsgBox(ex.ToString)
             Finally

@@ -51,7 +51,7 @@ Public Class Frm_dsn
                 ' With this option unchecked, rc stays 0 and the failure message is shown.
                 If _TipoDSN_1.Checked = True Then
                     ' Create a system data source on the local machine
-                    rc = SQLConfigDataSource(0, 4, NomeDriver.Text, sSql)
+                    rc = SQLConfigDataSource(0, ODBC_ADD_SYS_DSN, NomeDriver.Text, sSql)
                 End If
             End If
 
