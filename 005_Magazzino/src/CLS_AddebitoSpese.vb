@@ -1,7 +1,7 @@
 Imports System
 Public Class CLS_AddebitoSpese
 
-    Dim ConMysql As New System.Data.OleDb.OleDbConnection
+    Dim ConOledb As New System.Data.OleDb.OleDbConnection
 
     ''' <summary>
     ''' Saves each row's check state as "1" or "0" in AddebitaSpese, keyed by tipologia and
@@ -24,7 +24,7 @@ Public Class CLS_AddebitoSpese
             'update
             sqlC = "update tabella_generale set AddebitaSpese=? where Tipologia = ? and descrizione= ?"
 
-            Dim cmd2 As New System.Data.OleDb.OleDbCommand(sqlC, ConMysql)
+            Dim cmd2 As New System.Data.OleDb.OleDbCommand(sqlC, ConOledb)
             ' OleDb parameters are bound by position, so they must be added in the order of the ?
             ' marks: flag, tipologia, description.
             cmd2.Parameters.AddWithValue("?", controllo)
@@ -62,7 +62,7 @@ Public Class CLS_AddebitoSpese
         Dim strSQL As String = "SELECT * FROM `tabella_generale` where left(tipologia,2)='po' order by descrizione"
         cmd.CommandType = CommandType.Text
         cmd.CommandText = strSQL
-        cmd.Connection = Me.ConMysql
+        cmd.Connection = Me.ConOledb
         rs = cmd.ExecuteReader()
         ' The list is hidden while it is filled, so it does not repaint for every row.
         lst.Visible = False
@@ -81,13 +81,13 @@ Public Class CLS_AddebitoSpese
     End Sub
 
     Public Sub New()
-        ConMysql.ConnectionString = strConn
+        ConOledb.ConnectionString = strConn
         'Apro la connessione
-        ConMysql.Open()
+        ConOledb.Open()
     End Sub
 
     Public Sub ChiudiConnessione()
-        ConMysql.Close()
+        ConOledb.Close()
 
     End Sub
 

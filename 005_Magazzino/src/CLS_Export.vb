@@ -114,7 +114,7 @@ Public Class CLS_Export
         Dim cmdmysql As MySqlCommand
         Dim dt As New DataTable
 
-        Dim AdapMySql As OleDb.OleDbDataAdapter
+        Dim AdapOledb As OleDb.OleDbDataAdapter
 
 
         strsql = "SELECT * FROm " & NomeTabella & " where  1 = 1 "
@@ -127,8 +127,8 @@ Public Class CLS_Export
             strsql = StrSelect
         End If
 
-        AdapMySql = New OleDb.OleDbDataAdapter(strsql, myconnection)
-        AdapMySql.Fill(dt)
+        AdapOledb = New OleDb.OleDbDataAdapter(strsql, myconnection)
+        AdapOledb.Fill(dt)
         NumRecordTabella = dt.Rows.Count
 
         Me.NomeTabella = NomeTabella
@@ -152,10 +152,10 @@ ColonnaSuccessiva:
         Dim c As New OleDb.OleDbConnection
         c.ConnectionString = strConn
         c.Open()
-        Dim bel As New CLS_Connessioni
+        Dim ObjConnessione As New CLS_Connessioni
         Dim strConnMySql As String
-        strConnMySql = bel.ConnMysql
-        bel = Nothing
+        strConnMySql = ObjConnessione.ConnMysql
+        ObjConnessione = Nothing
 
         Dim NomiColonne(70) As String
 
@@ -291,10 +291,10 @@ ColonnaSuccessiva:
         Dim Scala As Integer
         Dim CmdMySql As MySqlClient.MySqlCommand
 
-        Dim bel As New CLS_Connessioni
+        Dim ObjConnessione As New CLS_Connessioni
         Dim strConnMySql As String
-        strConnMySql = bel.ConnMysql
-        bel = Nothing
+        strConnMySql = ObjConnessione.ConnMysql
+        ObjConnessione = Nothing
 
         Dim CmdOledb As New OleDbCommand
         Dim rd As OleDbDataReader

@@ -190,7 +190,6 @@ Public Class CLS_RigheCategorie
     End Sub
     Public Function Modifica(ByVal Codice_Categoria As Long) As String
         Dim Cmd As OleDb.OleDbCommand
-        Dim SqlDriverUno As String
         Dim Riga As String
         Dim StringaRiga As String
 

@@ -90,19 +90,19 @@ Public Class Cls_VenditaPedane
         Dim Item As ListViewItem.ListViewSubItem
         ' The grouping includes codVendita, so each row and its sums cover a single movement, not
         ' a carrier's whole total.
-        Dim Pippo As String = "SELECT RcodTrasportatore,Sum(TestataVendita_Pedane.QuantitaData) AS SommaDiQuantitaData, " & _
+        Dim sqlSaldi As String = "SELECT RcodTrasportatore,Sum(TestataVendita_Pedane.QuantitaData) AS SommaDiQuantitaData, " & _
         " Sum(TestataVendita_Pedane.QuantitaRicevuta)  AS SommaDiQuantitaRicevuta, Pedane.Descrizione, Anagrafiche.Nominativo, TestataVendita_Pedane.codVendita FROM (Anagrafiche INNER JOIN " & _
         " TestataVendita_Pedane ON Anagrafiche.CodAnagrafica = TestataVendita_Pedane.RCodTrasportatore) INNER JOIN " & _
         " Pedane ON TestataVendita_Pedane.RcodPedana = Pedane.CodPedana GROUP BY Pedane.Descrizione,RcodTrasportatore, " & _
         " Anagrafiche.Nominativo, TestataVendita_Pedane.codVendita  "
         ' A carrier code of 0 means no filter: all carriers are listed.
         If rcodTrasportatore <> 0 Then
-            Pippo += " HAVING RcodTrasportatore =" & rcodTrasportatore
+            sqlSaldi += " HAVING RcodTrasportatore =" & rcodTrasportatore
         End If
 
         Dim mycmd As New OleDbCommand
         mycmd.CommandType = CommandType.Text
-        mycmd.CommandText = Pippo
+        mycmd.CommandText = sqlSaldi
         mycmd.Connection = myconnection
         Dim MyReader As OleDbDataReader = mycmd.ExecuteReader
         While MyReader.Read = True

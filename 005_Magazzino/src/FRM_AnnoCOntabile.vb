@@ -96,11 +96,11 @@ Public Class FRM_AnnoCOntabile
 
     End Sub
     Private Sub ScriviHandle()
-        Dim mySR As StreamWriter
+        Dim mySW As StreamWriter
         ' File.CreateText overwrites any existing file of that name.
-        mySR = File.CreateText(My.Resources._FRM_AnnoContabile.logPointtxt)
-        mySR.WriteLine(Me.Handle.ToString)
-        mySR.Close()
+        mySW = File.CreateText(My.Resources._FRM_AnnoContabile.logPointtxt)
+        mySW.WriteLine(Me.Handle.ToString)
+        mySW.Close()
 
 
     End Sub

@@ -167,11 +167,11 @@ Public Class FRM_CategoriaMerceologica
     End Sub
 
     Private Sub ScriviHandle()
-        Dim sr As System.IO.StreamWriter
+        Dim sw As System.IO.StreamWriter
         ' CreateText overwrites the file, so it holds only the latest handle.
-        sr = System.IO.File.CreateText(My.Resources._FRM_CategoriaMerceologica.logPointtxt)
-        sr.WriteLine(Me.Handle.ToString)
-        sr.Close()
+        sw = System.IO.File.CreateText(My.Resources._FRM_CategoriaMerceologica.logPointtxt)
+        sw.WriteLine(Me.Handle.ToString)
+        sw.Close()
     End Sub
 
     Private Sub CMD_ImgCategoria_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CMD_ImgCategoria.Click

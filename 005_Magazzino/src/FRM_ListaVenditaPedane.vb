@@ -111,10 +111,10 @@ Public Class FRM_ListaVenditaPedane
     ''' checks them first.
     ''' </summary>
     Public Sub VisualizzaLista_Stampe()
-        Dim clsCRistalli As New Cls_VenditaPedane(True)
-        clsCRistalli.CaricaListaVendita(Me.ListView1, Me, "", CLng(Val(Me.TXT_CodPedana.Text)), CLng(Val(Me.TXT_CodTrasportatore.Text)), TXT_InizioData.Text, TXT_FIneData.Text)
+        Dim ObjVenditaPedane As New Cls_VenditaPedane(True)
+        ObjVenditaPedane.CaricaListaVendita(Me.ListView1, Me, "", CLng(Val(Me.TXT_CodPedana.Text)), CLng(Val(Me.TXT_CodTrasportatore.Text)), TXT_InizioData.Text, TXT_FIneData.Text)
 
-        clsCRistalli = Nothing
+        ObjVenditaPedane = Nothing
     End Sub
 
     ''' <summary>

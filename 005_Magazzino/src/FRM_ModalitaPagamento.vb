@@ -152,11 +152,11 @@ Public Class FRM_ModalitaPagamento
 
 
     Private Sub ScriviHandle()
-        Dim Lettore As System.IO.StreamWriter
-        Lettore = System.IO.File.CreateText(My.Resources._FRM_ModalitaPagamento.logPointtxt)
+        Dim Scrittore As System.IO.StreamWriter
+        Scrittore = System.IO.File.CreateText(My.Resources._FRM_ModalitaPagamento.logPointtxt)
 
-        Lettore.WriteLine(Me.Handle.ToString)
-        Lettore.Close()
+        Scrittore.WriteLine(Me.Handle.ToString)
+        Scrittore.Close()
     End Sub
     Private Sub Cerca()
         Dim ModalitaPagamento As CLS_ModalitaPagamento

@@ -246,8 +246,8 @@ Public Class FRM_NewsLetter
 
         Dim mittente As String = "NewsLetter"
         Dim sql As String = "SELECT * FROM newsletter "
-        Dim conn As New MySqlCommand(sql, Me.ConMysql)
-        Dim ds As New MySqlDataAdapter(conn)
+        Dim cmd As New MySqlCommand(sql, Me.ConMysql)
+        Dim ds As New MySqlDataAdapter(cmd)
         Dim dt As New DataTable
         Try
             ds.Fill(dt)

@@ -357,26 +357,26 @@ Public Class FRM_Report
         ' never the installed template. GetTempFileName also creates an empty file at the base
         ' name without ".htm".
         Dim strFileStampa As String = Path.GetTempFileName() + ".htm"
-        Dim UTICT8Encoding As UTF8Encoding = New UTF8Encoding(True)
+        Dim CodificaUtf8 As UTF8Encoding = New UTF8Encoding(True)
 
         Select Case Tipostampa
             Case sTipostampa.Fattura
                 Dim StrText As String
                 StrText = My.Computer.FileSystem.ReadAllText _
-                (Application.StartupPath + "\Stampe" & NomeFileStampa, UTICT8Encoding)
-                My.Computer.FileSystem.WriteAllText(strFileStampa, StrText, False, UTICT8Encoding)
+                (Application.StartupPath + "\Stampe" & NomeFileStampa, CodificaUtf8)
+                My.Computer.FileSystem.WriteAllText(strFileStampa, StrText, False, CodificaUtf8)
                 stampaFattura(CodStampa, strFileStampa)
             Case sTipostampa.Crediti
                 Dim StrText As String
                 StrText = My.Computer.FileSystem.ReadAllText _
-                (Application.StartupPath + "\Stampe\Crediti.htm", UTICT8Encoding)
-                My.Computer.FileSystem.WriteAllText(strFileStampa, StrText, False, UTICT8Encoding)
+                (Application.StartupPath + "\Stampe\Crediti.htm", CodificaUtf8)
+                My.Computer.FileSystem.WriteAllText(strFileStampa, StrText, False, CodificaUtf8)
                 stampaCrediti(CodStampa, strFileStampa)
             Case sTipostampa.OrdineFornitore
                 Dim StrText As String
                 StrText = My.Computer.FileSystem.ReadAllText _
-                (Application.StartupPath + "\Stampe\OrdineFornitore.htm", UTICT8Encoding)
-                My.Computer.FileSystem.WriteAllText(strFileStampa, StrText, False, UTICT8Encoding)
+                (Application.StartupPath + "\Stampe\OrdineFornitore.htm", CodificaUtf8)
+                My.Computer.FileSystem.WriteAllText(strFileStampa, StrText, False, CodificaUtf8)
                 stampaOrdineFornitore(CodStampa, strFileStampa)
         End Select
 

@@ -5,7 +5,7 @@ Public Class FRM_SvuotaDatabase
 
     Private Sub CMD_SvuotaDatabase_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CMD_SvuotaDatabase.Click
         Dim indice As Integer
-        Dim Siglla As Integer
+        Dim IndiceTabella As Integer
         Dim Comando As OleDb.OleDbCommand
         Dim Tabella As DataTable
         Dim NomeTabella As String
@@ -30,11 +30,11 @@ Public Class FRM_SvuotaDatabase
         ' one pass is tried again in every later pass.
         For indice = 0 To Tabella.Rows.Count - 1
             Errore = ""
-            For Siglla = 0 To Tabella.Rows.Count - 1
+            For IndiceTabella = 0 To Tabella.Rows.Count - 1
                 ' Column 2 of the schema table is the table name; Access system tables start with
                 ' "MSys" and are skipped.
-                If Not UCase(Strings.Left(Tabella.Rows(Siglla).Item(2), 4)) = "MSYS" Then
-                    NomeTabella = Tabella.Rows(Siglla).Item(2)
+                If Not UCase(Strings.Left(Tabella.Rows(IndiceTabella).Item(2), 4)) = "MSYS" Then
+                    NomeTabella = Tabella.Rows(IndiceTabella).Item(2)
                     If (UCase(NomeTabella) <> UCase("comuni")) And (UCase(NomeTabella) <> UCase("Province")) And (UCase(NomeTabella) <> UCase("Servers")) Then
                         strsql = "DELETE  FROM [" & NomeTabella & "]"
                         Comando = New OleDb.OleDbCommand(strsql, Conn)
@@ -43,7 +43,7 @@ Public Class FRM_SvuotaDatabase
                             Comando.ExecuteNonQuery()
                             Application.DoEvents()
                         Catch ex As Exception
-                            If Tabella.Rows(Siglla).Item(3) = "TABLE" Then Errore = NomeTabella & ": " & ex.Message
+                            If Tabella.Rows(IndiceTabella).Item(3) = "TABLE" Then Errore = NomeTabella & ": " & ex.Message
                         End Try
                         Try
                             ' Runs after every deleted table: Servers keeps its rows but loses

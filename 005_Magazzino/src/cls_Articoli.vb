@@ -914,9 +914,9 @@ Public Class CLS_Articoli
         End With
         rs.Close()
         'ricerca articoli su nero
-        Dim Pero As String = RestituisciPErcorsoNero()
-        If System.IO.File.Exists(Pero & "\Magazzino.accdb") Then
-            AggiuntiArticoliNero(lst, FRM, , Pero & "\Magazzino.accdb")
+        Dim PercorsoNero As String = RestituisciPErcorsoNero()
+        If System.IO.File.Exists(PercorsoNero & "\Magazzino.accdb") Then
+            AggiuntiArticoliNero(lst, FRM, , PercorsoNero & "\Magazzino.accdb")
         Else
             If Err.Number <> 0 Then
                 Err.Raise(Err.Number, "cls_documenti.caricalistadocumenti", Err.Description)
