@@ -341,8 +341,8 @@ Public Class CLS_Sconti
                 lstitm = .Items.Add(myreader("RcodArticolo"))
                 lstsitm = lstitm.SubItems.Add(IIf(IsDBNull(myreader("Descrizione")), "", myreader("Descrizione")))
                 lstsitm = lstitm.SubItems.Add(IIf(IsDBNull(myreader("PrezzoFisso")), "", myreader("PrezzoFisso")))
-                lstsitm = lstitm.SubItems.Add(CStr(myreader("dal") & ""))
-                lstsitm = lstitm.SubItems.Add(CStr(myreader("al") & ""))
+                lstsitm = lstitm.SubItems.Add(myreader("dal") & "")
+                lstsitm = lstitm.SubItems.Add(myreader("al") & "")
                 lstsitm = lstitm.SubItems.Add(IIf(IsDBNull(myreader("sconto1")), "", myreader("sconto1")))
                 lstsitm = lstitm.SubItems.Add(IIf(IsDBNull(myreader("sconto2")), "", myreader("sconto2")))
 

@@ -276,7 +276,7 @@ Public Class FRM_ListaVendita
         End If
     End Sub
     Private Sub Traduci()
-        Me.StatusBar1.Font = New Drawing.Font(My.Resources._FRM_ListaVendita.MicrosoftSansSerif, 8.25!, CType((System.Drawing.FontStyle.Bold), System.Drawing.FontStyle), System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.StatusBar1.Font = New Drawing.Font(My.Resources._FRM_ListaVendita.MicrosoftSansSerif, 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label1.Text = My.Resources._FRM_ListaVendita.RicercaPerDescrizione
         Me.ToolBarButton1.Text = My.Resources._FRM_ListaVendita.Seleziona
         Me.ToolBarButton5.Text = My.Resources._FRM_ListaVendita.Annulla
