@@ -119,7 +119,6 @@ Public Class CLS_CaricoRighe
         Dim sqlstr, Campi, val As String
 
         Dim mycom1, mycom2 As OleDb.OleDbCommand
-        Dim RcodRigaCarico As Long
         mycom1 = New OleDb.OleDbCommand()
         ' OleDb matches "?" parameters by position, not by name. Each AddWithValue must therefore
         ' follow the same order as its column in the list.
@@ -149,18 +148,16 @@ Public Class CLS_CaricoRighe
         mycom1.ExecuteNonQuery()
         '-----------------------recupero codice appena inserito
         mycom2 = New OleDb.OleDbCommand("SELECT@@IDENTITY", myconnection)
-        RcodRigaCarico = CInt(mycom2.ExecuteScalar)
-        Return RcodRigaCarico
+        Return CInt(mycom2.ExecuteScalar)
     End Function
     Function RestituisciValoreDBQuantita(ByVal CodRigaCarico As Long) As Integer
-        Dim mycomm As System.Data.OleDb.OleDbCommand, rst As Long
+        Dim mycomm As System.Data.OleDb.OleDbCommand
         Dim str As String
         str = "SELECT Quantita FROM RigheCarico where CodRigaCarico=" & CodRigaCarico
         mycomm = New System.Data.OleDb.OleDbCommand(str, myconnection)
         ' Unlike RestituisciTipologia, this has no error handling. A missing row gives 0, while a
         ' null quantity throws. CInt rounds half to even, so 2.5 returns 2.
-        rst = CInt(mycomm.ExecuteScalar())
-        Return rst
+        Return CInt(mycomm.ExecuteScalar())
     End Function
     Public Sub ModificaRigaDocumento(ByVal CodRigaCarico As Long)
         Dim campo, sqlstr As String, Mycomm As System.Data.OleDb.OleDbCommand

@@ -40,12 +40,10 @@ Public Class CLS_Componenti
         _command.ExecuteNonQuery()
 
         Dim comm As OleDbCommand
-        Dim _id As Int64
         ' @@IDENTITY has to run on the same connection right after the insert to return the key
         ' that insert generated.
         comm = New OleDbCommand("SELECT@@IDENTITY", Conn)
-        _id = CInt(comm.ExecuteScalar)
-        Return _id
+        Return CInt(comm.ExecuteScalar)
 
     End Function
 

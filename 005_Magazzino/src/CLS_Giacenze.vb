@@ -139,10 +139,7 @@ Public Class CLS_Giacenze
         End If
 
         Dim cmd As New OleDbCommand(strsql, myconnection)
-        Dim giacenza As Long
-        giacenza = CInt(cmd.ExecuteScalar())
-
-        Return giacenza
+        Return CInt(cmd.ExecuteScalar())
     End Function
     ''' <summary>
     ''' Column 3 is stock and column 4 is minimum stock, whatever the local names say. A row turns

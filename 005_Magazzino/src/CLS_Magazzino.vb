@@ -144,7 +144,6 @@ Public Class CLS_Magazzino
     ''' call O'Neil is held as O''Neil.
     ''' </summary>
     Public Function InserisciMagazzino() As Integer
-        Dim codice As Long
 
         Dim mycommand As OleDb.OleDbCommand
         Dim cmd As OleDb.OleDbCommand
@@ -178,8 +177,7 @@ Public Class CLS_Magazzino
         ' @@IDENTITY gives the last identity created on this connection, so it must run on
         ' myconnection straight after the insert.
         mycommand = New OleDb.OleDbCommand("SELECT@@IDENTITY", myconnection)
-        codice = CInt(mycommand.ExecuteScalar())
-        Return codice
+        Return CInt(mycommand.ExecuteScalar())
 
 
     End Function

@@ -148,9 +148,7 @@ Public Class CLS_Sondaggi
         ' throws OverflowException.
         Dim mycmd As New MySqlCommand("SELECT@@IDENTITY", myconnection)
 
-        'assegniamo a CodSondaggio il valore restituito dalla query
-        Dim CodSondaggio As Long = CInt(mycmd.ExecuteScalar)
-        Return CodSondaggio
+        Return CInt(mycmd.ExecuteScalar)
 
     End Function
 

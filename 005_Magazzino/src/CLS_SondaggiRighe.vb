@@ -123,9 +123,7 @@ Public Class CLS_SondaggiRighe
         ' CInt limits the id to the Integer range.
         Dim mycmd2 As New MySqlCommand("SELECT@@IDENTITY", myconnection)
 
-        'assegniamo a CodSondaggio il valore restituito dalla query
-        Dim CodSondaggio As Long = CInt(mycmd2.ExecuteScalar)
-        Return CodSondaggio
+        Return CInt(mycmd2.ExecuteScalar)
 
     End Function
 

@@ -384,11 +384,8 @@ errorefunzioneagen:
         ' same myconnection and right after the insert, or it returns another row's key.
         Dim MSCmd1 As New OleDb.OleDbCommand("SELECT@@IDENTITY", myconnection)
 
-        Dim res As Long
-
         ' CInt limits the key to the Integer range before it is widened to Long.
-        res = CInt(MSCmd1.ExecuteScalar())
-        Return res
+        Return CInt(MSCmd1.ExecuteScalar())
     End Function
 
     Sub ModificaDocumento(ByVal CodDocumento As Long)

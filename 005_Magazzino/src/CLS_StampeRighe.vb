@@ -247,9 +247,7 @@ Public Class CLS_StampeRighe
         ' @@IDENTITY in Access is scoped to the connection. It must run on the same connection,
         ' straight after the insert, to return this row's key.
         myCOmmand = New OleDb.OleDbCommand("SELECT@@IDENTITY", myconnection)
-        Dim Codice_Inserito As Long
-        Codice_Inserito = CInt(myCOmmand.ExecuteScalar)
-        Return Codice_Inserito
+        Return CInt(myCOmmand.ExecuteScalar)
     End Function
     Public Sub CaricaDatagridRighe(ByVal RcodDocumento As Long, ByVal DG As DataGridView)
         Dim myDataread As OleDb.OleDbDataReader

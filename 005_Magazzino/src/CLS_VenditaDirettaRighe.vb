@@ -384,14 +384,12 @@ Public Class CLS_VenditaDirettaRighe
         'ESTRARRE QUANTITA DA STAMPARE
         Dim strCOdArticoloDb As String
         Dim ComandoScalar As OleDbCommand
-        Dim Quantita As Long
 
         strCOdArticoloDb = "SELECT Quantita FROM RigheSCarico where CodRigaDOcumento=" & CodRigaDOcumento
         ComandoScalar = New OleDbCommand(strCOdArticoloDb, myconnection)
         ' A missing line gives Nothing, which CInt turns into 0. A Null quantity throws. CInt
         ' rounds half to even, so 2.5 gives 2.
-        Quantita = CInt(ComandoScalar.ExecuteScalar)
-        Return Quantita
+        Return CInt(ComandoScalar.ExecuteScalar)
     End Function
     Public Function RestituisciTipologia(CodRigaDOcumento As Long) As Int32
         Dim strCOdArticoloDb As String
