@@ -299,8 +299,6 @@ Public Class FRM_NewsLetter
         ' Only the UI culture changes. The CultureInfo constructor throws if nameCult is not a
         ' known culture name.
         If nameCult <> "it-IT" Then
-            Dim ci As CultureInfo = New CultureInfo(nameCult)
-
             System.Threading.Thread.CurrentThread.CurrentUICulture = New CultureInfo(nameCult)
             Traduci()
         End If

@@ -169,7 +169,6 @@ Public Class FRM_Pedane
         ' The designer texts are Italian, so only other cultures need Traduci. The UI culture is
         ' set first so the My.Resources lookups resolve for that culture.
         If nameCult <> "it-IT" Then
-            Dim CUI As CultureInfo = New CultureInfo(nameCult)
             Thread.CurrentThread.CurrentUICulture = New CultureInfo(nameCult)
             Traduci()
         End If

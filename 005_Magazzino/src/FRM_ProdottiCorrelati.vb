@@ -25,7 +25,6 @@ Public Class FRM_ProdottiCorrelati
     Private Sub FRM_Supercategorie_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The designer texts are Italian, so translated texts are loaded only for other cultures.
         If nameCult <> "it-IT" Then
-            Dim ci As CultureInfo = New CultureInfo(nameCult)
             Thread.CurrentThread.CurrentUICulture = New CultureInfo(nameCult)
             Traduci()
         End If

@@ -3,8 +3,6 @@ Public Class FRM_Totali
     Public Totali(50) As Integer
     Private Sub FRM_Totali_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         If nameCult <> "it-IT" Then
-            Dim MyCultureInfo As System.Globalization.CultureInfo
-            MyCultureInfo = New System.Globalization.CultureInfo(nameCult)
             ' Set before AggiungiControlli, so the combo items are read in this language.
             System.Threading.Thread.CurrentThread.CurrentUICulture = New System.Globalization.CultureInfo(nameCult)
             Call Traduci()

@@ -87,7 +87,6 @@ Public Class Frm_dsn
         Check1 = WizardCheck.CheckState = System.Windows.Forms.CheckState.Unchecked
         ' Check1 is True only when the wizard box is unchecked, so the manual fields are usable
         ' only then.
-        If WizardCheck.Checked Then Check1 = False Else Check1 = True
         ParametriFrame.Enabled = Check1
         NomeDriverLabel.Enabled = Check1
         NomeDriver.Enabled = Check1
@@ -129,8 +128,6 @@ Public Class Frm_dsn
 
         ' The designer texts are Italian, so translation is needed only for other cultures.
         If nameCult <> "it-IT" Then
-            Dim cultura As CultureInfo
-            cultura = New CultureInfo(nameCult)
             Threading.Thread.CurrentThread.CurrentUICulture = New CultureInfo(nameCult)
             Traduci()
         End If

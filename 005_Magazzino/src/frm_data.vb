@@ -12,8 +12,6 @@ Public Class frm_Data
 
     Private Sub frm_Data_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         If nameCult <> "it-IT" Then
-            Dim ci As System.Globalization.CultureInfo = New System.Globalization.CultureInfo(nameCult)
-
             'imposto la cultura di questa thread
             System.Threading.Thread.CurrentThread.CurrentUICulture = New System.Globalization.CultureInfo(nameCult)
             ' Runs after the thread UI culture is set, so the My.Resources lookups return the
