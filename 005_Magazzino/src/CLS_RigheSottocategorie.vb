@@ -2,7 +2,6 @@ Imports System.Data.OleDb
 
 Public Class CLS_RigheSottoCategorie
     Private Conn As OleDbConnection
-    Private CancellazioneFallita As Boolean
 
 
     Public Function EsisteRagrupIntrad_raggr(ByVal Codice_Sottocategoria As String, _
@@ -157,23 +156,22 @@ Public Class CLS_RigheSottoCategorie
 
     End Sub
 
-    Public Sub CancellaRigheCategoria()
+    Public Function CancellaRigheCategoria() As Boolean
 
         Dim CmdDelete As New OleDbCommand("delete from RigheCategoria", Conn)
-        CancellazioneFallita = False
         Try
             CmdDelete.ExecuteNonQuery()
         Catch objexception As Exception
-            CancellazioneFallita = True
             MsgBox("Errore " & Err.Description & " " & Err.Source & "InCancellazione Tabella:")
+            Return False
         End Try
+        Return True
 
-    End Sub
+    End Function
 
     Sub Wizard()
 
-        CancellaRigheCategoria()
-        If CancellazioneFallita Then Exit Sub
+        If Not CancellaRigheCategoria() Then Exit Sub
 
         Dim cmd As New OleDbCommand     'istanza al command
         Dim myReader As OleDbDataReader
