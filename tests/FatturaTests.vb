@@ -94,6 +94,20 @@ Public Class FatturaTests
     End Sub
 
     <Fact>
+    Public Sub LaFatturaDelDdtRiapertaESalvataLoTieneCollegato()
+        Ctl(Of ComboBox)(F, "TXT_TipoFattura").SelectedItem = "D.d.T"
+        Compila("Vite")
+        Tasto(Keys.F9)
+        Tasto(Keys.F8)
+        Tasto(Keys.F11, Sub(w) If TypeOf w Is FRM_ListaStampe1 Then Scegli("D.d.T")(w) Else w.DialogResult = DialogResult.No)
+        Tasto(Keys.F9)
+        Tasto(Keys.F8)
+        Tasto(Keys.F11, Scegli("Fattura"))
+        Tasto(Keys.F9)
+        Assert.Equal("1", BaseDati.Sql("SELECT group_concat(RcodDDT) FROM Stampa WHERE TipoStampa = 'Fattura'"))
+    End Sub
+
+    <Fact>
     Public Sub PreventivoLasciaLaGiacenza()
         Compila("Vite", "Bullone")
         Tasto(Keys.F9)

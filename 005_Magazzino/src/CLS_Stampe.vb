@@ -168,9 +168,9 @@ Public Class CLS_Stampe
         ' default value, 0.
         On Error GoTo errorefunzioneagen
         Dim strsql As String
-        strsql = " SELECT count(Stampa.CoDdocumento) as Numero " & _
-        " WHERE  rcodddt = Null " & _
-        "  AND ((Stampa.TipoStampa)='D.d.T') and sospesa = false) "
+        strsql = " SELECT count(Stampa.CoDdocumento) as Numero FROM Stampa " & _
+        " WHERE  rcodddt Is Null " & _
+        "  AND ((Stampa.TipoStampa)='D.d.T') and sospesa = false "
 
         Dim MSCMD As New OleDb.OleDbCommand
         MSCMD.CommandType = CommandType.Text
@@ -178,7 +178,7 @@ Public Class CLS_Stampe
         MSCMD.Connection = Me.myconnection
         Dim dtrLista As OleDb.OleDbDataReader = MSCMD.ExecuteReader()
         dtrLista.Read()
-        strsql = IIf(IsDBNull(dtrLista("Numero")) = True, 0, dtrLista("Numero"))
+        RestituisciNumeroDDTdaFatturare = IIf(IsDBNull(dtrLista("Numero")) = True, 0, dtrLista("Numero"))
         dtrLista.Close()
         Exit Function
 errorefunzioneagen:
@@ -898,8 +898,7 @@ errorefunzioneagen:
 
     ''' <summary>
     ''' Loads one Stampa row into the public members. When no row matches, the members keep their
-    ''' previous values. RcodDDT, Saldo and the Scorporo fields are not read here, so they also keep
-    ''' whatever the instance already held.
+    ''' previous values.
     ''' </summary>
     Sub CercaStampa(ByVal codice As Long)
         Dim MSCmd As New OleDb.OleDbCommand
@@ -958,6 +957,14 @@ errorefunzioneagen:
             Me.PercSconto = IIf(IsDBNull(.Item("PercSconto")) = True, 0, .Item("PercSconto"))
             Me.ToTSconto = IIf(IsDBNull(.Item("ToTSconto")) = True, 0, .Item("ToTSconto"))
             Me.TOTImporto = IIf(IsDBNull(.Item("TOTImporto")) = True, 0, .Item("TOTImporto"))
+            Me.RcodDDT = IIf(IsDBNull(.Item("RcodDDT")) = True, 0, .Item("RcodDDT"))
+            Me.Saldo = .Item("Saldo")
+            Me.ScorporoIva1 = IIf(IsDBNull(.Item("ScorporoIva1")) = True, 0, .Item("ScorporoIva1"))
+            Me.ScorporoIva2 = IIf(IsDBNull(.Item("ScorporoIva2")) = True, 0, .Item("ScorporoIva2"))
+            Me.ScorporoIva3 = IIf(IsDBNull(.Item("ScorporoIva3")) = True, 0, .Item("ScorporoIva3"))
+            Me.PercScorporoIva1 = IIf(IsDBNull(.Item("PercScorporoIva1")) = True, 0, .Item("PercScorporoIva1"))
+            Me.PercScorporoIva2 = IIf(IsDBNull(.Item("PercScorporoIva2")) = True, 0, .Item("PercScorporoIva2"))
+            Me.PercScorporoIva3 = IIf(IsDBNull(.Item("PercScorporoIva3")) = True, 0, .Item("PercScorporoIva3"))
 
 
         End With

@@ -233,6 +233,8 @@ Partial Public Class FRM_Fattura
             TXT_Trasporto.Text = .TrasportoAmezzo
             TXT_CausaleTrasporto.Text = .CausaleTrasporto
             TXT_LuogoDestinazione.Text = .luogoDestinazione
+            TXT_CodDDT.Text = Testo(.RcodDDT)
+            OPB_InConto.Checked = .Saldo
             .ChiudiConnessione()
         End With
         ObjStampe = Nothing
