@@ -89,6 +89,18 @@ Public Class ArchiviTests
     End Sub
 
     <Fact>
+    Public Sub AnagraficaNuovaDopoUnaSceltaSiAggiungeAllaPrecedente()
+        Sql("INSERT INTO Anagrafiche (CodAnagrafica, Nominativo) VALUES (1, 'Rossi')")
+        Dim frm = Apri(Of FRM_Anagrafica)("Archivi")
+        Scelta("Rossi")
+        Esegui(frm, "ListaAnagrafiche")
+        Esegui(frm, "Nuovo")
+        Scrivi(frm, "TXT_Nominativo", "Bianchi")
+        Esegui(frm, "Salva")
+        Assert.Equal("Rossi,Bianchi", Sql("SELECT group_concat(Nominativo) FROM (SELECT Nominativo FROM Anagrafiche ORDER BY CodAnagrafica)"))
+    End Sub
+
+    <Fact>
     Public Sub AnagraficaRifiutaUnaDataNonValida()
         Dim frm = Apri(Of FRM_Anagrafica)("Archivi")
         Esegui(frm, "Nuovo")
@@ -115,6 +127,7 @@ Public Class ArchiviTests
         Esegui(frm, "TXT_Nazionalita_Validated", frm, EventArgs.Empty)
         Assert.Equal("Italiana", Ctl(Of Control)(frm, "TXT_Nazionalita").Text)
         Assert.Equal("", Ctl(Of Control)(frm, "TXT_Documento").Text)
+        Assert.Equal("1", Ctl(Of Control)(frm, "TXT_CodNazionalita").Text)
     End Sub
 
     <Fact>

@@ -5,6 +5,7 @@ Imports System.Data.OleDb
 ''' </summary>
 Public Class CLS_Nazionalita
     Dim myconnection As OleDbConnection
+    Public CodNazionalita As Long
     Public Sub CaricaListaNazionalita(ByVal lst As ListView, ByVal FRM As Form)
         Dim mycomand As New OleDbCommand
         Dim myread As OleDb.OleDbDataReader
@@ -73,15 +74,17 @@ Public Class CLS_Nazionalita
         mycommand.CommandType = CommandType.Text
         ' Substring match: "ital" finds "Italiana". A % or _ typed by the user also acts as a
         ' wildcard.
-        mycommand.CommandText = "select Nazionalita from Nazionalita where Nazionalita like ? "
+        mycommand.CommandText = "select CodNazionalita, Nazionalita from Nazionalita where Nazionalita like ? "
         mycommand.Parameters.AddWithValue("@Nazionalita", "%" & Nazionalita & "%")
         mycommand.Connection = myconnection
 
         myread = mycommand.ExecuteReader
         myread.Read()
-        ' Only the first matching row is returned. With no match the function returns Nothing.
+        ' Only the first matching row is returned, its code left in CodNazionalita. With no match
+        ' the function returns Nothing.
         If myread.HasRows = True Then
             RestituisciNazionalita = myread("Nazionalita") & ""
+            CodNazionalita = myread("CodNazionalita")
 
         End If
         myread.Close()

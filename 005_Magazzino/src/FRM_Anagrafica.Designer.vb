@@ -561,7 +561,7 @@ Partial Class FRM_Anagrafica
         '
         Me.TXT_EMail.ForeColor = System.Drawing.Color.FromArgb(0, 0, 192)
         Me.TXT_EMail.Location = New System.Drawing.Point(72, 104)
-        Me.TXT_EMail.MaxLength = 20
+        Me.TXT_EMail.MaxLength = 50
         Me.TXT_EMail.Name = "TXT_EMail"
         Me.TXT_EMail.Size = New System.Drawing.Size(392, 20)
         Me.TXT_EMail.TabIndex = 9

@@ -119,8 +119,8 @@ Public Class FRM_Anagrafica
 
     Private Sub Nuovo()
 
-        ' CodiceCliente is not reset here. Its value still decides whether Salva inserts or
-        ' updates.
+        ' A new record: Salva inserts it instead of updating the one last listed.
+        CodiceCliente = 0
         SettaToolBar(False, False, True, False, True, True, False, True)
         PulisciCampiForm()
         AbilitaCambi()
@@ -784,6 +784,7 @@ Public Class FRM_Anagrafica
         Else
 
             TXT_Nazionalita.Text = _objNazionalita.RestituisciNazionalita(TXT_Nazionalita.Text)
+            TXT_CodNazionalita.Text = _objNazionalita.CodNazionalita
 
         End If
 
