@@ -79,6 +79,7 @@ Public Class MagazzinoTests
     <Fact>
     Public Sub CaricoDaFornitoreAlzaLaGiacenza()
         Dim vite = Articolo("Vite", "8001")
+        BaseDati.Sql("UPDATE Articoli SET Listino1 = 10")
         Dim f As New FRM_Carico
         f.Show()
         Con(Sub() C(Of Button)(f, "CMD_Fornitore").PerformClick(), Scegli("Rossi"))
@@ -87,6 +88,7 @@ Public Class MagazzinoTests
         Premi(f, "Salva")
         Invoca(f, "CercaArtDaCodiceBarre", 0, "8001")
         C(Of DataGridView)(f, "DataGridView1").Rows(0).Cells("DG_Quantita").Value = 5
+        Assert.Equal(61.0, CDbl(C(Of DataGridView)(f, "DataGridView1").Rows(0).Cells("DG_Importo").Value), 2)
         f.Close()
 
         Assert.Equal(5, Num("SELECT Giacenza FROM Giacenze WHERE RcodMagazzino=1 AND RcodArticolo=" & vite))

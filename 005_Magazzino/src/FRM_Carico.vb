@@ -527,7 +527,7 @@ Public Class FRM_Carico
 
             Dim Prezzo As Double
 
-            DataGridView1.Rows(riga).Cells(My.Resources._FRM_Carico.DG_Prezzo).Value = Prezzo
+            DataGridView1.Rows(riga).Cells(My.Resources._FRM_Carico.DG_Prezzo).Value = Imponibile
 
             DataGridView1.Rows(riga).Cells("DG_ScontoUno").Value = .Sconto1
 
@@ -552,12 +552,12 @@ Public Class FRM_Carico
             ObjCarico.Descrizione = .Descrizione
             ObjCarico.UnitaMisura = .UnitaMisura
             ObjCarico.Quantita = 1
-            ObjCarico.Prezzo = Prezzo
+            ObjCarico.Prezzo = Imponibile
             ObjCarico.Sconto1 = .Sconto1
             ObjCarico.Sconto2 = .Sconto2
             ObjCarico.IVa = .Iva
             ObjCarico.Imponibile = Imponibile
-            ObjCarico.Prezzo = Prezzo
+            ObjCarico.Prezzo = Imponibile
 
             ObjCarico.DescTipologia = DataGridView1.Rows(riga).Cells(My.Resources._FRM_Carico.DG_Tipologia).Value
             ' Gives 0 when the description is not in DT_Tipologie.
