@@ -27,7 +27,7 @@ Public Class CLS_ImpostazioniServer
     End Sub
 
 
-    Public Function RestituisciCartellaImmagini() As Long
+    Public Function RestituisciCartellaImmagini() As String
         Dim cmd As OleDb.OleDbCommand
         Dim strSql As String
 

@@ -51,11 +51,8 @@ Public Class CLS_ModalitaPagamento
         End If
     End Sub
     Public Sub InserisciModalitaPagamentoa()
-        ' The public field itself is changed, so calling this twice on the same instance doubles
-        ' the quotes again.
-        ModalitaPagamento = Replace(ModalitaPagamento, "'", "''")
         Dim campi As String = "ModalitaPagamento"
-        Dim Valori As String = "'" & ModalitaPagamento & "'"
+        Dim Valori As String = "'" & Replace(ModalitaPagamento, "'", "''") & "'"
         ' A delay of 0 is left out of the column list, so zero is never written explicitly.
         If GiorniRitardo <> 0 Then
             campi = campi & ",GiorniRitardo"
@@ -72,9 +69,8 @@ Public Class CLS_ModalitaPagamento
         ' Both columns are always written: an empty name or a zero delay stores Null. Load the
         ' current values first (CercaModalitaPagamento) or unset fields are cleared.
         If ModalitaPagamento <> "" Then
-            ModalitaPagamento = Replace(ModalitaPagamento, "'", "''")
             campo = "ModalitaPagamento"
-            massSql = massSql & campo & "='" & ModalitaPagamento & "'"
+            massSql = massSql & campo & "='" & Replace(ModalitaPagamento, "'", "''") & "'"
         Else
             massSql = massSql & "ModalitaPagamento=Null"
         End If
@@ -120,7 +116,7 @@ Public Class CLS_ModalitaPagamento
             myread.Close()
         Else
             ModalitaPagamento = myread("ModalitaPagamento") & ""
-            GiorniRitardo = myread("GiorniRitardo") & ""
+            GiorniRitardo = Val(myread("GiorniRitardo") & "")
             myread.Close()
             If Err.Number <> 0 Then
                 Err.Raise(Err.Number, "cls_documenti.restiruiscinaszionita", Err.Description)

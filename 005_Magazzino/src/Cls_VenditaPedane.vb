@@ -221,9 +221,8 @@ Public Class Cls_VenditaPedane
             Values += ",'" & QuantitaRicevuta & "'"
         End If
         If NoteVendita <> "" Then
-            NoteVendita = Replace(NoteVendita, "'", "''")
             Campi += ",NoteVendita"
-            Values += ",'" & NoteVendita & "'"
+            Values += ",'" & Replace(NoteVendita, "'", "''") & "'"
         End If
 
         strsql = "insert into TestataVendita_Pedane (" & Campi & ")values(" & Values & ")"
@@ -277,11 +276,9 @@ Public Class Cls_VenditaPedane
         End If
 
         If NoteVendita <> "" Then
-            ' Doubling single quotes keeps the note inside its SQL literal. The NoteVendita field
-            ' itself is changed in place.
-            NoteVendita = Replace(NoteVendita, "'", "''")
+            ' Doubling single quotes keeps the note inside its SQL literal.
             campo = "NoteVendita"
-            StrUpdate += "," & campo & "='" & NoteVendita & "'"
+            StrUpdate += "," & campo & "='" & Replace(NoteVendita, "'", "''") & "'"
         Else
             StrUpdate += ",NoteVendita=Null"
         End If
