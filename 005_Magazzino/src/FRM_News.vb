@@ -208,28 +208,28 @@ Public Class FRM_News
     End Sub
 
     ''' <summary>
-    ''' Dispatch is by the button's Tag string, so each Tag must equal one of these literals.
+    ''' Dispatch is by the button's Tag string, which Traduci sets from the same resources.
     ''' </summary>
     Private Sub TLB_Form_ButtonClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ToolBarButtonClickEventArgs) Handles TLB_Form.ButtonClick
         Select Case e.Button.Tag
-            Case "Esc"
+            Case My.Resources._FRM_News.Esc
                 Me.Close()
-            Case "Salva"
+            Case My.Resources._FRM_News.Salva
                 Salva()
-            Case "Cancella"
+            Case My.Resources._FRM_News.Cancella
                 Cancella()
-            Case "Lista"
+            Case My.Resources._FRM_News.Lista
                 Lista()
-            Case "Nuovo"
+            Case My.Resources._FRM_News.Nuovo
                 Nuovo()
-            Case "Modifica"
+            Case My.Resources._FRM_News.Modifica
                 AbilitaCampi()
                 StatoFormMod()
-            Case "Nuovo"
+            Case My.Resources._FRM_News.Nuovo
                 Nuovo()
-            Case "Modifica"
+            Case My.Resources._FRM_News.Modifica
                 Modifica()
-            Case "Annulla"
+            Case My.Resources._FRM_News.Annulla
                 annulla()
             Case "-"
                 Indietro()
@@ -406,10 +406,10 @@ Public Class FRM_News
             System.Threading.Thread.CurrentThread.CurrentUICulture = New System.Globalization.CultureInfo(nameCult)
             Call Traduci()
         End If
-        ' The form starts read-only in browse mode, showing the last item.
+        ' The form starts read-only in browse mode, showing the item the caller asked for or the last.
         DisabilitaCampi()
         StatoFormVisual()
-        VaiAUltimoRecord()
+        If CodNews = 0 Then VaiAUltimoRecord()
 
     End Sub
 
