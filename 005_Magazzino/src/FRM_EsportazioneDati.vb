@@ -399,10 +399,10 @@ Public Class FRM_EsportazioneDati
     End Sub
 
     ''' <summary>
-    ''' These Esporta* methods run on worker threads. This one writes the form-level DT rather than
-    ''' a local table as EsportaNazioni does, so it replaces the table the rest of the form reads.
+    ''' These Esporta* methods run on worker threads, each on its own table, as EsportaNazioni does.
     ''' </summary>
     Private Sub EsportaTipologie()
+        Dim DT As New DataTable("Tipologie")
         Dim ObjExport As New CLS_Export(Conn)
         DT = ObjExport.Get_DT("Tipologie", Conn, "")
         SetTimeout(DT.Rows.Count)
@@ -424,12 +424,14 @@ Public Class FRM_EsportazioneDati
 
     End Sub
     Private Sub EsportaSottoCategoria_Merc()
+        Dim DT As New DataTable("SottoCategoria_Merc")
         Dim ObjExport As New CLS_Export(Conn)
         DT = ObjExport.Get_DT("SottoCategoria_Merc", Conn, "")
         SetTimeout(DT.Rows.Count)
         s.SeTSottoCategorie(DT, FTPguid)
     End Sub
     Private Sub EsportaCategorie()
+        Dim DT As New DataTable("categoria_merceologica")
         Dim ObjExport As New CLS_Export(Conn)
 
         'ESPORTA categorie mercologica
@@ -461,6 +463,7 @@ Public Class FRM_EsportazioneDati
     End Sub
 
     Private Sub Esportamodalitapagamento()
+        Dim DT As New DataTable("ModalitaPagamento")
         Dim ObjExport As New CLS_Export(Conn)
         DT = ObjExport.Get_DT("ModalitaPagamento", Conn, "")
         SetTimeout(DT.Rows.Count)
@@ -511,6 +514,7 @@ Public Class FRM_EsportazioneDati
 
 
     Private Sub EsportaImpostazioni()
+        Dim DT As New DataTable("impostazioni")
         Dim ObjExport As New CLS_Export(Conn)
         DT = ObjExport.Get_DT("impostazioni", Conn, "")
 
@@ -519,6 +523,7 @@ Public Class FRM_EsportazioneDati
     End Sub
 
     Private Sub EsportaProvincia()
+        Dim DT As New DataTable("province")
         Dim ObjExport As New CLS_Export(Conn)
         DT = ObjExport.Get_DT("province", Conn, "")
         SetTimeout(DT.Rows.Count)
@@ -526,6 +531,7 @@ Public Class FRM_EsportazioneDati
     End Sub
 
     Private Sub EsportaCitta()
+        Dim DT As New DataTable("citta")
         Dim ObjExport As New CLS_Export(Conn)
         DT = ObjExport.Get_DT("citta", Conn, "")
 

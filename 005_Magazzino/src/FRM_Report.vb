@@ -191,12 +191,12 @@ Public Class FRM_Report
             ' The template must hold the logo tag exactly as <img src='' with single quotes, or
             ' the path is not inserted.
             file = file.Replace("<img src=''", "<img src='" & PercorsoLogo & "'")
-            file = file.Replace("LBL_Intestazione", .RagioneSociale)
             ' The line placeholder is blanked so it never shows in the printout.
             file = file.Replace("LBL_RigaIntestazione", "")
             file = file.Replace("LBL_IntestazioneIndirizzo", .Indirizzo)
             file = file.Replace("LBL_IntestazionePIva", .PartitaIVA)
             file = file.Replace("LBL_IntestazioneTelefono", .Telefono)
+            file = file.Replace("LBL_Intestazione", .RagioneSociale)
 
             .ChiudiCOnnessione()
         End With
@@ -267,11 +267,11 @@ Public Class FRM_Report
         With Azienda
             Dim PercorsoLogo As String = Application.StartupPath & "\Immagini\" & .Immagine_Logo
             file = file.Replace("<img src=''", "<img src='" & PercorsoLogo & "'")
-            file = file.Replace("LBL_Intestazione", .RagioneSociale)
             file = file.Replace("LBL_RigaIntestazione", "")
             file = file.Replace("LBL_IntestazioneIndirizzo", .Indirizzo)
             file = file.Replace("LBL_IntestazionePIva", .PartitaIVA)
             file = file.Replace("LBL_IntestazioneTelefono", .Telefono)
+            file = file.Replace("LBL_Intestazione", .RagioneSociale)
 
             .ChiudiCOnnessione()
         End With
@@ -322,11 +322,11 @@ Public Class FRM_Report
         With Azienda
             Dim PercorsoLogo As String = Application.StartupPath & "\Immagini\" & .Immagine_Logo
             file = file.Replace("<img src=''", "<img src='" & PercorsoLogo & "'")
-            file = file.Replace("LBL_Intestazione", .RagioneSociale)
             file = file.Replace("LBL_RigaIntestazione", "")
             file = file.Replace("LBL_IntestazioneIndirizzo", .Indirizzo)
             file = file.Replace("LBL_IntestazionePIva", .PartitaIVA)
             file = file.Replace("LBL_IntestazioneTelefono", .Telefono)
+            file = file.Replace("LBL_Intestazione", .RagioneSociale)
 
             .ChiudiCOnnessione()
         End With

@@ -97,7 +97,7 @@ Public Class FRM_ScontiEpromozioni
         Dim CLS As New CLS_Sconti(True)
         CLS.Cod_Categoria = TXT_CodCategorie.Text
         CLS.Cod_SottoCategoria = TXT_CodSottoCat.Text
-        CLS.Cod_StatisticoArt = TXT_RaggStatistico.Text
+        CLS.Cod_StatisticoArt = TXT_CodRagStat.Text
         ' Controllo has already required both dates and a start not after the end.
         CLS.Dal = CDate(MSK_DataDa.Text)
         CLS.al = CDate(MSK_dataa.Text)

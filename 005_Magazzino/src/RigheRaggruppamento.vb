@@ -158,11 +158,12 @@ Public Class RigheRaggruppamento
     End Sub
     ''' <summary>
     ''' Rebuilds the link table from scratch, with one row per distinct (catart, codragrup) pair of
-    ''' web articles whose codragrup is not blank.
+    ''' web articles whose codragrup is not blank. The articles are read on a second connection to
+    ''' the site, as the inserts run on the shared one while the reader is open.
     ''' </summary>
     Public Sub Wizard()
-        Dim rs As System.Data.OleDb.OleDbDataReader
-        Dim cmd As New System.Data.OleDb.OleDbCommand
+        Dim rs As MySql.Data.MySqlClient.MySqlDataReader
+        Dim cmd As New MySql.Data.MySqlClient.MySqlCommand
         Dim sqlS As String
         ' The table is cleared first so that only current pairs remain after the rebuild.
         CancellaRigheRaggruppamento()
@@ -170,6 +171,8 @@ Public Class RigheRaggruppamento
 
         cmd.CommandType = CommandType.Text
         cmd.CommandText = sqlS
+        cmd.Connection = New MySql.Data.MySqlClient.MySqlConnection(New CLS_Connessioni().ConnMysql)
+        cmd.Connection.Open()
         rs = cmd.ExecuteReader()
         Do While rs.Read
             sqlS = "insert into RigheRaggruppamento(codCat,CodRagrup) values (@codCat,@CodRagrup)"
@@ -184,6 +187,7 @@ Public Class RigheRaggruppamento
             End Try
         Loop
         rs.Close()
+        cmd.Connection.Close()
     End Sub
     Public Sub CaricaListaRigaRaggruppamenti(ByVal lst As ListView, ByVal Codcat As String)
         Dim rs As MySql.Data.MySqlClient.MySqlDataReader

@@ -153,7 +153,7 @@ Public Class CLS_Articoli
         Dim cmd As OleDbCommand, rs As OleDbDataReader, myitem As ListViewItem, ImTxt As ListViewItem.ListViewSubItem
         Dim ret As Long
         strsql = "SELECT Sum(Giacenze.Giacenza) AS SommaDiGiacenza FROM Articoli INNER JOIN Giacenze " & _
-                " ON Articoli.CodArticolo = Giacenze.RcodArticolo HAVING Articoli.CodArticolo=" & CodArticolo
+                " ON Articoli.CodArticolo = Giacenze.RcodArticolo WHERE Articoli.CodArticolo=" & CodArticolo
         cmd = New OleDbCommand()
         cmd.CommandType = CommandType.Text
         cmd.CommandText = strsql
@@ -994,10 +994,10 @@ Public Class CLS_Articoli
                 " AS SommaDiGiacenza, Giacenze.RcodMagazzino " & _
                 " FROM Articoli LEFT JOIN Giacenze ON Giacenze.RcodArticolo = " & _
                 " Articoli.CodArticolo GROUP BY " & txtCampi & " Articoli.Descrizione, Articoli.CodiceArticolo, Articoli.CodArticolo, " & _
-                " Articoli.PrezzoVendita, Articoli.Iva, Articoli.Giacenza, Articoli.CodiceBarre, 1, Giacenze.RcodMagazzino "
+                " Articoli.PrezzoVendita, Articoli.Iva, Articoli.Giacenza, Articoli.CodiceBarre, 1, Giacenze.RcodMagazzino HAVING 1=1 "
 
         If MagazzinoScaricare <> 0 Then
-            STR &= " HAVING Giacenze.RcodMagazzino=" & MagazzinoScaricare
+            STR &= " and Giacenze.RcodMagazzino=" & MagazzinoScaricare
         End If
         If Me.CodiceArticolo <> "" Then STR &= " and codiceArticolo = '" & Replace(CodiceArticolo, "'", "''") & "'"
         If Me.CodiceBarre <> "" Then STR &= " and CodiceBarre = '" & Replace(CodiceBarre, "'", "''") & "'"
