@@ -83,18 +83,26 @@ Public Class MagazzinoTests
         Dim f As New FRM_Carico
         f.Show()
         Con(Sub() C(Of Button)(f, "CMD_Fornitore").PerformClick(), Scegli("Rossi"))
-        Con(Sub() C(Of Button)(f, "CMD_Magazzino").PerformClick(), Scegli("Magazzino principale"))
+        Con(Sub() C(Of Button)(f, "CMD_Magazzino").PerformClick(), Scegli("Nord"))
         C(Of TextBox)(f, "TXT_NumeroDocumento").Text = "101"
+        C(Of TextBox)(f, "TXT_NoteCarico").Text = "Consegna parziale"
+        C(Of CheckBox)(f, "CHK_Pagato").Checked = True
         Premi(f, "Salva")
         Invoca(f, "CercaArtDaCodiceBarre", 0, "8001")
         C(Of DataGridView)(f, "DataGridView1").Rows(0).Cells("DG_Quantita").Value = 5
         Assert.Equal(61.0, CDbl(C(Of DataGridView)(f, "DataGridView1").Rows(0).Cells("DG_Importo").Value), 2)
+        Assert.Equal(50.0, CDbl(C(Of DataGridView)(f, "DataGridView1").Rows(0).Cells("DG_Imponibile").Value), 2)
+        Assert.Equal("11,00", C(Of TextBox)(f, "TXT_TOTivaCarico").Text)
+        ' a new receipt after this one keeps none of its header
+        Premi(f, "Nuovo")
+        C(Of TextBox)(f, "TXT_CodMagazzino").Text = "2"
+        Premi(f, "Salva")
         f.Close()
 
-        Assert.Equal(5, Num("SELECT Giacenza FROM Giacenze WHERE RcodMagazzino=1 AND RcodArticolo=" & vite))
-        Assert.Equal(0, Num("SELECT Giacenza FROM Giacenze WHERE RcodMagazzino=2 AND RcodArticolo=" & vite))
+        Assert.Equal(0, Num("SELECT Giacenza FROM Giacenze WHERE RcodMagazzino=1 AND RcodArticolo=" & vite))
+        Assert.Equal(5, Num("SELECT Giacenza FROM Giacenze WHERE RcodMagazzino=2 AND RcodArticolo=" & vite))
         Assert.Equal(5, Num("SELECT Quantita FROM RigheCarico"))
-        Assert.Equal("101 1 1", BaseDati.Sql("SELECT NumDocumento || ' ' || RcodFornitore || ' ' || RcodMagazzino FROM TestataCarico"))
+        Assert.Equal("101 1 2 Consegna parziale 1|  2  0", BaseDati.Sql("SELECT group_concat(ifnull(NumDocumento, '') || ' ' || ifnull(RcodFornitore, '') || ' ' || RcodMagazzino || ' ' || ifnull(NoteCarico, '') || ' ' || Pagato, '|') FROM TestataCarico"))
     End Sub
 
     <Fact>
@@ -365,6 +373,10 @@ Public Class MagazzinoTests
         schede.SelectedIndex = 1
         Con(Sub() C(Of Button)(f, "CMD_Aggiorna").PerformClick())
         Assert.Contains("data di inizio", Messaggi.Single())
+        C(Of TextBox)(f, "MSK_DataDa").Text = "31/02/2026"
+        C(Of TextBox)(f, "MSK_dataa").Text = "31/12/2026"
+        Con(Sub() C(Of Button)(f, "CMD_Aggiorna").PerformClick())
+        Assert.Contains("data di inizio", Messaggi.Last())
         Assert.Equal(0, Num("SELECT count(*) FROM sconti_E_Promozioni"))
 
         C(Of TextBox)(f, "MSK_DataDa").Text = "01/12/2026"

@@ -112,6 +112,10 @@ Public Class FRM_Carico
         TXT_CodMagazzino.Text = ""
         TXT_Magazzino.Text = ""
         TXT_NumeroDocumento.Text = ""
+        TXT_NoteCarico.Text = ""
+        CHK_Pagato.Checked = False
+        TXT_Pagamento.Text = ""
+        TXT_CodPagamento.Text = ""
         CBB_TipoDocumnto.SelectedIndex = 0
         TXT_TOTivaCarico.Text = ""
         TXT_ImponibileCarico.Text = ""
@@ -576,9 +580,7 @@ Public Class FRM_Carico
 
             End If
             Dim ObjGiac As New CLS_Giacenze
-            ' The warehouse here comes from the article's RcodMagazzino, not from
-            ' TXT_CodMagazzino.
-            ObjGiac.AggiungiGiacenza(.CodArticolo, .Descrizione, .RcodMagazzino, ObjCarico.RcodTipologia, 1)
+            ObjGiac.AggiungiGiacenza(.CodArticolo, .Descrizione, TXT_CodMagazzino.Text, ObjCarico.RcodTipologia, 1)
             ObjCarico.ChiudiConnessione()
             ObjCarico = Nothing
             ObjGiac.ChiudiConnessione()
@@ -667,10 +669,10 @@ Public Class FRM_Carico
                     Totale = Quantita * prezzo
                     If sconto <> 0 Then Totale = Totale - Totale * sconto / 100
                     If sconto2 <> 0 Then Totale = Totale - Totale * sconto2 / 100
-                    ' Both statements after Then belong to the Then branch. With Iva 22,
-                    ' imponibile receives the VAT amount (25.65 * 22 / 100 = 5.643) and Totale
-                    ' becomes 31.293. With Iva 0, imponibile is set to 0.
-                    If iva <> 0 Then imponibile = Totale * iva / 100 : Totale = Totale + imponibile Else imponibile = 0
+                    ' Imponibile is the discounted amount and Totale adds the VAT: with Iva 22,
+                    ' 25.65 gives 25.65 * 22 / 100 = 5.643 of VAT and a Totale of 31.293.
+                    imponibile = Totale
+                    If iva <> 0 Then Totale = Totale + Totale * iva / 100
 
                     DataGridView1.Rows(Riga).Cells(My.Resources._FRM_Carico.DG_Imponibile).Value = imponibile
                     DataGridView1.Rows(Riga).Cells(My.Resources._FRM_Carico.DG_Importo).Value = Totale
@@ -693,7 +695,7 @@ Public Class FRM_Carico
 
                 End If
 
-                If VariazioheQuantita <> 0 Then ObjGiac.ScaricaGiacenza(CodArticolo, Descrizione, MagazzinoScaricare, NewCodTipo, VariazioheQuantita)
+                If VariazioheQuantita <> 0 Then ObjGiac.ScaricaGiacenza(CodArticolo, Descrizione, TXT_CodMagazzino.Text, NewCodTipo, VariazioheQuantita)
 
             End If
 
@@ -704,8 +706,8 @@ Public Class FRM_Carico
                 Dim TipologiaDB As Integer = ObjCaricoRighe.RestituisciTipologia(DataGridView1.Rows(Riga).Cells(1).Value)
 
                 If NewCodTipo <> TipologiaDB Then
-                    ObjGiac.ScaricaGiacenza(CodArticolo, Descrizione, MagazzinoScaricare, TipologiaDB, Quantita)
-                    ObjGiac.ScaricaGiacenza(CodArticolo, Descrizione, MagazzinoScaricare, NewCodTipo, -1 * Quantita)
+                    ObjGiac.ScaricaGiacenza(CodArticolo, Descrizione, TXT_CodMagazzino.Text, TipologiaDB, Quantita)
+                    ObjGiac.ScaricaGiacenza(CodArticolo, Descrizione, TXT_CodMagazzino.Text, NewCodTipo, -1 * Quantita)
                 End If
             End If
             ObjGiac.ChiudiConnessione()
@@ -793,7 +795,7 @@ Public Class FRM_Carico
         Next
         TXT_ImponibileCarico.Text = FormatNumber(ImponibileTotale, 2)
         TXT_Totale.Text = FormatNumber(PrezzoTotale, 2)
-        TXT_TOTivaCarico.Text = FormatNumber(PrezzoTotale, 2)
+        TXT_TOTivaCarico.Text = FormatNumber(PrezzoTotale - ImponibileTotale, 2)
     End Sub
 
     Private Sub DataGridView1_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellContentClick

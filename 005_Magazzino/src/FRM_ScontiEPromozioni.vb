@@ -139,21 +139,20 @@ Public Class FRM_ScontiEpromozioni
         LST_SceltaArticoli.Items.Clear()
     End Sub
     Private Function Controllo() As Boolean
-        If MSK_DataDa.Text = "" Then
+        If IsDate(MSK_DataDa.Text) = False Then
             MsgBox(My.Resources._FRM_ScontiEPromozioni.AttenzioneinserireladatadiinizioPromozione, MsgBoxStyle.Critical, Titolo)
             MSK_DataDa.Focus()
             Controllo = False
             Exit Function
         End If
-        If MSK_dataa.Text = "" Then
+        If IsDate(MSK_dataa.Text) = False Then
             MsgBox(My.Resources._FRM_ScontiEPromozioni.AttenzioneinserireladatadifinePromozione, MsgBoxStyle.Critical, Titolo)
             MSK_dataa.Focus()
             Controllo = False
             Exit Function
         End If
 
-        ' CDate parses with the current culture and raises InvalidCastException on text that is
-        ' not a date. The checks above only reject empty text.
+        ' CDate parses with the current culture; the checks above let only dates through.
         If CDate(MSK_DataDa.Text) > CDate(MSK_dataa.Text) Then
             MsgBox(My.Resources._FRM_ScontiEPromozioni.AttenzioneladataInizioPromozioneEpiugrandediquelladiFinePromozione, MsgBoxStyle.Critical, Titolo)
             MSK_DataDa.Focus()
@@ -704,14 +703,12 @@ Errore:
     Private Sub ToolBar1_ButtonClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ToolBarButtonClickEventArgs) Handles ToolBar1.ButtonClick
         Dim id As Object
         id = e.Button.Tag
-        ' Dispatch compares Tag with the designer literals. Traduci replaces these Tags with
-        ' resource strings, so in a translated UI a button acts only if its resource string equals
-        ' the literal checked here.
-        If id = "eliminapromozione" Then
+        ' Dispatch compares Tag with the same resource strings that Traduci writes into the Tags.
+        If id = My.Resources._FRM_ScontiEPromozioni.eliminapromozione Then
             EliminaPromozione()
-        ElseIf id = "salvapromozione" Then
+        ElseIf id = My.Resources._FRM_ScontiEPromozioni.SalvaPromozione Then
             SalvaPromozione()
-        ElseIf id = "eliminaarticolo" Then
+        ElseIf id = My.Resources._FRM_ScontiEPromozioni.eliminaarticolo Then
             ElminaArticolo()
         End If
     End Sub
@@ -719,9 +716,9 @@ Errore:
     Private Sub ToolBar2_ButtonClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ToolBarButtonClickEventArgs) Handles ToolBar2.ButtonClick
         Dim id As Object
         id = e.Button.Tag
-        If id = "seleziona" Then
+        If id = My.Resources._FRM_ScontiEPromozioni.seleziona Then
             Selezionatutto()
-        ElseIf id = "deseleziona" Then
+        ElseIf id = My.Resources._FRM_ScontiEPromozioni.deseleziona Then
             DeselezionaTutto()
         End If
     End Sub
