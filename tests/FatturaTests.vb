@@ -54,7 +54,9 @@ Public Class FatturaTests
         Tasto(Keys.F11, Scegli("Fattura"))
         Assert.Equal("Mario Rossi", Ctl(Of TextBox)(F, "TXT_Nominativo").Text)
         Assert.Equal("14,03", Ctl(Of TextBox)(F, "TXT_TotaleFattura").Text)
+        Ctl(Of TextBox)(F, "TXT_SpeseSpedizione").Text = "12,5"
         Tasto(Keys.F9)
+        Assert.Equal(12.5, BaseDati.Sql("SELECT SpeseSpedizione FROM Stampa"))
         Assert.Equal("7.0 9.0", Giacenze())
 
         Tasto(Keys.F12, Sub(w) w.DialogResult = DialogResult.Yes)

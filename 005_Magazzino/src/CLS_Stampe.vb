@@ -82,17 +82,18 @@ Public Class CLS_Stampe
         " Sum(RigheCarico.Quantita) AS SommaDiQuantita" & _
         " FROM ((TestataCarico INNER JOIN RigheCarico ON " & _
         "    TestataCarico.CodDocumento = RigheCarico.RcodCarico) INNER JOIN Articoli ON RigheCarico.Rcodarticolo " & _
-        " = Articoli.CodArticolo) INNER JOIN Anagrafiche ON TestataCarico.RcodFornitore = Anagrafiche.CodAnagrafica" & _
-        "  GROUP BY Anagrafiche.Cognome, Anagrafiche.Nominativo, Anagrafiche.Descrizione "
+        " = Articoli.CodArticolo) INNER JOIN Anagrafiche ON TestataCarico.RcodFornitore = Anagrafiche.CodAnagrafica where 1 = 1 "
 
         If RCodCliente <> 0 Then
             strsql = strsql & " and Anagrafiche.CodAnagrafica = " & RcodCliente & " "
         End If
         If RcodArticolo <> 0 Then
-            strsql &= " and RigheCarico.codarticolo =" & RcodArticolo & ""
+            strsql &= " and RigheCarico.RcodArticolo =" & RcodArticolo & ""
         End If
         If DataInizio = "" Then DataInizio = "01/01/1200"
         If DataFine = "" Then DataFine = "31/12/5000"
+        strsql = strsql & " and TestataCarico.DataCarico between cdate('" & Replace(DataInizio, "'", "''") & "') and cdate('" & Replace(DataFine, "'", "''") & "')"
+        strsql = strsql & " GROUP BY Anagrafiche.Cognome, Anagrafiche.Nominativo, Anagrafiche.Descrizione "
 
         Return strsql
     End Function
@@ -508,7 +509,7 @@ errorefunzioneagen:
             End If
             If SpeseSpedizione <> 0 Then
                 campo = "SpeseSpedizione"
-                dStgSQL = dStgSQL + "" & campo & "=" & SpeseSpedizione & ","
+                dStgSQL = dStgSQL + "" & campo & "='" & SpeseSpedizione & "',"
             End If
             If Iva1 <> "" Then
                 Iva1 = Replace(Iva1, "'", "''")

@@ -475,6 +475,7 @@ Partial Class FRM_Stampe
         '
         'CBB_Data
         '
+        Me.CBB_Data.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.CBB_Data.Enabled = False
         Me.CBB_Data.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
         Me.CBB_Data.Items.AddRange(New Object() {"Data", "Giorno", "Mese", "Trimestre", "Anno"})
