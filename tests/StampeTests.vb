@@ -43,6 +43,11 @@ Public Class StampeTests
             Assert.Contains(voce(2), IO.File.ReadAllText("/" & voce(1) & ".PDF"))
         Next
         Assert.Equal({3, 7}, vendite.Take(2))
+        ' the supplier's load of 01/02 is outside a range that begins in March
+        Ctl(Of TextBox)(f, "TXT_InizioData").Text = "01/03/2026"
+        Ctl(Of ComboBox)(f, "CBB_Stampe").Text = "Riepilogo Ordini Anagrafiche"
+        Rispondi(Sub() Esegui(f, "Stampa"))
+        Assert.DoesNotContain("Fornitore Neri", IO.File.ReadAllText("/RiepilogoOrdiniAnagrafiche.PDF"))
     End Sub
 
     <Fact>
@@ -103,7 +108,7 @@ Public Class StampeTests
 
     <Fact>
     Public Sub InIngleseLaFatturaSalvataSiStampaNelModelloIngleseCompilato()
-        BaseDati.Sql("UPDATE RigheDocumento SET Importo = Quantita * Prezzo")
+        BaseDati.Sql("UPDATE RigheDocumento SET Importo = Quantita * Prezzo; UPDATE Stampa SET Iva3 = '22', TotIva = 3.74")
         Dim cultura = GetType(FRM_Fattura).Assembly.GetType("Magazzino.Modulo1").GetProperty("nameCult")
         Dim prima = cultura.GetValue(Nothing)
         cultura.SetValue(Nothing, "en-US") ' CultureInfo.CurrentCulture.ToString() under LANG=en_US.UTF-8
@@ -123,10 +128,12 @@ Public Class StampeTests
                      End Sub)
             Assert.False(aperta)
             Assert.Contains("Nominativo: Cliente Verdi", pagina)
+            Assert.Contains("Tipologia: <b>Fattura</b> Numero: <b>1</b>", pagina)
+            Assert.Contains("<td>Iva 22 %</td><td align=""right"">3,74</td>", pagina)
             Assert.Contains("<td>Vite</td><td></td><td>10</td><td>1.50</td>", pagina)
             Assert.Contains("<td bgcolor='#E4E4E4' >Dado</td>", pagina)
             Assert.Contains("<td align=""right"">17.00</td>", pagina)
-            Assert.Contains("<b>17</b>", pagina)
+            Assert.Contains("<b>20,74</b>", pagina)
             Assert.Equal({"FRM_Principale", "FRM_Fattura"}, Application.OpenForms.Cast(Of Form).Select(Function(x) x.GetType.Name))
         Finally
             cultura.SetValue(Nothing, prima)

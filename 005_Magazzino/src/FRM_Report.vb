@@ -421,16 +421,17 @@ Public Class FRM_Report
     ''' </summary>
     Private Function traduciStampa(ByVal Testo As String) As String
         traduciStampa = Testo
-        traduciStampa = traduciStampa.Replace("ClienteLabel", My.Resources._FRM_Fattura.Cliente)
+        ' Must come before "ClienteLabel", which is a suffix of this name.
         traduciStampa = traduciStampa.Replace("LBL_ClienteLabel", My.Resources._FRM_Fattura.Cliente)
-        traduciStampa = traduciStampa.Replace("LBL_TipoFattura", My.Resources._FRM_Fattura.Tipologia)
-        traduciStampa = traduciStampa.Replace("LBL_NumFattura", My.Resources._FRM_Fattura.Numero)
+        traduciStampa = traduciStampa.Replace("ClienteLabel", My.Resources._FRM_Fattura.Cliente)
+        traduciStampa = traduciStampa.Replace("LBL_TipoFatturaLabel", My.Resources._FRM_Fattura.Tipologia)
+        traduciStampa = traduciStampa.Replace("LBL_NumFatturaLabel", My.Resources._FRM_Fattura.Numero)
         traduciStampa = traduciStampa.Replace("LBL_dataLabel", My.Resources._FRM_Fattura.Data)
         traduciStampa = traduciStampa.Replace("LBL_Customer", My.Resources._FRM_Fattura.Cliente)
         traduciStampa = traduciStampa.Replace("LBL_scontoLabel", My.Resources._FRM_Fattura.Sconto)
         traduciStampa = traduciStampa.Replace("LBL_ClienteLabel", My.Resources._FRM_Fattura.Cliente)
         traduciStampa = traduciStampa.Replace("LBL_dataLabel", My.Resources._FRM_Fattura.Data)
-        traduciStampa = traduciStampa.Replace("LBL_Riferimento", My.Resources._FRM_Fattura.Riferimento)
+        traduciStampa = traduciStampa.Replace("LBL_RiferimentoLabel", My.Resources._FRM_Fattura.Riferimento)
         traduciStampa = traduciStampa.Replace("LBL_DestinazioneLabel", My.Resources._FRM_Fattura.LuogoDestinazione)
         traduciStampa = traduciStampa.Replace("Cod.Art.Label", My.Resources._FRM_Fattura.CodiceArticolO)
         traduciStampa = traduciStampa.Replace("ArticoloLabel", My.Resources._FRM_Fattura.Codarticolo)
@@ -438,18 +439,19 @@ Public Class FRM_Report
         traduciStampa = traduciStampa.Replace("PrezzoLabel", My.Resources._FRM_Fattura.Prezzo)
         traduciStampa = traduciStampa.Replace("ScontoLabel", My.Resources._FRM_Fattura.Sconto)
         traduciStampa = traduciStampa.Replace("[IvaLabel]", My.Resources._FRM_Fattura.Iva)
+        ' Must come before "ImponibileLabel", which is a suffix of this name.
+        traduciStampa = traduciStampa.Replace("LBL_ImponibileLabel", My.Resources._FRM_Fattura.Imponibile)
         traduciStampa = traduciStampa.Replace("ImponibileLabel", My.Resources._FRM_Fattura.Imponibile)
         ' Must come before "ImportoLabel", which is a suffix of this name.
         traduciStampa = traduciStampa.Replace("LBL_Tot ImportoLabel", My.Resources._FRM_Fattura.TotImportoEuro)
         traduciStampa = traduciStampa.Replace("ImportoLabel", My.Resources._FRM_Fattura.Importo)
         traduciStampa = traduciStampa.Replace("LBL_TrasportoLabel", My.Resources._FRM_Fattura.Trasporto)
         traduciStampa = traduciStampa.Replace("LBL_spese&nbsp; spedizioneLabel", My.Resources._FRM_Fattura.SpeseSpedizione)
-        traduciStampa = traduciStampa.Replace("LBL_ImponibileLabel", My.Resources._FRM_Fattura.Imponibile)
         traduciStampa = traduciStampa.Replace("LBL_ColliLabel", My.Resources._FRM_Fattura.Colli)
         traduciStampa = traduciStampa.Replace("LBL_Tot ImportoLabel", My.Resources._FRM_Fattura.TotImportoEuro)
         traduciStampa = traduciStampa.Replace("LBL_ColliLabel", My.Resources._FRM_Fattura.Colli)
         traduciStampa = traduciStampa.Replace("LBL_Causale Label", My.Resources._FRM_Fattura.CausaleTrasporto)
-        traduciStampa = traduciStampa.Replace("LBL_Iva", My.Resources._FRM_Fattura.Iva)
+        traduciStampa = traduciStampa.Replace("LBL_IvaLabel", My.Resources._FRM_Fattura.Iva)
         traduciStampa = traduciStampa.Replace("LBL_pagamentoLabel", My.Resources._FRM_Fattura.Pagamento)
         traduciStampa = traduciStampa.Replace("LBL_NoteLabel", My.Resources._FRM_Fattura.Note)
         traduciStampa = traduciStampa.Replace("LBL_Per uso internoLabel", My.Resources._FRM_Fattura.UsoInterno)
