@@ -48,6 +48,9 @@ Public Class ArticoliTests
         Premi(f, "Salva")
         Assert.Equal("Vite in ottone 4mm", Sql("SELECT Descrizione FROM Articoli"))
 
+        ' after Nuovo a part of the description finds the article
+        Esegui(f, "Nuovo")
+        Ctl(Of TextBox)(f, "TXT_Descrizione").Text = "ottone"
         Premi(f, "Lista", "Vite in ottone 4mm")
         Premi(f, "Cancella")
         Assert.Equal(0L, Sql("SELECT count(*) FROM Articoli"))

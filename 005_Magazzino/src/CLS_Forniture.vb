@@ -435,6 +435,8 @@ Public Class CLS_Forniture
             strArticoli = strArticoli & ",rCodFornitore=Null"
         End If
 
+        strArticoli = strArticoli & ",RCodArticolo=" & Codarticolo & ""
+
         ' If CodFOrnitura matches no row, nothing is updated and no error is raised.
         strsql = strArticoli & " where CodFornitura =  " & CodFOrnitura
         Dim m_data As New OleDbCommand(strsql, myconnection)

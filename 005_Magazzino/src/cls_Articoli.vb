@@ -228,6 +228,7 @@ Public Class CLS_Articoli
             cmd.Connection = MyCOnnectionAccess
             rs = cmd.ExecuteReader()
             rs.Read()
+            If rs.HasRows Then
             With rs
                 Me.CodArticolo = IIf(IsDBNull(rs("codarticolo")), 0, rs("codarticolo"))
                 Me.Descrizione = "*" & rs("Descrizione") & ""
@@ -257,6 +258,7 @@ Public Class CLS_Articoli
                     Err.Raise(Err.Number, "cMagazino.listaarticoli", Err.Description)
                 End If
             End With
+            End If
         End If
 
     End Sub
@@ -795,7 +797,7 @@ Public Class CLS_Articoli
             strsql &= " and RcodCatmerceologica = " & RcodCatmerceologica & ""
         End If
         If RcodMagazzino <> 0 Then
-            strsql &= " and giacenze.RcodMagazzino = " & RcodMagazzino & ""
+            strsql &= " and RcodMagazzino = " & RcodMagazzino & ""
         End If
         If RcodPosizMagazzino <> 0 Then
             strsql &= " and RcodPosizMagazzino = " & RcodPosizMagazzino & ""
@@ -881,7 +883,7 @@ Public Class CLS_Articoli
         If Me.CodiceArticolo <> "" Then STR &= " and codiceArticolo = '" & Replace(CodiceArticolo, "'", "''") & "'"
         If Me.CodiceBarre <> "" Then STR &= " and CodiceBarre = '" & Replace(CodiceBarre, "'", "''") & "'"
         If Me.DataScadenza <> "" Then STR &= " and DataScadenza = cdate('" & Replace(DataScadenza, "'", "''") & "')"
-        If Me.Descrizione <> "" Then STR &= " and Descrizione like '*" & Replace(Me.Descrizione, "'", "''") & "*'"
+        If Me.Descrizione <> "" Then STR &= " and Descrizione like '%" & Replace(Me.Descrizione, "'", "''") & "%'"
         If Me.Giacenza <> 0 Then STR &= " and Giacenza = " & Giacenza & ""
         If Me.Iva <> 0 Then STR &= " and Iva = " & Iva & ""
         If Me.Peso <> 0 Then STR &= " and Peso = '" & Me.Peso & "'"

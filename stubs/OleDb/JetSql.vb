@@ -508,7 +508,6 @@ Namespace Global.System.Data.OleDb
                             testo = Letterale(i, testo, inserimento)
                         End If
                     Case "S"c
-                        If Tk(Prima(i)).E("LIKE") Then testo = testo.Replace("*", "%").Replace("?", "_")
                         testo = Letterale(i, testo, inserimento)
                     Case "N"c
                         testo = Letterale(i, testo, inserimento)
