@@ -41,7 +41,7 @@ Public Class CLS_RiepilogoStampe
         Dim strsql As String
         ' Keeps only D.d.T documents whose code is not used as RcodDDT by any row of Stampa, which
         ' means no document has been made from them yet.
-        strsql = " SELECT Stampa.CoDdocumento, Stampa.RcodCliente,Progressivo, Stampa.data, Stampa.Riferimento,  Stampa.TipoStampa, Stampa.TotaleFattura, Stampa.RcodDDT, Anagrafiche.Nominativo FROM Stampa LEFT JOIN  Anagrafiche ON Stampa.RcodCliente = anagrafiche.CodAnagrafica WHERE (((Stampa.CoDdocumento) Not In  (select rcodddt from stampa)) AND ((Stampa.TipoStampa)='D.d.T')) "
+        strsql = " SELECT Stampa.CoDdocumento, Stampa.RcodCliente,Progressivo, Stampa.data, Stampa.Riferimento,  Stampa.TipoStampa, Stampa.TotaleFattura, Stampa.RcodDDT, Anagrafiche.Nominativo FROM Stampa LEFT JOIN  Anagrafiche ON Stampa.RcodCliente = anagrafiche.CodAnagrafica WHERE (((Stampa.CoDdocumento) Not In  (select rcodddt from stampa where rcodddt is not null)) AND ((Stampa.TipoStampa)='D.d.T')) "
 
         ' Empty bounds become extreme dates so the BETWEEN below is always added. These strings
         ' are written day first and are parsed by cdate.

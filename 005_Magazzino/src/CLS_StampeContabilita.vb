@@ -145,7 +145,7 @@ Public Class CLS_StampeContabilita
                  " FROM Stampa LEFT JOIN " & _
                  " Anagrafiche ON Stampa.RcodCliente = anagrafiche.CodAnagrafica" & _
                  " WHERE (((Stampa.CoDdocumento) Not In " & _
-                 " (select rcodddt from stampa)) AND ((Stampa.TipoStampa)='D.d.T')) and sospesa = false"
+                 " (select rcodddt from stampa where rcodddt is not null)) AND ((Stampa.TipoStampa)='D.d.T')) and sospesa = false"
 
         If DataInizio = "" Then DataInizio = "01/01/1200"
         If DataFine = "" Then DataFine = "31/12/5000"
