@@ -78,7 +78,7 @@ Public Class MagazzinoTests
 
     <Fact>
     Public Sub CaricoDaFornitoreAlzaLaGiacenza()
-        Dim vite = Articolo("Vite", "8001")
+        Dim vite = Articolo("Vite", "8001"), dado = Articolo("Dado", "8002")
         BaseDati.Sql("UPDATE Articoli SET Listino1 = 10")
         Dim f As New FRM_Carico
         f.Show()
@@ -89,10 +89,16 @@ Public Class MagazzinoTests
         C(Of CheckBox)(f, "CHK_Pagato").Checked = True
         Premi(f, "Salva")
         Invoca(f, "CercaArtDaCodiceBarre", 0, "8001")
+        Assert.Equal(12.2, Num("SELECT Importo FROM RigheCarico"), 2)
+        Dim aperti = IO.Directory.GetFileSystemEntries("/proc/self/fd").Length
         C(Of DataGridView)(f, "DataGridView1").Rows(0).Cells("DG_Quantita").Value = 5
+        Assert.InRange(IO.Directory.GetFileSystemEntries("/proc/self/fd").Length, 0, aperti) ' the edit closes the connections it opens
         Assert.Equal(61.0, CDbl(C(Of DataGridView)(f, "DataGridView1").Rows(0).Cells("DG_Importo").Value), 2)
         Assert.Equal(50.0, CDbl(C(Of DataGridView)(f, "DataGridView1").Rows(0).Cells("DG_Imponibile").Value), 2)
         Assert.Equal("11,00", C(Of TextBox)(f, "TXT_TOTivaCarico").Text)
+        Assert.Equal(5, Num("SELECT Giacenza FROM Giacenze WHERE RcodMagazzino=2 AND RcodArticolo=" & vite))
+        ' another article typed on the stored line takes the first one's quantity back out of stock
+        C(Of DataGridView)(f, "DataGridView1").Rows(0).Cells("DG_Codarticolo").Value = "8002"
         ' a new receipt after this one keeps none of its header
         Premi(f, "Nuovo")
         C(Of TextBox)(f, "TXT_CodMagazzino").Text = "2"
@@ -100,8 +106,9 @@ Public Class MagazzinoTests
         f.Close()
 
         Assert.Equal(0, Num("SELECT Giacenza FROM Giacenze WHERE RcodMagazzino=1 AND RcodArticolo=" & vite))
-        Assert.Equal(5, Num("SELECT Giacenza FROM Giacenze WHERE RcodMagazzino=2 AND RcodArticolo=" & vite))
-        Assert.Equal(5, Num("SELECT Quantita FROM RigheCarico"))
+        Assert.Equal(0, Num("SELECT Giacenza FROM Giacenze WHERE RcodMagazzino=2 AND RcodArticolo=" & vite))
+        Assert.Equal(1, Num("SELECT Giacenza FROM Giacenze WHERE RcodMagazzino=2 AND RcodArticolo=" & dado))
+        Assert.Equal(1, Num("SELECT Quantita FROM RigheCarico WHERE RcodArticolo=" & dado))
         Assert.Equal("101 1 2 Consegna parziale 1|  2  0", BaseDati.Sql("SELECT group_concat(ifnull(NumDocumento, '') || ' ' || ifnull(RcodFornitore, '') || ' ' || RcodMagazzino || ' ' || ifnull(NoteCarico, '') || ' ' || Pagato, '|') FROM TestataCarico"))
     End Sub
 

@@ -502,6 +502,8 @@ Public Class FRM_Carico
             ' When riga is the new-row placeholder, Rows.Add inserts a real row at that index and
             ' pushes the placeholder down, so riga then addresses the added row.
             If riga = DataGridView1.RowCount - 1 Then DataGridView1.Rows.Add(1)
+            ' A stored line that takes another article gives the old one's stored quantity back below.
+            Dim VecchioArticolo As String = "" & DataGridView1.Rows(riga).Cells("DG_RCodarticolo").Value, VecchiaDescrizione As String = "" & DataGridView1.Rows(riga).Cells("DG_Descrizione").Value
 
             ' FormatNumber returns a string rounded to 2 decimals, which is converted back to
             ' Double here.
@@ -561,7 +563,7 @@ Public Class FRM_Carico
             ObjCarico.Sconto2 = .Sconto2
             ObjCarico.IVa = .Iva
             ObjCarico.Imponibile = Imponibile
-            ObjCarico.Prezzo = Imponibile
+            ObjCarico.Importo = Prezzo
 
             ObjCarico.DescTipologia = DataGridView1.Rows(riga).Cells(My.Resources._FRM_Carico.DG_Tipologia).Value
             ' Gives 0 when the description is not in DT_Tipologie.
@@ -575,7 +577,9 @@ Public Class FRM_Carico
                 DataGridView1.Rows(riga).Cells(1).Value = ObjCarico.InserisciRigheCarico(CodCarico)
 
             Else
-
+                Dim ObjGiacVecchia As New CLS_Giacenze
+                ObjGiacVecchia.ScaricaGiacenza(VecchioArticolo, VecchiaDescrizione, TXT_CodMagazzino.Text, ObjCarico.RestituisciTipologia(DataGridView1.Rows(riga).Cells(1).Value), ObjCarico.RestituisciValoreDBQuantita(DataGridView1.Rows(riga).Cells(1).Value))
+                ObjGiacVecchia.ChiudiConnessione()
                 ObjCarico.ModificaRigaDocumento(DataGridView1.Rows(riga).Cells(1).Value)
 
             End If
@@ -607,7 +611,7 @@ Public Class FRM_Carico
         End If
 
 
-        ObjCaricoRighe = New CLS_CaricoRighe
+        Dim ObjCaricoRighe As New CLS_CaricoRighe
         Dim Totale, iva, prezzo, CodArticolo, imponibile, sconto, sconto2 As Double
         Dim Quantita, NewCodTipo As Integer
         Dim Descrizione, unitaMisura, Tipologia, CodiceArticolo As String
@@ -619,7 +623,7 @@ Public Class FRM_Carico
         If Colonna = 3 Then
 
             CercaArtDaCodiceBarre(Riga, DataGridView1.Rows(Riga).Cells(3).Value)
-
+            ObjCaricoRighe.ChiudiConnessione()
             Inscrittura = False
             Exit Sub
         Else
@@ -631,6 +635,7 @@ Public Class FRM_Carico
                 Case DataGridView1.Columns(My.Resources._FRM_Carico.DG_Quantita).Index, DataGridView1.Columns(My.Resources._FRM_Carico.DG_Prezzo).Index, DataGridView1.Columns(My.Resources._FRM_Carico.DG_Iva).Index, DataGridView1.Columns(My.Resources._FRM_Carico.DG_ScontoUno).Index, DataGridView1.Columns(My.Resources._FRM_Carico.DG_ScontoDue).Index
                     If IsNumeric(DataGridView1.Rows(Riga).Cells(Colonna).Value) = False Then
                         MsgBox(My.Resources._FRM_Carico.Attenzioneinseirevalorenumerico)
+                        ObjCaricoRighe.ChiudiConnessione()
                         Inscrittura = False
                         DataGridView1.Rows(Riga).Cells(Colonna).Value = 0
                         Exit Sub
@@ -716,6 +721,7 @@ Public Class FRM_Carico
             ' this handler again for column 1, which stores the row once more through
             ' ModificaRigaDocumento.
             Inscrittura = False
+            ObjCaricoRighe.ChiudiConnessione()
             ObjCaricoRighe = New CLS_CaricoRighe
             ObjCaricoRighe.RCOdArticolo = CodArticolo
             ObjCaricoRighe.CodiceArticolo = CodiceArticolo
@@ -741,11 +747,11 @@ Public Class FRM_Carico
                 ObjCaricoRighe.ModificaRigaDocumento(DataGridView1.Rows(Riga).Cells(1).Value)
 
             End If
-            ' ObjCarico is Nothing after any completed Salva, so this call can throw. The Try
-            ' keeps that from stopping the handler.
+            ' Closes this edit's line connection; each edit, and the one raised by the key written
+            ' above, holds its own.
             Try
-                ObjCarico.ChiudiConnessione()
-                ObjCarico = Nothing
+                ObjCaricoRighe.ChiudiConnessione()
+                ObjCaricoRighe = Nothing
             Catch ex As Exception
                 Dim ERRORe As String = ex.ToString()
             End Try
@@ -769,7 +775,7 @@ Public Class FRM_Carico
     Private Sub DataGridView1_UserDeletingRow(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowCancelEventArgs) Handles DataGridView1.UserDeletingRow
         Dim Objst As New CLS_CaricoRighe
         Dim Riga As Integer
-        Riga = DataGridView1.SelectedRows(0).Index
+        Riga = e.Row.Index
 
         Objst.EliminaRigaStampa(DataGridView1.Rows(Riga).Cells("DG_CodRIgaDOcumento").Value)
         Objst.ChiudiConnessione()

@@ -66,7 +66,7 @@ Public Class FRM_Sondaggi
         If Connect() = False Then Exit Sub
         ObjSondaggiRighe = New CLS_SondaggiRighe(ConMysql)
 
-        Dim IndRiga As Integer = DataGridView1.SelectedRows(0).Index
+        Dim IndRiga As Integer = e.Row.Index
         ObjSondaggiRighe.Cancella(DataGridView1.Rows(IndRiga).Cells("COL_codRigaSondaggio").Value)
         ObjSondaggiRighe = Nothing
         ConMysql.Close()
