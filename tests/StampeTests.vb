@@ -108,7 +108,7 @@ Public Class StampeTests
 
     <Fact>
     Public Sub InIngleseLaFatturaSalvataSiStampaNelModelloIngleseCompilato()
-        BaseDati.Sql("UPDATE RigheDocumento SET Importo = Quantita * Prezzo; UPDATE Stampa SET Iva3 = '22', TotIva = 3.74")
+        BaseDati.Sql("UPDATE RigheDocumento SET Importo = Quantita * Prezzo; UPDATE Stampa SET Iva3 = '22', TotIva = 3.74; UPDATE Anagrafiche SET Indirizzo = 'Via Po 1', Citta = 'Torino'")
         Dim cultura = GetType(FRM_Fattura).Assembly.GetType("Magazzino.Modulo1").GetProperty("nameCult")
         Dim prima = cultura.GetValue(Nothing)
         cultura.SetValue(Nothing, "en-US") ' CultureInfo.CurrentCulture.ToString() under LANG=en_US.UTF-8
@@ -128,6 +128,8 @@ Public Class StampeTests
                      End Sub)
             Assert.False(aperta)
             Assert.Contains("Nominativo: Cliente Verdi", pagina)
+            Assert.Contains(": Via Po 1<br>", pagina)
+            Assert.Contains(": Torino<br>", pagina)
             Assert.Contains("Tipologia: <b>Fattura</b> Numero: <b>1</b>", pagina)
             Assert.Contains("<td>Iva 22 %</td><td align=""right"">3,74</td>", pagina)
             Assert.Contains("<td>Vite</td><td></td><td>10</td><td>1.50</td>", pagina)

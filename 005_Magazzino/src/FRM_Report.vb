@@ -83,7 +83,7 @@ Public Class FRM_Report
         ' then come back as DBNull.
         strsql = "SELECT Stampa.*, ModalitaPagamento.ModalitaPagamento, Anagrafiche_1.Nominativo _
                     AS NominativoVettore, Anagrafiche.Nominativo AS NOminativoCliente, Anagrafiche.Cognome,anagrafiche.telefono,anagrafiche.cellulare,anagrafiche.indirizzo, Anagrafiche.CAP, _
-                    Anagrafiche.Indirizzo FROM Anagrafiche AS Anagrafiche_1 RIGHT JOIN ((Stampa LEFT JOIN ModalitaPagamento _
+                    Anagrafiche.Citta FROM Anagrafiche AS Anagrafiche_1 RIGHT JOIN ((Stampa LEFT JOIN ModalitaPagamento _
                      ON Stampa.RcodPagamento = ModalitaPagamento.CodPagamento) LEFT JOIN Anagrafiche ON Stampa.RcodCliente _
                      = Anagrafiche.CodAnagrafica) ON Anagrafiche_1.CodAnagrafica = Stampa.RcodVettore  where stampa.CodDocumento = " & codFattura
 
@@ -97,7 +97,7 @@ Public Class FRM_Report
             file = file.Replace("LBL_Nominativo", DT.Rows(0)("NOminativoCliente") & " " & DT.Rows(0)("Cognome") & "")
             file = file.Replace("LBL_Indirizzo", DT.Rows(0)("indirizzo") & "")
             file = file.Replace("LBL_Cap", DT.Rows(0)("CAP") & "")
-            file = file.Replace("LBL_Localita", DT.Rows(0)("Indirizzo") & "")
+            file = file.Replace("LBL_Localita", DT.Rows(0)("Citta") & "")
             file = file.Replace("LBL_Telefono", DT.Rows(0)("telefono") & "")
             file = file.Replace("LBL_Cellulare", DT.Rows(0)("cellulare") & "")
 
@@ -227,7 +227,7 @@ Public Class FRM_Report
             file = file.Replace("LBL_Nominativo", DT.Rows(0)("Descrizione") & " " & DT.Rows(0)("Nominativo") & "")
             file = file.Replace("LBL_Indirizzo", DT.Rows(0)("indirizzo") & "")
             file = file.Replace("LBL_Cap", DT.Rows(0)("CAP") & "")
-            file = file.Replace("LBL_Localita", DT.Rows(0)("Indirizzo") & "")
+            file = file.Replace("LBL_Localita", DT.Rows(0)("Citta") & "")
             file = file.Replace("LBL_Telefono", DT.Rows(0)("telefono") & "")
             file = file.Replace("LBL_Cellulare", DT.Rows(0)("cellulare") & "")
             file = file.Replace("LBL_Data", DT.Rows(0)("Data"))
