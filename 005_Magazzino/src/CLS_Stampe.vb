@@ -233,16 +233,12 @@ errorefunzioneagen:
             aggregaF = aggregaF & ",True"
         End If
         If Note <> "" Then
-            ' This overwrites the public member, so Note keeps the doubled quotes after the
-            ' insert. The same holds for every text member treated this way below.
-            Note = Replace(Note, "'", "''")
             strsql = strsql & ",[Note]"
-            aggregaF = aggregaF & ",'" & Note & "'"
+            aggregaF = aggregaF & ",'" & Replace(Note, "'", "''") & "'"
         End If
         If UsoInterno <> "" Then
-            UsoInterno = Replace(UsoInterno, "'", "''")
             strsql = strsql & ",UsoInterno"
-            aggregaF = aggregaF & ",'" & UsoInterno & "'"
+            aggregaF = aggregaF & ",'" & Replace(UsoInterno, "'", "''") & "'"
         End If
         If TOTImponibile <> 0 Then
             strsql = strsql & ",TOTImponibile"
@@ -257,24 +253,20 @@ errorefunzioneagen:
             aggregaF = aggregaF & ",'" & SpeseSpedizione & "'"
         End If
         If Iva1 <> "" Then
-            Iva1 = Replace(Iva1, "'", "''")
             strsql = strsql & ",Iva1"
-            aggregaF = aggregaF & ",'" & Iva1 & "'"
+            aggregaF = aggregaF & ",'" & Replace(Iva1, "'", "''") & "'"
         End If
         If Iva2 <> "" Then
-            Iva2 = Replace(Iva2, "'", "''")
             strsql = strsql & ",Iva2"
-            aggregaF = aggregaF & ",'" & Iva2 & "'"
+            aggregaF = aggregaF & ",'" & Replace(Iva2, "'", "''") & "'"
         End If
         If Iva3 <> "" Then
-            Iva3 = Replace(Iva3, "'", "''")
             strsql = strsql & ",Iva3"
-            aggregaF = aggregaF & ",'" & Iva3 & "'"
+            aggregaF = aggregaF & ",'" & Replace(Iva3, "'", "''") & "'"
         End If
         If Iva4 <> "" Then
-            Iva4 = Replace(Iva4, "'", "''")
             strsql = strsql & ",Iva4"
-            aggregaF = aggregaF & ",'" & Iva4 & "'"
+            aggregaF = aggregaF & ",'" & Replace(Iva4, "'", "''") & "'"
         End If
         If TotIva1 <> 0 Then
             strsql = strsql & ",TotIva1"
@@ -314,19 +306,16 @@ errorefunzioneagen:
             aggregaF = aggregaF & ",?"
         End If
         If TrasportoAmezzo <> "" Then
-            TrasportoAmezzo = Replace(TrasportoAmezzo, "'", "''")
             strsql = strsql & ",TrasportoAmezzo"
-            aggregaF = aggregaF & ",'" & TrasportoAmezzo & "'"
+            aggregaF = aggregaF & ",'" & Replace(TrasportoAmezzo, "'", "''") & "'"
         End If
         If luogoDestinazione <> "" Then
-            luogoDestinazione = Replace(luogoDestinazione, "'", "''")
             strsql = strsql & ",luogoDestinazione"
-            aggregaF = aggregaF & ",'" & luogoDestinazione & "'"
+            aggregaF = aggregaF & ",'" & Replace(luogoDestinazione, "'", "''") & "'"
         End If
         If CausaleTrasporto <> "" Then
-            CausaleTrasporto = Replace(CausaleTrasporto, "'", "''")
             strsql = strsql & ",CausaleTrasporto"
-            aggregaF = aggregaF & ",'" & CausaleTrasporto & "'"
+            aggregaF = aggregaF & ",'" & Replace(CausaleTrasporto, "'", "''") & "'"
         End If
         If Sospesa = True Then
             strsql = strsql & ",Sospesa"
@@ -463,9 +452,8 @@ errorefunzioneagen:
 
             End If
             If Riferimento <> "" Then
-                Riferimento = Replace(Riferimento, "'", "''")
                 campo = "Riferimento"
-                dStgSQL = dStgSQL + "" & campo & "='" & Riferimento & "',"
+                dStgSQL = dStgSQL + "" & campo & "='" & Replace(Riferimento, "'", "''") & "',"
             Else
                 campo = "Riferimento"
                 dStgSQL = dStgSQL + "" & campo & "=Null,"
@@ -482,18 +470,16 @@ errorefunzioneagen:
             End If
 
             If Note <> "" Then
-                Note = Replace(Note, "'", "''")
                 campo = "[Note]"
-                dStgSQL = dStgSQL + "" & campo & "='" & Note & "',"
+                dStgSQL = dStgSQL + "" & campo & "='" & Replace(Note, "'", "''") & "',"
             Else
                 campo = "[Note]"
                 dStgSQL = dStgSQL + "" & campo & "=Null,"
 
             End If
             If UsoInterno <> "" Then
-                UsoInterno = Replace(UsoInterno, "'", "''")
                 campo = "UsoInterno"
-                dStgSQL = dStgSQL + "" & campo & "='" & UsoInterno & "',"
+                dStgSQL = dStgSQL + "" & campo & "='" & Replace(UsoInterno, "'", "''") & "',"
             Else
                 campo = "UsoInterno"
                 dStgSQL = dStgSQL + "" & campo & "=Null,"
@@ -512,36 +498,32 @@ errorefunzioneagen:
                 dStgSQL = dStgSQL + "" & campo & "='" & SpeseSpedizione & "',"
             End If
             If Iva1 <> "" Then
-                Iva1 = Replace(Iva1, "'", "''")
                 campo = "Iva1"
-                dStgSQL = dStgSQL + "" & campo & "='" & Iva1 & "',"
+                dStgSQL = dStgSQL + "" & campo & "='" & Replace(Iva1, "'", "''") & "',"
             Else
                 campo = "iva1"
                 dStgSQL = dStgSQL + "" & campo & "=Null,"
 
             End If
             If Iva2 <> "" Then
-                Iva2 = Replace(Iva2, "'", "''")
                 campo = "Iva2"
-                dStgSQL = dStgSQL + "" & campo & "='" & Iva2 & "',"
+                dStgSQL = dStgSQL + "" & campo & "='" & Replace(Iva2, "'", "''") & "',"
             Else
                 campo = "Iva2"
                 dStgSQL = dStgSQL + "" & campo & "=Null,"
 
             End If
             If Iva3 <> "" Then
-                Iva3 = Replace(Iva3, "'", "''")
                 campo = "Iva3"
-                dStgSQL = dStgSQL + "" & campo & "='" & Iva3 & "',"
+                dStgSQL = dStgSQL + "" & campo & "='" & Replace(Iva3, "'", "''") & "',"
             Else
                 campo = "Iva3"
                 dStgSQL = dStgSQL + "" & campo & "=Null,"
 
             End If
             If Iva4 <> "" Then
-                Iva4 = Replace(Iva4, "'", "''")
                 campo = "Iva4"
-                dStgSQL = dStgSQL + "" & campo & "='" & Iva4 & "',"
+                dStgSQL = dStgSQL + "" & campo & "='" & Replace(Iva4, "'", "''") & "',"
             Else
                 campo = "Iva4"
                 dStgSQL = dStgSQL + "" & campo & "=Null,"
@@ -636,18 +618,16 @@ errorefunzioneagen:
 
             End If
             If AspettoEsterioreBeni <> "" Then
-                AspettoEsterioreBeni = Replace(AspettoEsterioreBeni, "'", "''")
                 campo = "AspettoEsterioreBeni"
-                dStgSQL = dStgSQL + "" & campo & "='" & AspettoEsterioreBeni & "',"
+                dStgSQL = dStgSQL + "" & campo & "='" & Replace(AspettoEsterioreBeni, "'", "''") & "',"
             Else
                 campo = "AspettoEsterioreBeni"
                 dStgSQL = dStgSQL + "" & campo & "=Null,"
 
             End If
             If TrasportoAmezzo <> "" Then
-                TrasportoAmezzo = Replace(TrasportoAmezzo, "'", "''")
                 campo = "TrasportoAmezzo"
-                dStgSQL = dStgSQL + "" & campo & "='" & TrasportoAmezzo & "',"
+                dStgSQL = dStgSQL + "" & campo & "='" & Replace(TrasportoAmezzo, "'", "''") & "',"
             Else
                 campo = "TrasportoAmezzo"
                 dStgSQL = dStgSQL + "" & campo & "=Null,"
@@ -670,9 +650,8 @@ errorefunzioneagen:
 
             End If
             If luogoDestinazione <> "" Then
-                luogoDestinazione = Replace(luogoDestinazione, "'", "''")
                 campo = "luogoDestinazione"
-                dStgSQL = dStgSQL + "" & campo & "='" & luogoDestinazione & "',"
+                dStgSQL = dStgSQL + "" & campo & "='" & Replace(luogoDestinazione, "'", "''") & "',"
             Else
                 campo = "luogoDestinazione"
                 dStgSQL = dStgSQL + "" & campo & "=Null,"
@@ -687,9 +666,8 @@ errorefunzioneagen:
 
             End If
             If CausaleTrasporto <> "" Then
-                CausaleTrasporto = Replace(CausaleTrasporto, "'", "''")
                 campo = "CausaleTrasporto"
-                dStgSQL = dStgSQL + "" & campo & "='" & CausaleTrasporto & "',"
+                dStgSQL = dStgSQL + "" & campo & "='" & Replace(CausaleTrasporto, "'", "''") & "',"
             Else
                 campo = "CausaleTrasporto"
                 dStgSQL = dStgSQL + "" & campo & "=Null,"
