@@ -5,7 +5,6 @@ Imports System.Threading
 
 Public Class FRM_Carico
     Private ObjCarico As CLS_Carico
-    Private ObjCaricoRighe As CLS_CaricoRighe
     ''' <summary>
     ''' True while the form's own code writes grid cells. CellValueChanged exits on it, which
     ''' prevents recursive saves and double stock changes.
@@ -571,19 +570,17 @@ Public Class FRM_Carico
             System.Windows.Forms.Application.DoEvents()
             AggiornaImponibile()
 
+            Dim ObjGiac As New CLS_Giacenze
             ' Cell 1 (DG_CodRIgaDOcumento) holds the stored line key. Empty means the line is not
             ' stored yet, and the insert returns the key to keep for later edits.
             If DataGridView1.Rows(riga).Cells(1).Value & "" = "" Then
                 DataGridView1.Rows(riga).Cells(1).Value = ObjCarico.InserisciRigheCarico(CodCarico)
 
             Else
-                Dim ObjGiacVecchia As New CLS_Giacenze
-                ObjGiacVecchia.ScaricaGiacenza(VecchioArticolo, VecchiaDescrizione, TXT_CodMagazzino.Text, ObjCarico.RestituisciTipologia(DataGridView1.Rows(riga).Cells(1).Value), ObjCarico.RestituisciValoreDBQuantita(DataGridView1.Rows(riga).Cells(1).Value))
-                ObjGiacVecchia.ChiudiConnessione()
+                ObjGiac.ScaricaGiacenza(VecchioArticolo, VecchiaDescrizione, TXT_CodMagazzino.Text, ObjCarico.RestituisciTipologia(DataGridView1.Rows(riga).Cells(1).Value), ObjCarico.RestituisciValoreDBQuantita(DataGridView1.Rows(riga).Cells(1).Value))
                 ObjCarico.ModificaRigaDocumento(DataGridView1.Rows(riga).Cells(1).Value)
 
             End If
-            Dim ObjGiac As New CLS_Giacenze
             ObjGiac.AggiungiGiacenza(.CodArticolo, .Descrizione, TXT_CodMagazzino.Text, ObjCarico.RcodTipologia, 1)
             ObjCarico.ChiudiConnessione()
             ObjCarico = Nothing
